@@ -1,0 +1,2 @@
+Partial Class dsIxsaTorMunitionsbuch
+End Class

@@ -1,0 +1,340 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmBehoerdenstamm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmBehoerdenstamm))
+        Me.LayoutControl = New DevExpress.XtraLayout.LayoutControl()
+        Me.cmdImport = New DevExpress.XtraEditors.SimpleButton()
+        Me.GridControl = New DevExpress.XtraGrid.GridControl()
+        Me.GridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.gcBundesland = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcBezeichnung = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcStrasse = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcPLZ = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcOrt = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcTelefon = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcFax = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcEmail = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcZustaendig = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcAnmerkung = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.LayoutControlGroup1 = New DevExpress.XtraLayout.LayoutControlGroup()
+        Me.EmptySpaceItem3 = New DevExpress.XtraLayout.EmptySpaceItem()
+        Me.EmptySpaceItem2 = New DevExpress.XtraLayout.EmptySpaceItem()
+        Me.EmptySpaceItem1 = New DevExpress.XtraLayout.EmptySpaceItem()
+        Me.EmptySpaceItem5 = New DevExpress.XtraLayout.EmptySpaceItem()
+        Me.EmptySpaceItem4 = New DevExpress.XtraLayout.EmptySpaceItem()
+        Me.LayoutControlItem1 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem3 = New DevExpress.XtraLayout.LayoutControlItem()
+        CType(Me.LayoutControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.LayoutControl.SuspendLayout()
+        CType(Me.GridControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'LayoutControl
+        '
+        Me.LayoutControl.AllowCustomizationMenu = False
+        Me.LayoutControl.Controls.Add(Me.cmdImport)
+        Me.LayoutControl.Controls.Add(Me.GridControl)
+        Me.LayoutControl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LayoutControl.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControl.Name = "LayoutControl"
+        Me.LayoutControl.Root = Me.LayoutControlGroup1
+        Me.LayoutControl.Size = New System.Drawing.Size(1016, 693)
+        Me.LayoutControl.TabIndex = 0
+        Me.LayoutControl.Text = "LayoutControl1"
+        '
+        'cmdImport
+        '
+        Me.cmdImport.Image = My.Resources.Resources.Gear_016x016
+        Me.cmdImport.Location = New System.Drawing.Point(22, 649)
+        Me.cmdImport.Name = "cmdImport"
+        Me.cmdImport.Size = New System.Drawing.Size(972, 22)
+        Me.cmdImport.StyleController = Me.LayoutControl
+        Me.cmdImport.TabIndex = 2
+        Me.cmdImport.Text = "Behördenstamm importieren"
+        '
+        'GridControl
+        '
+        Me.GridControl.Location = New System.Drawing.Point(22, 38)
+        Me.GridControl.MainView = Me.GridView
+        Me.GridControl.Name = "GridControl"
+        Me.GridControl.Size = New System.Drawing.Size(972, 597)
+        Me.GridControl.TabIndex = 1
+        Me.GridControl.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView})
+        '
+        'GridView
+        '
+        Me.GridView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.gcBundesland, Me.gcBezeichnung, Me.gcStrasse, Me.gcPLZ, Me.gcOrt, Me.gcTelefon, Me.gcFax, Me.gcEmail, Me.gcZustaendig, Me.gcAnmerkung})
+        Me.GridView.GridControl = Me.GridControl
+        Me.GridView.GroupCount = 1
+        Me.GridView.Name = "GridView"
+        Me.GridView.NewItemRowText = "- Hier klicken, um einen neuen Datensatz zu erfassen! -"
+        Me.GridView.OptionsBehavior.AutoExpandAllGroups = True
+        Me.GridView.OptionsView.ColumnAutoWidth = False
+        Me.GridView.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.Top
+        Me.GridView.OptionsView.ShowAutoFilterRow = True
+        Me.GridView.SortInfo.AddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(Me.gcBundesland, DevExpress.Data.ColumnSortOrder.Ascending), New DevExpress.XtraGrid.Columns.GridColumnSortInfo(Me.gcBezeichnung, DevExpress.Data.ColumnSortOrder.Ascending)})
+        '
+        'gcBundesland
+        '
+        Me.gcBundesland.Caption = "Bundesland"
+        Me.gcBundesland.FieldName = "Bundesland"
+        Me.gcBundesland.Name = "gcBundesland"
+        Me.gcBundesland.Visible = True
+        Me.gcBundesland.VisibleIndex = 0
+        Me.gcBundesland.Width = 120
+        '
+        'gcBezeichnung
+        '
+        Me.gcBezeichnung.Caption = "Bezeichnung"
+        Me.gcBezeichnung.FieldName = "Bezeichnung"
+        Me.gcBezeichnung.Name = "gcBezeichnung"
+        Me.gcBezeichnung.Visible = True
+        Me.gcBezeichnung.VisibleIndex = 0
+        Me.gcBezeichnung.Width = 240
+        '
+        'gcStrasse
+        '
+        Me.gcStrasse.Caption = "Strasse"
+        Me.gcStrasse.FieldName = "Strasse"
+        Me.gcStrasse.Name = "gcStrasse"
+        Me.gcStrasse.Visible = True
+        Me.gcStrasse.VisibleIndex = 1
+        Me.gcStrasse.Width = 120
+        '
+        'gcPLZ
+        '
+        Me.gcPLZ.Caption = "PLZ"
+        Me.gcPLZ.FieldName = "PLZ"
+        Me.gcPLZ.Name = "gcPLZ"
+        Me.gcPLZ.Visible = True
+        Me.gcPLZ.VisibleIndex = 2
+        Me.gcPLZ.Width = 50
+        '
+        'gcOrt
+        '
+        Me.gcOrt.Caption = "Ort"
+        Me.gcOrt.FieldName = "Ort"
+        Me.gcOrt.Name = "gcOrt"
+        Me.gcOrt.Visible = True
+        Me.gcOrt.VisibleIndex = 3
+        Me.gcOrt.Width = 120
+        '
+        'gcTelefon
+        '
+        Me.gcTelefon.Caption = "Telefon"
+        Me.gcTelefon.FieldName = "Telefon"
+        Me.gcTelefon.Name = "gcTelefon"
+        Me.gcTelefon.Visible = True
+        Me.gcTelefon.VisibleIndex = 4
+        Me.gcTelefon.Width = 80
+        '
+        'gcFax
+        '
+        Me.gcFax.Caption = "Fax"
+        Me.gcFax.FieldName = "Fax"
+        Me.gcFax.Name = "gcFax"
+        Me.gcFax.Visible = True
+        Me.gcFax.VisibleIndex = 5
+        Me.gcFax.Width = 80
+        '
+        'gcEmail
+        '
+        Me.gcEmail.Caption = "E-Mail"
+        Me.gcEmail.FieldName = "Email"
+        Me.gcEmail.Name = "gcEmail"
+        Me.gcEmail.Visible = True
+        Me.gcEmail.VisibleIndex = 6
+        Me.gcEmail.Width = 100
+        '
+        'gcZustaendig
+        '
+        Me.gcZustaendig.Caption = "Zuständig"
+        Me.gcZustaendig.FieldName = "Zustaendig"
+        Me.gcZustaendig.Name = "gcZustaendig"
+        Me.gcZustaendig.Visible = True
+        Me.gcZustaendig.VisibleIndex = 7
+        Me.gcZustaendig.Width = 200
+        '
+        'gcAnmerkung
+        '
+        Me.gcAnmerkung.Caption = "Anmerkung"
+        Me.gcAnmerkung.FieldName = "Anmerkung"
+        Me.gcAnmerkung.Name = "gcAnmerkung"
+        Me.gcAnmerkung.Visible = True
+        Me.gcAnmerkung.VisibleIndex = 8
+        Me.gcAnmerkung.Width = 200
+        '
+        'LayoutControlGroup1
+        '
+        Me.LayoutControlGroup1.CustomizationFormText = "LayoutControlGroup1"
+        Me.LayoutControlGroup1.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.EmptySpaceItem3, Me.EmptySpaceItem2, Me.EmptySpaceItem1, Me.EmptySpaceItem5, Me.EmptySpaceItem4, Me.LayoutControlItem1, Me.LayoutControlItem3})
+        Me.LayoutControlGroup1.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup1.Name = "LayoutControlGroup1"
+        Me.LayoutControlGroup1.Size = New System.Drawing.Size(1016, 693)
+        Me.LayoutControlGroup1.Text = "LayoutControlGroup1"
+        Me.LayoutControlGroup1.TextVisible = False
+        '
+        'EmptySpaceItem3
+        '
+        Me.EmptySpaceItem3.AllowHotTrack = False
+        Me.EmptySpaceItem3.CustomizationFormText = "EmptySpaceItem3"
+        Me.EmptySpaceItem3.Location = New System.Drawing.Point(986, 10)
+        Me.EmptySpaceItem3.MaxSize = New System.Drawing.Size(10, 0)
+        Me.EmptySpaceItem3.MinSize = New System.Drawing.Size(10, 10)
+        Me.EmptySpaceItem3.Name = "EmptySpaceItem3"
+        Me.EmptySpaceItem3.Size = New System.Drawing.Size(10, 653)
+        Me.EmptySpaceItem3.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.EmptySpaceItem3.Text = "EmptySpaceItem3"
+        Me.EmptySpaceItem3.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem2
+        '
+        Me.EmptySpaceItem2.AllowHotTrack = False
+        Me.EmptySpaceItem2.CustomizationFormText = "EmptySpaceItem2"
+        Me.EmptySpaceItem2.Location = New System.Drawing.Point(0, 10)
+        Me.EmptySpaceItem2.MaxSize = New System.Drawing.Size(10, 0)
+        Me.EmptySpaceItem2.MinSize = New System.Drawing.Size(10, 10)
+        Me.EmptySpaceItem2.Name = "EmptySpaceItem2"
+        Me.EmptySpaceItem2.Size = New System.Drawing.Size(10, 653)
+        Me.EmptySpaceItem2.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.EmptySpaceItem2.Text = "EmptySpaceItem2"
+        Me.EmptySpaceItem2.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem1
+        '
+        Me.EmptySpaceItem1.AllowHotTrack = False
+        Me.EmptySpaceItem1.CustomizationFormText = "EmptySpaceItem1"
+        Me.EmptySpaceItem1.Location = New System.Drawing.Point(0, 0)
+        Me.EmptySpaceItem1.MaxSize = New System.Drawing.Size(0, 10)
+        Me.EmptySpaceItem1.MinSize = New System.Drawing.Size(10, 10)
+        Me.EmptySpaceItem1.Name = "EmptySpaceItem1"
+        Me.EmptySpaceItem1.Size = New System.Drawing.Size(996, 10)
+        Me.EmptySpaceItem1.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.EmptySpaceItem1.Text = "EmptySpaceItem1"
+        Me.EmptySpaceItem1.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem5
+        '
+        Me.EmptySpaceItem5.AllowHotTrack = False
+        Me.EmptySpaceItem5.CustomizationFormText = "EmptySpaceItem5"
+        Me.EmptySpaceItem5.Location = New System.Drawing.Point(10, 627)
+        Me.EmptySpaceItem5.MaxSize = New System.Drawing.Size(0, 10)
+        Me.EmptySpaceItem5.MinSize = New System.Drawing.Size(10, 10)
+        Me.EmptySpaceItem5.Name = "EmptySpaceItem5"
+        Me.EmptySpaceItem5.Size = New System.Drawing.Size(976, 10)
+        Me.EmptySpaceItem5.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.EmptySpaceItem5.Text = "EmptySpaceItem5"
+        Me.EmptySpaceItem5.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem4
+        '
+        Me.EmptySpaceItem4.AllowHotTrack = False
+        Me.EmptySpaceItem4.CustomizationFormText = "EmptySpaceItem4"
+        Me.EmptySpaceItem4.Location = New System.Drawing.Point(0, 663)
+        Me.EmptySpaceItem4.MaxSize = New System.Drawing.Size(0, 10)
+        Me.EmptySpaceItem4.MinSize = New System.Drawing.Size(10, 10)
+        Me.EmptySpaceItem4.Name = "EmptySpaceItem4"
+        Me.EmptySpaceItem4.Size = New System.Drawing.Size(996, 10)
+        Me.EmptySpaceItem4.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.EmptySpaceItem4.Text = "EmptySpaceItem4"
+        Me.EmptySpaceItem4.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'LayoutControlItem1
+        '
+        Me.LayoutControlItem1.Control = Me.GridControl
+        Me.LayoutControlItem1.CustomizationFormText = "Behördenstamm"
+        Me.LayoutControlItem1.Location = New System.Drawing.Point(10, 10)
+        Me.LayoutControlItem1.Name = "LayoutControlItem1"
+        Me.LayoutControlItem1.Size = New System.Drawing.Size(976, 617)
+        Me.LayoutControlItem1.Text = "Behördenstamm"
+        Me.LayoutControlItem1.TextLocation = DevExpress.Utils.Locations.Top
+        Me.LayoutControlItem1.TextSize = New System.Drawing.Size(77, 13)
+        '
+        'LayoutControlItem3
+        '
+        Me.LayoutControlItem3.Control = Me.cmdImport
+        Me.LayoutControlItem3.CustomizationFormText = "LayoutControlItem3"
+        Me.LayoutControlItem3.Location = New System.Drawing.Point(10, 637)
+        Me.LayoutControlItem3.Name = "LayoutControlItem3"
+        Me.LayoutControlItem3.Size = New System.Drawing.Size(976, 26)
+        Me.LayoutControlItem3.Text = "LayoutControlItem3"
+        Me.LayoutControlItem3.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem3.TextToControlDistance = 0
+        Me.LayoutControlItem3.TextVisible = False
+        '
+        'frmBehoerdenstamm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1016, 693)
+        Me.Controls.Add(Me.LayoutControl)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frmBehoerdenstamm"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Behördenstamm - CALRADOR IxsaTor Basic"
+        CType(Me.LayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.LayoutControl.ResumeLayout(False)
+        CType(Me.GridControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents LayoutControl As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem4 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem5 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents GridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdImport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents gcBundesland As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcBezeichnung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcStrasse As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcPLZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcOrt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcTelefon As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcFax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcEmail As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcZustaendig As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcAnmerkung As DevExpress.XtraGrid.Columns.GridColumn
+End Class

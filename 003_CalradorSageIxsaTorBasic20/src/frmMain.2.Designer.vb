@@ -1,0 +1,53 @@
+Partial Class frmMain
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LayoutControl As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem4 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents BarManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents cmdPulverbuch As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Munitionsbuch As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdWaffenbuch As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdBuchverwaltung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents picMain As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LayoutControlItem5 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem9 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem10 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem11 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem12 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents MenuBar As DevExpress.XtraBars.Bar
+    Friend WithEvents MenuBarSubItemProgramm As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemEnde As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemInfo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ImageCollection_016x016 As DevExpress.Utils.ImageCollection
+    Friend WithEvents MenuBarSubItemEinstellungen As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemGrundlagen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemBehoerdenstamm As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuBarSubItemDatenbank As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemSicherung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemRuecksicherung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemLizenzFreischalten As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemAdressstamm As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemBuecherLoeschen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuBarSubItemHilfe As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemVideos As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EmptySpaceItem6 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemPulverbuchHistorisch As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuBarSubItemS50Abruf As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents LayoutControlItem6 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdTeileverwaltung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdNWRMeldecenter As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmNWRUmbauMeldung
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

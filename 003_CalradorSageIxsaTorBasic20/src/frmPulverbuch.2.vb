@@ -1,0 +1,4 @@
+Partial Class frmPulverbuch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

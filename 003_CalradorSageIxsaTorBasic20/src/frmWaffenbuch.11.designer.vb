@@ -1,0 +1,54 @@
+Partial Class frmWaffenbuch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LayoutControlItem64 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem69 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem38 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents txtErwerber_NWRPersonID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtUeberlasser_NWRPersonID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lciErwerber_NWRPersonID As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem40 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents lciUeberlasser_NWRPersonID As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem39 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents txtUeberlasser_NWRErlaubnisID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lciUeberlasser_NWRErlaubnisID As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtErwerber_NWRErlaubnisID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lciErwerber_NWRErlaubnisID As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents BarButtonItemNWRMeldeCenter As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItemHandel As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemHandelErwerb As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemHandelUeberlassungsabsicht As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemHandelUeberlassung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemHandelAbhandenkommen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItemHerstellung As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemHerstellungProduktionsplanung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemHerstellungStornoPlan As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItemBestand As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItemWerkstatt As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemHerstellungFertigPlan As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemHerstellungFertigstellung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemBestand As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemWerkstattVerbauenWT As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemWerkstattZerlegung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemWerkstattAustausch As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemWerkstattUmbau As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemWerkstattBlockierung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemDeblockierung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemWerkstattUnbrauchbarmachung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemWerkstattVernichtung As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblHandel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LayoutControlItem76 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWerkstattVernichtung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdWerkstattUnbrauchbarmachung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdDeblockierung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdWerkstattBlockierung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdWerkstattUmbau As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdWerkstattAustausch As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdWerkstattZerlegung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdWerkstattVerbauenWT As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lblWerkstatt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmdBestand As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHerstellungFertigstellung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHerstellungFertigPlan As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHerstellungStornoPlan As DevExpress.XtraEditors.SimpleButton
+End Class

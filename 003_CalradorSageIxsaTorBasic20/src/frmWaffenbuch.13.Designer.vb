@@ -1,0 +1,55 @@
+Partial Class frmWaffenbuch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lueNWRHerstellerBezeichnung As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem75 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRKaliber1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem63 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRKaliber2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem65 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRKaliber3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem66 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRKaliber4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem67 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRWaffentechnischeAusfuehrung As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem68 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRWaffenkategorie As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem70 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRWaffentypAnlage1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem61 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRWaffentypFeingliederung As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem71 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents chkUeberlasser_NWRInBesitz As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LayoutControlItem72 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWaffenteilTauschen As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem97 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdAusgangsadresseSpeichern As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdEingangsadresseSpeichern As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem102 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem101 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents BarButtonItemWaffeUebernehmen As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtNWRHstJahr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtNWRImportJahr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem103 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem104 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdBestandMasse As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem105 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueErwerber_NWRStaatCode As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lueUeberlasser_NWRStaatCode As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem107 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem106 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents gcBuch As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcLfdNr As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWaffenbezeichnung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWaffennummer As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWaffenart As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWaffenhersteller As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWaffenfabrikat As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWaffenkaliber As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcZustand As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWaffenzusaetze As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcEingangsdatum As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcAusgangsdatum As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWaffenbemerkung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcEingangsbemerkung As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,59 @@
+Partial Class frmWaffenteilebuch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents dteErstelltAm As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LayoutControlItem58 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents dteGeaendertAm As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LayoutControlItem59 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdSpeichern As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents EmptySpaceItem26 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlItem61 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdNeu As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem60 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem27 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem8 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents tabProtokoll As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents txtProtokoll As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents LayoutControlItem62 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdHandelErwerb As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents EmptySpaceItem28 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlItem63 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem29 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlItem64 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem30 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents cmdBestand As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmdHerstellungFertig As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHerstellungFertigPlan As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHerstellungStornoPlan As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmdHerstellungProduktionsplanung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHandelAbhandenkommen As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHandelUeberlassung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdHandelUeberlassungsabsicht As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem65 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem66 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem67 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem68 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem69 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem70 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem71 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem72 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem31 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem32 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlItem73 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem74 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem33 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem34 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmdWerkstattVernichtung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem75 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem76 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWerkstattZerlegung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem77 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWerkstattUnbrauchbarmachung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem78 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWerkstattBlockierung As DevExpress.XtraEditors.SimpleButton
+
+End Class

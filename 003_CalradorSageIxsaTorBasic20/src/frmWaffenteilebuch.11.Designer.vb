@@ -1,0 +1,54 @@
+Partial Class frmWaffenteilebuch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LayoutControlItem79 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWerkstattDeBlockierung As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem80 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdNWRMeldeCenter As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem81 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lciInfo As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem36 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem35 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem10 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem25 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents lueNWRWesentlichesWaffenteil As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem82 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRHerstellerbezeichnung As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem7 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRKaliber1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem8 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRKaliber4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lueNWRKaliber3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lueNWRKaliber2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem11 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem12 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem13 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRwaffentechnischeAusfuehrung As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem14 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRwaffentypFeingliederung As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem15 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRwaffentypAnlage1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem16 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueNWRwaffentypkategorie As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem17 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents chkUeberlasser_NWRInBesitz As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LayoutControlItem18 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents tabUnterWT As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents GridControlWaffenteile As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridViewWaffenteile As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gcWTId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTWaBuch As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTWaBuLfdNr As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTBezeichnung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTSeriennummer As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTBemerkung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTNWRWaffenteilID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTNWRWesentlichesWaffenteil As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTNWRHerstellerbezeichnung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTNWRHerstellerbezeichnungText As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcWTNWRModellbezeichnung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LayoutControlItem83 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem14 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem20 As DevExpress.XtraLayout.EmptySpaceItem
+End Class

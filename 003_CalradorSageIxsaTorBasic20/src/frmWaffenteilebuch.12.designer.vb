@@ -1,0 +1,55 @@
+Partial Class frmWaffenteilebuch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cmdWTHinzufuegen As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem84 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWaffenteilEntfernen As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem85 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdRefresh As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem86 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWerkstattVerbauenWT As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem87 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWaffenteilTauschen As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem88 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWerkstattAustausch As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem89 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdWerkstattUmbau As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem90 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents cmdAusgangsadresseSpeichern As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdEingangsadresseSpeichern As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem91 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem92 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ddbOptions As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents LayoutControlItem93 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ppmOptions As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BarButtonItemExcelImport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents ImageCollection_016x016 As DevExpress.Utils.ImageCollection
+    Friend WithEvents LayoutControlItem103 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem104 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtNWRImportJahr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem94 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtNWRHstJahr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem95 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents gcNWRImportJahr As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gcNWRHstJahr As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cmdMassenBestand As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem96 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueUeberlasser_NWRStaatCode As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem97 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem106 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lueErwerber_NWRStaatCode As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem98 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents BarButtonItemDatensatzKopieren As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemWaffenteilebuchDrucken As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemEintragDrucken As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemPrintGrid As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lueBuch As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LayoutControlItem99 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem37 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents BarButtonItemBuchAbschließen As DevExpress.XtraBars.BarButtonItem
+End Class

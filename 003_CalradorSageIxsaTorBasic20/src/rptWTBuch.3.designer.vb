@@ -1,0 +1,4 @@
+Partial Class rptWTBuch
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,74 @@
+Imports DevExpress.XtraReports.UI
+
+Partial Class rptWaffenbuch
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents EvbevioWaHaPulverbuch20TableAdapter1 As dsIxsaTorPulverbuch20TableAdapters.EVBEVIOWaHaPulverbuch20TableAdapter
+    Friend WithEvents EvbevioWaHaWaffenbuchTableAdapter1 As dsIxsaTorWaffenbuchTableAdapters.EVBEVIOWaHaWaffenbuchTableAdapter
+    Friend WithEvents lblErwerberTitle As XRLabel
+    Friend WithEvents lblUeberlasserTitle As XRLabel
+    Friend WithEvents xrRechteck3 As XRShape
+    Friend WithEvents xrRechteck2 As XRShape
+    Friend WithEvents xrRechteck1 As XRShape
+    Friend WithEvents txtWaffenbezeichnung As XRLabel
+    Friend WithEvents txtLfdNr As XRLabel
+    Friend WithEvents lblWaffenbucheintrag As XRLabel
+    Friend WithEvents DsIxsaTorWaffenbuch1 As dsIxsaTorWaffenbuch
+    Friend WithEvents PageHeader As PageHeaderBand
+    Friend WithEvents txtBuch As XRLabel
+    Friend WithEvents lblWaffenkarte As XRLabel
+    Friend WithEvents PageFooter As PageFooterBand
+    Friend WithEvents chkBeschossen As XRCheckBox
+    Friend WithEvents txtWaffenkaliber As XRLabel
+    Friend WithEvents txtWaffenfabrikat As XRLabel
+    Friend WithEvents txtWaffenhersteller As XRLabel
+    Friend WithEvents txtWaffenart As XRLabel
+    Friend WithEvents txtWaffennummer As XRLabel
+    Friend WithEvents lblZustand As XRLabel
+    Friend WithEvents lblBeschussdatum As XRLabel
+    Friend WithEvents lblBeschussamt As XRLabel
+    Friend WithEvents lblWaffenkaliber As XRLabel
+    Friend WithEvents lblWaffenfabrikat As XRLabel
+    Friend WithEvents lblWaffenhersteller As XRLabel
+    Friend WithEvents lblWaffenart As XRLabel
+    Friend WithEvents lblWaffennummer As XRLabel
+    Friend WithEvents txtEingangsdatum As XRLabel
+    Friend WithEvents lblUeberlasser_Land As XRLabel
+    Friend WithEvents lblUeberlasser_Ort As XRLabel
+    Friend WithEvents lblUeberlasser_PLZ As XRLabel
+    Friend WithEvents lblUeberlasser_Strasse As XRLabel
+    Friend WithEvents lblUeberlasser_Geburtsdatum As XRLabel
+    Friend WithEvents lblUeberlasser_Geburtsort As XRLabel
+    Friend WithEvents lblUeberlasser_Nachname As XRLabel
+    Friend WithEvents lblUeberlasser_Vorname As XRLabel
+    Friend WithEvents lblUeberlasserAnrede As XRLabel
+    Friend WithEvents lblEingangsdatum As XRLabel
+    Friend WithEvents txtWaffenbemerkung As XRLabel
+    Friend WithEvents lblWaffenbemerkung As XRLabel
+    Friend WithEvents txtWaffenzusaetze As XRLabel
+    Friend WithEvents lblWaffenzusaetze As XRLabel
+    Friend WithEvents txtZustand As XRLabel
+    Friend WithEvents txtBeschussdatum As XRLabel
+    Friend WithEvents txtBeschussamt As XRLabel
+    Friend WithEvents xrRechteck7 As XRShape
+    Friend WithEvents lblAusgangsbemerkung As XRLabel
+    Friend WithEvents txtAusgangsbemerkung As XRLabel
+    Friend WithEvents xrRechteck6 As XRShape
+    Friend WithEvents lblEingangsbemerkung As XRLabel
+    Friend WithEvents txtEingangsbemerkung As XRLabel
+    Friend WithEvents txtErwerber_PLZ As XRLabel
+    Friend WithEvents txtErwerber_Strasse As XRLabel
+    Friend WithEvents txtErwerber_Geburtsort As XRLabel
+    Friend WithEvents txtErwerber_Geburtsdatum As XRLabel
+    Friend WithEvents lblErwerber_Land As XRLabel
+    Friend WithEvents lblErwerber_Ort As XRLabel
+    Friend WithEvents lblErwerber_PLZ As XRLabel
+    Friend WithEvents lblErwerber_Strasse As XRLabel
+    Friend WithEvents lblErwerber_Geburtsort As XRLabel
+    Friend WithEvents lblErwerber_Geburtsdatum As XRLabel
+    Friend WithEvents lblErwerber_Nachname As XRLabel
+    Friend WithEvents lblErwerber_Vorname As XRLabel
+End Class
