@@ -15,7 +15,7 @@ Imports Calrador.Common
 Imports Calrador.Common.SDK
 
 Friend Class clsFunctions
-    Private Shared _oSQLData As Calrador.Common.SDK.clsSQLData
+    Private Shared _oSQLData As clsSQLData
 
     Friend Enum Buchtyp
         Waffenbuch = 1
@@ -157,11 +157,11 @@ Friend Class clsFunctions
         End Try
     End Sub
 
-    Friend Shared Property SQLData() As Calrador.Common.SDK.clsSQLData
+    Friend Shared Property SQLData() As clsSQLData
         Get
             Return _oSQLData
         End Get
-        Set(ByVal Value As Calrador.Common.SDK.clsSQLData)
+        Set(ByVal Value As clsSQLData)
             ' Replaces the connection that bSQLConnect and bSQLDisconnect work on.
             _oSQLData = Value
         End Set
@@ -485,6 +485,33 @@ Friend Class clsEVBEVIOGrundlagen
     Friend Const _nMandant As Short = 1
 
     ''' <summary>
+    ''' Eigenschaft-Nummern der NWR-Grundlagen (siehe frmGrundlagen).
+    ''' </summary>
+    Friend Enum enmGrundlagenTyp
+        Firma1 = 31
+        Firma2 = 32
+        Firma3 = 33
+        Plattform = 36
+        Key = 37
+    End Enum
+
+    Friend Enum GRUNDLAGE_ENUM
+        NWRBereich = 31
+        NWRSubdirectoryOut = 32
+        NWRSubdirectoryIn = 33
+        NWREigeneVerzeichnis = 36
+        NWRWaffenhaendlerNr = 37
+    End Enum
+
+    Friend Enum tGrundlagen
+        IXSATORPASS = 24
+    End Enum
+
+    Friend Enum tEVBEVIOGrundlagen
+        S50IsLifeVersion = 11
+    End Enum
+
+    ''' <summary>
     ''' Each settings call opens its own clsSQLData and never the shared connection. It closes
     ''' it in Finally. Rows are keyed by Mandant, Projekt and Eigenschaft.
     ''' </summary>
@@ -601,6 +628,43 @@ Friend Class clsEVBEVIOGrundlagen
     End Function
 
 End Class
+
+''' <summary>
+''' Eigenschaft-Nummern der Grundlagen (siehe frmGrundlagen).
+''' </summary>
+Friend Enum eParameter
+    eMandantenNr = 31
+    ePassword = 32
+    eUserName = 33
+    eMitarbeiterID = 36
+    eDummyInit = 37
+End Enum
+
+Friend Enum EvbevioBaGrundlagen
+    Passwort = 24
+    SyncSageId = 41
+    SageId = 42
+End Enum
+
+Friend Enum eNWRGrundlagen
+    Anwenderkennung = 31
+    WaffenBesitztumsBerechtigung = 32
+    NWR_CertificateFile = 36
+    NWR_CertificatePIN = 37
+End Enum
+
+Friend Enum ENUM_INOGRUNDLAGEN
+    Eigen_Name = 1
+    Eigen_NWRPID = 32
+    Eigen_NWREID = 33
+End Enum
+
+Friend Enum eEVBEVIOGrundlagen
+    eMandant = 1
+    eStrasse = 2
+    ePLZ = 3
+    eOrt = 4
+End Enum
 
 ''' <summary>
 ''' Speichern von Daten bezüglich des Einbaus/Entnahmen und Waffen

@@ -27,12 +27,6 @@ Partial Public Class frmNWRDatenKorrektur
 #Region "Public Properties"
 
     ''' <summary>
-    ''' This auto-property has its own storage and is separate from _oKorrektur. Setting one does
-    ''' not change the other.
-    ''' </summary>
-    Public Property Korrektur() As Korrektur
-
-    ''' <summary>
     ''' With this constructor the correction object, _sWaBu and _nLfdNr keep their field defaults
     ''' (Nothing, an empty string and 0).
     ''' </summary>

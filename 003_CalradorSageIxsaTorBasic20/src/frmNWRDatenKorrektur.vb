@@ -42,11 +42,6 @@ Partial Public Class frmNWRDatenKorrektur
     ''' </summary>
     Private _oKorrektur As Korrektur
     Private _atbWTBuch As tSQLData_AdapterTableBuilder
-    Private _dtbNWRHerstellerbezeichnung As DataTable
-    Private _dtbNWRKaliber As DataTable
-    Private _dtbNWRWaffentechnischeAusfuehrung As DataTable
-    Private _dtbNWRWaffenkategorie As DataTable
-    Private _dtbNWRWaffentyp As DataTable
     Private _dtbNWRWaffentypFeingliederung As DataTable
 
 End Class

@@ -13,7 +13,7 @@ Public Class frmPasswortEingabe
         Dim objCrypt As New Crypt
 
         ' The stored password is decrypted on each click and compared to the typed text.
-        If txtPassword.Text = objCrypt.Decryp(sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(clsEVBEVIOGrundlagen.tGrundlagen.IXSATORPASS)), "CRYPT_KEY_PLACEHOLDER") Then
+        If txtPassword.Text = objCrypt.Decryp(sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(clsEVBEVIOGrundlagen.tGrundlagen.IXSATORPASS)), "IxsatorBasic") Then
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Else
             MessageBox.Show("Falsches Passwort!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -149,6 +149,42 @@ Partial Friend Class frmWaffenbuch
     End Function
 
     '--------------------------------------------------------------------------------------------------------------------
+    ' SaveOpenWaBu: Abspeichern des zuletzt geöffneten Waffenbuchs
+    '--------------------------------------------------------------------------------------------------------------------
+    Private Function SaveOpenWaBu() As Boolean
+        Try
+            ' Key 51 must match the key read in GetOpenWaBu.
+            clsEVBEVIOGrundlagen.SetGrundlagen(51, sConvertToString(lueBuch.EditValue), "Item Index Letztes Waffenbuch", "")
+            Return True
+        Catch ex As Exception
+            MessageBox.Show("Fehler in frmWaffenbuch.SaveOpenWaBu(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
+    End Function
+
+    '--------------------------------------------------------------------------------------------------------------------
+    ' GetOpenWaBu: Zeilenindex des zuletzt geöffneten Waffenbuchs in _dtbWaffenbuecher (0, wenn keins gefunden)
+    '--------------------------------------------------------------------------------------------------------------------
+    Private Function GetOpenWaBu() As Integer
+        Try
+            Dim sBuch As String = sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(51))
+            Dim nIndex As Integer = 0
+
+            If sBuch <> String.Empty Then
+                Dim oFoundRows As DataRow() = _dtbWaffenbuecher.Select("Buch = '" & sBuch.Replace("'", "''") & "'")
+                If oFoundRows.Count > 0 Then
+                    nIndex = _dtbWaffenbuecher.Rows.IndexOf(oFoundRows(0))
+                End If
+            End If
+
+            Return nIndex
+        Catch ex As Exception
+            MessageBox.Show("Fehler in frmWaffenbuch.GetOpenWaBu(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return 0
+        End Try
+    End Function
+
+    '--------------------------------------------------------------------------------------------------------------------
     ' SetGUIOpen: Setzt das GUI in den Zustand "offener Waffenbuchabschluss"
     '--------------------------------------------------------------------------------------------------------------------
     Private Sub SetGUIOpen()

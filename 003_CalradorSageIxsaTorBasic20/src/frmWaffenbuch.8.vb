@@ -275,6 +275,90 @@ Partial Friend Class frmWaffenbuch
         Return bReturn
     End Function
 
+    ''' <summary>
+    ''' Übernimmt den aktuellen Eintrag in das im Dialog gewählte Waffenbuch. Ein leeres Zielbuch
+    ''' wird abgewiesen.
+    ''' </summary>
+    Private Function WaffenbuchuebernahmeEinzeln() As Boolean
+        Try
+            Dim sVonWaffenbuch As String = sConvertToString(lueBuch.EditValue)
+            Dim sZuWaffenbuch As String = String.Empty
+
+            ' Ohne aktuellen Eintrag gibt es nichts zu übernehmen
+            If _oRow Is Nothing Then Return False
+
+            Dim oFrmUebernahme As New frmWaffenbuchuebernahme()
+            sZuWaffenbuch = oFrmUebernahme.Waffenbuchuebernahme(sVonWaffenbuch)
+
+            If oFrmUebernahme.DialogResult = DialogResult.OK Then
+                If sZuWaffenbuch <> String.Empty Then
+                    If EinzelWaffenbuchuebernahme(sVonWaffenbuch, sZuWaffenbuch) Then
+                        MessageBox.Show("Die Waffe wurde erfolgreich in Waffenbuch '" & sZuWaffenbuch & "' übernommen!", "Übernahme erfolgreich durchgeführt!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Return True
+                    Else
+                        MessageBox.Show("Fehler bei der Übernahme der Waffe!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    End If
+                Else
+                    MessageBox.Show("Kein gültiges Waffenbuch zur Übernahme ausgewählt!", "Ungültige Auswahl/Eingabe!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End If
+            End If
+
+            Return False
+        Catch ex As Exception
+            MessageBox.Show("Fehler in frmWaffenbuch.WaffenbuchuebernahmeEinzeln(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Verschiebt den aktuellen Eintrag unter der nächsten freien LfdNr in das Buch psWaffenbuchNeu,
+    ''' ergänzt das Protokoll und nimmt seine Waffenteile mit.
+    ''' </summary>
+    Private Function EinzelWaffenbuchuebernahme(ByVal psWaffenbuchAlt As String, ByVal psWaffenbuchNeu As String) As Boolean
+        Dim bReturn As Boolean = False
+        Dim dtDate As Date = Date.Now
+        Dim nLfdNrAlt As Integer = cBasics.nConvertToInteger(_oRow("LfdNr"))
+        Dim nLfdNrNeu As Integer = 0
+
+        Try
+            If clsFunctions.bSQLConnect Then
+
+                ' Nächste freie LfdNr im Zielbuch
+                clsFunctions.SQLData.Command.CommandText = "SELECT ISNULL(MAX(LfdNr),0) + 1 FROM EVBEVIOWaHaWaffenbuch WHERE Buch = @BuchNeu"
+                clsFunctions.SQLData.Command.Parameters.Clear()
+                SetSqlParameter("@BuchNeu", psWaffenbuchNeu)
+                nLfdNrNeu = cBasics.nConvertToInteger(clsFunctions.SQLData.Command.ExecuteScalar())
+                clsFunctions.SQLData.Command.Parameters.Clear()
+                If nLfdNrNeu <= 0 Then
+                    Throw New SQLGetAdapterTableBuilderException("LfdNr für Buch '" & psWaffenbuchNeu & "' konnte nicht ermittelt werden!")
+                End If
+
+                _oRow("Buch") = psWaffenbuchNeu
+                _oRow("LfdNr") = nLfdNrNeu
+                _oRow("GeaendertAm") = dtDate
+                _oRow("Protokoll") = cBasics.sConvertToString(_oRow("Protokoll")) &
+                                     "Protokoll vom: " & dtDate.ToString("dd.MM.yyyy HH:mm:ss") & vbNewLine &
+                                     "Waffenbucheintrag aus Buch '" & psWaffenbuchAlt & "' übernommen! " &
+                                     "Eintrag: " & nLfdNrAlt & vbNewLine &
+                                     _sProtokollSeparator & vbNewLine
+
+                clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbWaffenbuch)
+
+                ' Waffenteile ins neue Buch übernehmen
+                bReturn = Waffenteilebuchuebernahme(psWaffenbuchAlt, nLfdNrAlt, psWaffenbuchNeu, nLfdNrNeu)
+            Else
+                Throw New SQLConnectionFailedException("Verbindung zur Datenbank gescheitert!")
+            End If
+        Catch ex As Exception
+            MessageBox.Show("Fehler in frmWaffenbuch.EinzelWaffenbuchuebernahme(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            bReturn = False
+        Finally
+            clsFunctions.bSQLDisconnect()
+        End Try
+
+        Return bReturn
+    End Function
+
     ' Parameter an das gemeinsame SQL-Kommando anhängen
     ' -------------------------------------------------
     Private Shared Sub SetSqlParameter(sName As String, oValue As Object)
@@ -487,6 +571,144 @@ Partial Friend Class frmWaffenbuch
             MessageBox.Show("Fehler in frmWaffenbuch.Ausgangsadresse(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
+    End Function
+
+    ''' <summary>
+    ''' Speichert die Überlasser-Felder als Adresse. Eine vorhandene Adresse wird über Firma, Vorname
+    ''' und Nachname gefunden und aktualisiert, sonst wird eine neue angelegt.
+    ''' </summary>
+    Private Function EingangsadresseSpeichern() As Boolean
+        Try
+            Dim oEingangsadresse As New clsAdresse()
+            Dim bNeueAdresse As Boolean = False
+            Dim iAdresseId As Integer = 0
+
+            oEingangsadresse.Anrede = cboUeberlasser_Anrede.Text
+            oEingangsadresse.Firmenname = txtUeberlasser_Firma.Text
+            oEingangsadresse.Vorname = txtUeberlasser_Vorname.Text
+            oEingangsadresse.Nachname = txtUeberlasser_Nachname.Text
+            oEingangsadresse.Geburtsort = txtUeberlasser_Geburtsort.Text
+            If dteUeberlasser_Geburtsdatum.EditValue IsNot Nothing Then
+                oEingangsadresse.Geburtsdatum = CDate(dteUeberlasser_Geburtsdatum.EditValue)
+            End If
+            oEingangsadresse.Strasse = txtUeberlasser_Strasse.Text
+            oEingangsadresse.Postfach = txtUeberlasser_Postfach.Text
+            oEingangsadresse.PLZ = txtUeberlasser_PLZ.Text
+            oEingangsadresse.Ort = txtUeberlasser_Ort.Text
+            oEingangsadresse.Land = txtUeberlasser_Land.Text
+            If cBasics.sConvertToString(lueUeberlasser_NWRStaatCode.EditValue) <> String.Empty Then
+                oEingangsadresse.NWRStaatCode = cBasics.sConvertToString(_dtbNWRStaatCodes.Rows(lueUeberlasser_NWRStaatCode.ItemIndex)("StaatCode"))
+                oEingangsadresse.NWRStaat = cBasics.sConvertToString(_dtbNWRStaatCodes.Rows(lueUeberlasser_NWRStaatCode.ItemIndex)("Staatsname"))
+                oEingangsadresse.NWRStaatCodeVersion = cBasics.sConvertToString(_dtbNWRStaatCodes.Rows(lueUeberlasser_NWRStaatCode.ItemIndex)("Version"))
+            End If
+            oEingangsadresse.NWRPersonID = txtUeberlasser_NWRPersonID.Text
+            oEingangsadresse.NWRErlaubnisID = txtUeberlasser_NWRErlaubnisID.Text
+
+            ' ID > 0: Adresse aktualisieren, 0: neue Adresse, -1: Fehler (bereits gemeldet)
+            iAdresseId = clsAdresspeicherung.GetAdressId(oEingangsadresse.Firmenname, oEingangsadresse.Vorname, oEingangsadresse.Nachname)
+            If iAdresseId > -1 Then
+                If iAdresseId = 0 Then
+                    bNeueAdresse = True
+                End If
+                oEingangsadresse.Id = iAdresseId
+                If clsAdresspeicherung.SaveAdresse(oEingangsadresse, bNeueAdresse) Then
+                    MessageBox.Show("Die Adresse wurde gespeichert", "Adresse Speichern", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End If
+            End If
+
+            Return True
+        Catch ex As Exception
+            MessageBox.Show("Fehler in frmWaffenbuch.EingangsadresseSpeichern(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Speichert die Erwerber-Felder als Adresse und, wenn eine Erwerbsberechtigung eingetragen ist,
+    ''' auch diese Berechtigung zur Adresse.
+    ''' </summary>
+    Private Function AusgangsadresseSpeichern() As Boolean
+        Try
+            Dim oAusgangsadresse As New clsAdresse()
+            Dim oBerechtigung As clsBerechtigung = Nothing
+            Dim bNeueAdresse As Boolean = False
+            Dim bNeueBerechtigung As Boolean = False
+            Dim iAdresseId As Integer = 0
+            Dim iLaufendeNrBerechtigung As Integer = 0
+
+            oAusgangsadresse.Anrede = cboErwerber_Anrede.Text
+            oAusgangsadresse.Firmenname = txtErwerber_Firma.Text
+            oAusgangsadresse.Vorname = txtErwerber_Vorname.Text
+            oAusgangsadresse.Nachname = txtErwerber_Nachname.Text
+            oAusgangsadresse.Geburtsort = txtErwerber_Geburtsort.Text
+            If dteErwerber_Geburtsdatum.EditValue IsNot Nothing Then
+                oAusgangsadresse.Geburtsdatum = CDate(dteErwerber_Geburtsdatum.EditValue)
+            End If
+            oAusgangsadresse.Strasse = txtErwerber_Strasse.Text
+            oAusgangsadresse.Postfach = txtErwerber_Postfach.Text
+            oAusgangsadresse.PLZ = txtErwerber_PLZ.Text
+            oAusgangsadresse.Ort = txtErwerber_Ort.Text
+            oAusgangsadresse.Land = txtErwerber_Land.Text
+            If cBasics.sConvertToString(lueErwerber_NWRStaatCode.EditValue) <> String.Empty Then
+                oAusgangsadresse.NWRStaatCode = cBasics.sConvertToString(_dtbNWRStaatCodes.Rows(lueErwerber_NWRStaatCode.ItemIndex)("StaatCode"))
+                oAusgangsadresse.NWRStaat = cBasics.sConvertToString(_dtbNWRStaatCodes.Rows(lueErwerber_NWRStaatCode.ItemIndex)("Staatsname"))
+                oAusgangsadresse.NWRStaatCodeVersion = cBasics.sConvertToString(_dtbNWRStaatCodes.Rows(lueErwerber_NWRStaatCode.ItemIndex)("Version"))
+            End If
+            oAusgangsadresse.NWRPersonID = txtErwerber_NWRPersonID.Text
+            oAusgangsadresse.NWRErlaubnisID = txtErwerber_NWRErlaubnisID.Text
+
+            ' Die Berechtigung wird nur mit eingetragener Erwerbsberechtigung (EWB) gespeichert
+            If cBasics.sConvertToString(txtErwerber_EWB.EditValue) <> String.Empty Then
+                oBerechtigung = New clsBerechtigung
+                oBerechtigung.EWB = txtErwerber_EWB.Text
+                oBerechtigung.NWRErlaubnisId = txtErwerber_NWRErlaubnisID.Text
+                oBerechtigung.EWBNummer = txtErwerber_EWB_Nummer.Text
+                oBerechtigung.Ausstellungsbehoerde = txtErwerber_EWB_Ausstellungsbehoerde.Text
+                If dteErwerber_EWB_Ausstellungsdatum.EditValue IsNot Nothing Then
+                    oBerechtigung.Ausstellungsdatum = CDate(dteErwerber_EWB_Ausstellungsdatum.EditValue)
+                End If
+                If dteErwerber_EWB_GueltigVon.EditValue IsNot Nothing Then
+                    oBerechtigung.GueltigVon = CDate(dteErwerber_EWB_GueltigVon.EditValue)
+                End If
+                If dteErwerber_EWB_GueltigBis.EditValue IsNot Nothing Then
+                    oBerechtigung.GueltigBis = CDate(dteErwerber_EWB_GueltigBis.EditValue)
+                End If
+            End If
+
+            iAdresseId = clsAdresspeicherung.GetAdressId(oAusgangsadresse.Firmenname, oAusgangsadresse.Vorname, oAusgangsadresse.Nachname)
+            If iAdresseId > -1 Then
+                If iAdresseId = 0 Then
+                    bNeueAdresse = True
+                End If
+                oAusgangsadresse.Id = iAdresseId
+                If clsAdresspeicherung.SaveAdresse(oAusgangsadresse, bNeueAdresse) Then
+                    If oBerechtigung IsNot Nothing Then
+                        ' Eine neue Adresse wird erneut gesucht, damit die Berechtigung ihre Id erhält
+                        If oAusgangsadresse.Id = 0 Then
+                            oAusgangsadresse.Id = clsAdresspeicherung.GetAdressId(oAusgangsadresse.Firmenname, oAusgangsadresse.Vorname, oAusgangsadresse.Nachname)
+                        End If
+                        iLaufendeNrBerechtigung = clsAdresspeicherung.GetLfdNrBerechtigung(oBerechtigung.EWBNummer, oAusgangsadresse.Id)
+                        If iLaufendeNrBerechtigung > -1 Then
+                            If iLaufendeNrBerechtigung = 0 Then
+                                bNeueBerechtigung = True
+                                iLaufendeNrBerechtigung = clsAdresspeicherung.GetNeuLfdNrBerechtigung(oAusgangsadresse.Id)
+                            End If
+                            oBerechtigung.LfdNr = iLaufendeNrBerechtigung
+                            If clsAdresspeicherung.SaveBerechtigung(oBerechtigung, oAusgangsadresse.Id, bNeueBerechtigung) Then
+                                MessageBox.Show("Adresse und Berechtigung wurden gespeichert", "Adresse Speichern", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            End If
+                        End If
+                    Else
+                        MessageBox.Show("Die Adresse wurde gespeichert", "Adresse Speichern", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End If
+                End If
+            End If
+
+            Return True
+        Catch ex As Exception
+            MessageBox.Show("Fehler in frmWaffenbuch.AusgangsadresseSpeichern(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
     End Function
 
 

@@ -230,7 +230,7 @@ Partial Public Class frmWaffenteilebuch
                         drId.Close()
                         drId = Nothing
                     Else
-                        Throw New SQLException.SQLGetAdapterTableBuilderException("Id für das neue Waffenteil konnte nicht ermittelt werden!")
+                        Throw New SQLGetAdapterTableBuilderException("Id für das neue Waffenteil konnte nicht ermittelt werden!")
                     End If
 
                     ' The protocol text is the same for every copy in the batch.
@@ -358,7 +358,7 @@ Partial Public Class frmWaffenteilebuch
                     nSeriennummer += 1
                 Next
             Else
-                Throw New SQLException.SQLConnectionFailedException("Verbindung zur Datenbank gescheitert!")
+                Throw New SQLConnectionFailedException("Verbindung zur Datenbank gescheitert!")
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenteilebuch.CopyEntry(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)

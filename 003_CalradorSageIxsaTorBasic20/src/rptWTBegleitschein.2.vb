@@ -5,8 +5,6 @@ Partial Public Class rptWTBegleitschein
 
     Private _bIstEingang As Boolean = False
 
-    Public Property IstEingang As Boolean
-
     ''' <param name="pnModus">1 = Eingang, 2 = Ausgang</param>
     ''' <param name="pdtSubWT">Subreport für Waffen</param>
     Friend Sub New(pdtData As DataTable, pnModus As Integer, pdtSubWT As DataTable)

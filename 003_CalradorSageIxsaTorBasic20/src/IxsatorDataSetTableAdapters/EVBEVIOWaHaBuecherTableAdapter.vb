@@ -214,7 +214,7 @@ Namespace IxsatorDataSetTableAdapters
             ' The connection string comes from the application settings. The connection is only
             ' created here, not opened. Fill opens and closes it on its own, and the value-based
             ' methods open it as needed.
-            Me._connection.ConnectionString = Global.Calrador.Sage.IxsaTor.Basic20.My.MySettings.Default.IxsatorConnectionString
+            Me._connection.ConnectionString = Global.Calrador.Sage.IxsaTor.Basic20.My.Settings.IxsatorConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

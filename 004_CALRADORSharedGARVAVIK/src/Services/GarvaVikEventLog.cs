@@ -121,11 +121,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.SqlException, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.GeneralException, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
             }
         }
 
@@ -196,7 +196,7 @@ namespace CALRADOR.Shared.GARVAVIK.Services
                 isWrite = false;
 
             // Logging von Delete und Insert
-            else if(type >= EvbevioEventLogType.Delete && type <= EvbevioEventLogType.Insert && EventLogPriority < 2)
+            else if(type >= EvbevioEventLogType.Write && type <= EvbevioEventLogType.Delete && EventLogPriority < 2)
                 isWrite = false;
 
             if (isWrite)

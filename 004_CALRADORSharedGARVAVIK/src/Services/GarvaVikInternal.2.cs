@@ -10,58 +10,8 @@ namespace CALRADOR.Shared.GARVAVIK.Services
     /// Internal static utilities for building and verifying connection
     /// strings. Not part of the public API.
     /// </summary>
-    internal static class GarvaVikInternal
+    internal static partial class GarvaVikInternal
     {
-        /// <summary>
-        /// Builds a Windows-auth connection string and verifies it by
-        /// opening a short-lived SqlConnection. Tags the string with
-        /// Application Name from the given assembly.
-        /// </summary>
-        /// <param name="assembly">
-        /// Assembly used for the Application Name tag.
-        /// </param>
-        /// <param name="server">Server name or SERVER\INSTANCE.</param>
-        /// <param name="database">Database name.</param>
-        /// <param name="pool">Optional Max Pool Size.</param>
-        /// <returns>The verified, tagged connection string.</returns>
-        internal static string BuildWindowsString(
-            Assembly assembly, string server, string database, int? pool = null)
-        {
-            // Server and database are concatenated unescaped, so a semicolon in either value
-            // starts a new keyword in the string.
-            string cnstr = "Data Source=" + server
-                + ";Initial Catalog=" + database
-                + ";Trusted_Connection=yes;";
-
-            // No separator is added before the pool entry because the base string already ends in
-            // ";"; with pool 100 the tail becomes "Trusted_Connection=yes;Max Pool Size=100".
-            if (pool != null)
-                cnstr = cnstr + "Max Pool Size=" + pool;
-
-            return AddAppName(assembly, cnstr);
-        }
-
-        /// <summary>
-        /// Builds a SQL-auth connection string. Same pattern as the
-        /// Windows builder except credentials are included.
-        /// </summary>
-        internal static string BuildServerString(
-            Assembly assembly, string server, string database,
-            string user, string password, int? pool = null)
-        {
-            // Unlike the Windows builder, this string has no trailing ";", so the pool entry
-            // supplies its own separator.
-            string cnstr = "Data Source=" + server
-                + ";Initial Catalog=" + database
-                + ";User ID=" + user
-                + ";Password=" + password;
-
-            if (pool != null)
-                cnstr = cnstr + ";Max Pool Size=" + pool;
-
-            return AddAppName(assembly, cnstr);
-        }
-
         /// <summary>
         /// Strips any existing entries containing "application" from the
         /// string and appends Application Name set to the assembly's
@@ -107,11 +57,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
             {
                 // SQL failures map to a connect error, while everything else, including a null
                 // cnstr, maps to a general application error.
-                throw new GarvaVikException(GarvaVikType.Connect, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.Connection, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Exception, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
             }
         }
     }

@@ -13,36 +13,8 @@ namespace CALRADOR.Shared.GARVAVIK.Services
     /// <summary>
     /// Classe que encapsula o uso do Garvavik para acesso ao database SQL.
     /// </summary>
-    internal static class GarvaVikInternal
+    internal static partial class GarvaVikInternal
     {
-        /// <summary>
-        /// Sets Application Name from the entry assembly only when the string has none, so an
-        /// explicit App Name in the input is kept. The result is rebuilt by
-        /// SqlConnectionStringBuilder, so key spelling and order may differ from the input.
-        /// </summary>
-        internal static string AddAppName(Assembly entryassembly, string connectionstring)
-        {
-            // Acerta o connectionstring para este app (caso string não tenha App Name.
-            SqlConnectionStringBuilder ssb = new SqlConnectionStringBuilder(connectionstring);
-
-            // With a null assembly the string is still parsed and rebuilt, but no App Name is
-            // added.
-            if (entryassembly != null)
-            {
-                if (string.IsNullOrEmpty(ssb.ApplicationName))
-                {
-                    // Simple assembly name only, e.g. "Billing" rather than the full display name
-                    // with version and culture.
-                    string appName = entryassembly.GetName().Name;
-                    ssb.ApplicationName = appName;
-                }
-            }
-
-            connectionstring = ssb.ConnectionString;
-
-            return connectionstring;
-        }
-
         /// <summary>
         /// SQL Server authentication: user and password go into the string.
         /// </summary>

@@ -17,7 +17,7 @@ Public Class cMD5FileHash
             aMD5Hash = oMD5Provider.Hash
             sbMD5Hash = New StringBuilder
             For Each oByte As Byte In aMD5Hash
-                sbMD5Hash.Append(String.Format("{0:X1}", oByte))
+                sbMD5Hash.Append(String.Format("{0:X2}", oByte))
             Next
             Return sbMD5Hash.ToString
         Catch ex As Exception

@@ -1,0 +1,67 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMunitionsbuchabschluss
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblHinweis = New DevExpress.XtraEditors.LabelControl()
+        Me.cmdOK = New DevExpress.XtraEditors.SimpleButton()
+        Me.cmdAbort = New DevExpress.XtraEditors.SimpleButton()
+        Me.SuspendLayout()
+        '
+        'lblHinweis
+        '
+        Me.lblHinweis.Location = New System.Drawing.Point(12, 12)
+        Me.lblHinweis.Name = "lblHinweis"
+        Me.lblHinweis.Size = New System.Drawing.Size(396, 40)
+        Me.lblHinweis.TabIndex = 0
+        '
+        'cmdOK
+        '
+        Me.cmdOK.Location = New System.Drawing.Point(12, 90)
+        Me.cmdOK.Name = "cmdOK"
+        Me.cmdOK.Size = New System.Drawing.Size(193, 23)
+        Me.cmdOK.TabIndex = 2
+        Me.cmdOK.Text = "Abschließen"
+        '
+        'cmdAbort
+        '
+        Me.cmdAbort.Location = New System.Drawing.Point(215, 90)
+        Me.cmdAbort.Name = "cmdAbort"
+        Me.cmdAbort.Size = New System.Drawing.Size(193, 23)
+        Me.cmdAbort.TabIndex = 3
+        Me.cmdAbort.Text = "Abbrechen"
+        '
+        'frmMunitionsbuchabschluss
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(420, 125)
+        Me.Controls.Add(Me.lblHinweis)
+        Me.Controls.Add(Me.cmdOK)
+        Me.Controls.Add(Me.cmdAbort)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmMunitionsbuchabschluss"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Munitionsbuchabschluss"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents lblHinweis As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmdOK As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdAbort As DevExpress.XtraEditors.SimpleButton
+End Class

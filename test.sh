@@ -1,0 +1,20 @@
+#!/usr/bin/env bash
+# Builds every project and runs all tests (xunit under Mono), with the stand-ins the tests use.
+# Installs with apt what is missing. Usage: ./test.sh
+set -euo pipefail
+cd "$(dirname "$0")"
+need=()
+command -v mono >/dev/null || need+=(mono-complete)
+command -v xvfb-run >/dev/null || need+=(xvfb xauth)
+if [ ${#need[@]} -gt 0 ]; then
+  apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+fi
+export MONO_IOMAP=all
+dotnet build Calrador.sln -v q -nologo -clp:ErrorsOnly
+log=$(mktemp)
+status=0
+xvfb-run -a dotnet test Calrador.sln --no-build -nologo 2>&1 | tee "$log" || status=1
+passed=$(grep -oE 'Passed: +[0-9]+' "$log" | awk '{s+=$2} END {print s+0}')
+failed=$(grep -oE 'Failed: +[0-9]+' "$log" | awk '{s+=$2} END {print s+0}')
+echo "$passed passed, $failed failed"
+exit $status
