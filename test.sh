@@ -13,6 +13,11 @@ export MONO_IOMAP=all
 dotnet build Calrador.sln -v q -nologo -clp:ErrorsOnly
 log=$(mktemp)
 status=0
+# The libraries' database tests run on their own SQL Server stand-in with a fresh database.
+work=$(mktemp -d)
+sqlpid=$(stubs/SqlServer/start.sh 14331 "$work/lib.db")
+trap 'kill $sqlpid 2>/dev/null || true' EXIT
+export CALRADOR_SQL="Data Source=127.0.0.1,14331;Initial Catalog=Ixsator;User ID=sa;Password=x"
 xvfb-run -a dotnet test Calrador.sln --no-build -nologo 2>&1 | tee "$log" || status=1
 passed=$(grep -oE 'Passed: +[0-9]+' "$log" | awk '{s+=$2} END {print s+0}')
 failed=$(grep -oE 'Failed: +[0-9]+' "$log" | awk '{s+=$2} END {print s+0}')

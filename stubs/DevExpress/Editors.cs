@@ -96,7 +96,6 @@ namespace DevExpress.XtraEditors
         public IStyleController StyleController { get; set; }
         public string ToolTip { get; set; }
         public ToolTipIconType ToolTipIconType { get; set; }
-        public bool IsModified { get; set; }
     }
 
     public class TextEdit : BaseEdit
@@ -124,7 +123,6 @@ namespace DevExpress.XtraEditors
             }
         }
 
-        public void SelectAll() => Box?.SelectAll();
         public bool UseOptimizedRendering { get; set; }
     }
 
@@ -355,8 +353,6 @@ namespace DevExpress.XtraEditors
             get => Properties.IndexOfValue(editValue);
             set => EditValue = Properties.ValueAt(value);
         }
-
-        public object GetSelectedDataRow() { int i = ItemIndex; return i < 0 ? null : Properties.Rows[i]; }
     }
 
     /// <summary>Checked list in a drop-down; EditValue is the checked items joined by ", ".</summary>
@@ -521,7 +517,15 @@ namespace DevExpress.XtraEditors
     {
         readonly ButtonBase owner;
         internal ImageOptions(ButtonBase owner) { this.owner = owner; }
-        public Image Image { get => owner.Image; set { owner.Image = value; owner.ImageAlign = ContentAlignment.MiddleLeft; owner.TextImageRelation = TextImageRelation.ImageBeforeText; } }
+        public Image Image
+        {
+            get => owner.Image;
+            set
+            {
+                owner.Image = value;
+                owner.TextImageRelation = value == null ? TextImageRelation.Overlay : TextImageRelation.ImageBeforeText;
+            }
+        }
     }
 
     public class SimpleButton : Button

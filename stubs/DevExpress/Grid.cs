@@ -37,6 +37,7 @@ namespace DevExpress.XtraGrid
         internal readonly DataGridView Grid = new DataGridView();
         internal readonly BindingSource Binding = new BindingSource();
         internal readonly Panel FilterPanel = new Panel { Dock = DockStyle.Top, Height = 22, Visible = false };
+        internal readonly Button NewItemBar = new Button { Dock = DockStyle.Top, Height = 22, Visible = false, TabStop = false };
         object dataSource;
         BaseView mainView;
 
@@ -49,6 +50,7 @@ namespace DevExpress.XtraGrid
             Grid.RowHeadersWidth = 24;
             Controls.Add(Grid);
             Controls.Add(FilterPanel);
+            Controls.Add(NewItemBar);
             Grid.KeyDown += (s, e) => OnKeyDown(e);
             Grid.Click += (s, e) => OnClick(e);
             Grid.DoubleClick += (s, e) => OnDoubleClick(e);
@@ -79,7 +81,13 @@ namespace DevExpress.XtraGrid
         public object MenuManager { get; set; }
         public void BeginInit() { }
         public void EndInit() { }
-        public void RefreshDataSource() => Binding.ResetBindings(false);
+
+        /// <summary>Shows the columns even before a data source is set.</summary>
+        protected override void OnCreateControl()
+        {
+            base.OnCreateControl();
+            if (Grid.Columns.Count == 0) (mainView as GridView)?.Bind();
+        }
 
         /// <summary>Shows the grid's visible rows as a printable table.</summary>
         public void ShowPrintPreview() => (mainView as GridView)?.ShowPrintPreview();
@@ -141,14 +149,7 @@ namespace DevExpress.XtraGrid.Columns
         public FormatInfo DisplayFormat { get; } = new FormatInfo();
         public RepositoryItem ColumnEdit { get; set; }
         public XtraGrid.ViewList<XtraGrid.GridSummaryItem> Summary { get; } = new XtraGrid.ViewList<XtraGrid.GridSummaryItem>();
-        public ColumnSortOrder SortOrder { get; set; }
         internal DataGridViewColumn GridColumnOf;
-    }
-
-    public class GridColumnCollection : XtraGrid.ViewList<GridColumn>
-    {
-        public GridColumn this[string fieldName] => this.FirstOrDefault(c => c.FieldName == fieldName);
-        public GridColumn ColumnByFieldName(string fieldName) => this[fieldName];
     }
 
     public class GridColumnSortInfo
@@ -203,7 +204,7 @@ namespace DevExpress.XtraGrid.Views.Base
 
     public abstract class ColumnView : BaseView
     {
-        public GridColumnCollection Columns { get; } = new GridColumnCollection();
+        public XtraGrid.ViewList<GridColumn> Columns { get; } = new XtraGrid.ViewList<GridColumn>();
         public XtraGrid.ViewList<GridColumnSortInfo> SortInfo { get; } = new XtraGrid.ViewList<GridColumnSortInfo>();
     }
 }
@@ -240,7 +241,9 @@ namespace DevExpress.XtraGrid.Views.Grid
         string activeFilter = "";
         int lastHandle = GridControl.InvalidRowHandle;
         object lastRow;
-        bool rowDirty, bound;
+        bool bound, noFocus;
+        DataRow dirtyRow;
+        DataTable watched;
         readonly Dictionary<GridColumn, TextBox> filterBoxes = new Dictionary<GridColumn, TextBox>();
 
         public GridView() { }
@@ -269,17 +272,48 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (g == null) return;
             Binding.PositionChanged += (s, e) => CheckFocus();
             Binding.ListChanged += (s, e) => { if (e.ListChangedType == ListChangedType.Reset) CheckFocus(); };
-            g.CurrentCellChanged += (s, e) => CheckFocus();
-            g.CellValueChanged += (s, e) => rowDirty = true;
-            g.DefaultValuesNeeded += (s, e) => InitNewRow?.Invoke(this, new InitNewRowEventArgs(NewItemRowHandle(e.Row.Index)));
-            g.RowValidated += (s, e) => CommitRow(e.RowIndex);
+            g.CurrentCellChanged += (s, e) => { if (g.CurrentCell != null) noFocus = false; CheckFocus(); };
+            g.CellValueChanged += (s, e) => { if (e.RowIndex >= 0 && e.RowIndex < Binding.Count) dirtyRow = (Binding[e.RowIndex] as DataRowView)?.Row; };
             g.DataError += (s, e) => { MessageBox.Show(e.Exception.Message); e.ThrowException = false; };
             g.ColumnWidthChanged += (s, e) => PlaceFilterBoxes();
             g.Scroll += (s, e) => PlaceFilterBoxes();
             g.Resize += (s, e) => PlaceFilterBoxes();
+            GridControl.Leave += (s, e) => Commit();
+            GridControl.NewItemBar.Click += (s, e) => StartNewRow();
         }
 
-        int NewItemRowHandle(int index) => Grid != null && index == Grid.NewRowIndex ? GridControl.NewItemRowHandle : index;
+        /// <summary>A row the user changed in the grid is written to its table: RowUpdated follows.</summary>
+        void OnRowChanged(object sender, DataRowChangeEventArgs e)
+        {
+            if (e.Row != dirtyRow || (e.Action != DataRowAction.Add && e.Action != DataRowAction.Change)) return;
+            dirtyRow = null;
+            RowUpdated?.Invoke(this, new RowObjectEventArgs(FocusedRowHandle, e.Row));
+            // Mono's grid keeps an extra row for a committed new row; the rows are read again.
+            if (e.Action == DataRowAction.Add && GridControl.IsHandleCreated)
+                GridControl.BeginInvoke((Action)(() => Binding.ResetBindings(false)));
+        }
+
+        void Commit()
+        {
+            Grid.EndEdit();
+            Binding.EndEdit();
+        }
+
+        /// <summary>The new item row: a new row of the list, focused, InitNewRow raised.</summary>
+        void StartNewRow()
+        {
+            if (!Binding.AllowNew) return;
+            Commit();
+            object item = Binding.AddNew();
+            Binding.Position = Binding.IndexOf(item);
+            noFocus = false;
+            dirtyRow = (item as DataRowView)?.Row;
+            InitNewRow?.Invoke(this, new InitNewRowEventArgs(GridControl.NewItemRowHandle));
+            CheckFocus();
+            var first = Grid.Columns.Cast<DataGridViewColumn>().Where(c => c.Visible && !c.ReadOnly).OrderBy(c => c.DisplayIndex).FirstOrDefault();
+            if (first != null && Binding.Position < Grid.Rows.Count) Grid.CurrentCell = Grid.Rows[Binding.Position].Cells[first.Index];
+            Grid.Focus();
+        }
 
         /// <summary>Builds the grid's columns and binds it; called when the data source is set.</summary>
         internal void Bind()
@@ -308,14 +342,21 @@ namespace DevExpress.XtraGrid.Views.Grid
             for (int i = 0; i < shown.Count; i++) shown[i].GridColumnOf.DisplayIndex = i;
             if (OptionsView.ColumnAutoWidth) g.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill;
             g.ReadOnly = !OptionsBehavior.Editable;
-            g.AllowUserToAddRows = OptionsBehavior.Editable && OptionsView.NewItemRowPosition != NewItemRowPosition.None;
+            // The new item row is a bar above the rows (the grid's own new row is unusable on a bound list under Mono).
+            var bar = GridControl.NewItemBar;
+            bar.Visible = GridControl.DataSource != null && OptionsBehavior.Editable && OptionsView.NewItemRowPosition != NewItemRowPosition.None;
+            bar.Text = NewItemRowText != "" ? NewItemRowText : "+";
             g.AllowUserToResizeRows = OptionsCustomization.AllowRowSizing;
             g.SelectionMode = OptionsBehavior.Editable ? DataGridViewSelectionMode.CellSelect : DataGridViewSelectionMode.FullRowSelect;
             g.MultiSelect = false;
             ApplySort();
             ApplyFilter();
+            if (watched != null) watched.RowChanged -= OnRowChanged;
+            watched = table;
+            if (watched != null) watched.RowChanged += OnRowChanged;
             g.DataSource = Binding;
             bound = true;
+            noFocus = false;
             BuildFilterRow();
             CheckFocus();
         }
@@ -323,7 +364,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         void ApplySort()
         {
             var parts = SortInfo.Where(s => s.SortOrder != ColumnSortOrder.None && s.Column != null)
-                .Select(s => "[" + s.Column.FieldName + "]" + (s.SortOrder == ColumnSortOrder.Descending ? " DESC" : " ASC"));
+                .Select(s => s.Column.FieldName + (s.SortOrder == ColumnSortOrder.Descending ? " DESC" : " ASC"));
             string sort = string.Join(", ", parts);
             if (Binding.SupportsSorting && sort != "") Binding.Sort = sort;
         }
@@ -392,44 +433,38 @@ namespace DevExpress.XtraGrid.Views.Grid
             FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, handle));
         }
 
-        void CommitRow(int index)
-        {
-            if (!rowDirty || index < 0 || index >= Binding.Count) return;
-            rowDirty = false;
-            var view = Binding[index] as DataRowView;
-            Binding.EndEdit();
-            RowUpdated?.Invoke(this, new RowObjectEventArgs(index, view));
-        }
-
-        /// <summary>The focused row: its index in the shown list, NewItemRowHandle on the new row, InvalidRowHandle when none.</summary>
+        /// <summary>The focused row: its index in the shown list; NewItemRowHandle on a new row or when no row is focused; InvalidRowHandle when empty.</summary>
         public int FocusedRowHandle
         {
             get
             {
-                var g = Grid;
-                if (g == null || Binding.Count == 0 && (g.CurrentCell == null || !g.AllowUserToAddRows)) return GridControl.InvalidRowHandle;
-                if (g.CurrentCell != null && g.AllowUserToAddRows && g.CurrentCell.RowIndex == g.NewRowIndex) return GridControl.NewItemRowHandle;
-                if (Binding.Position >= 0 && Binding[Binding.Position] is DataRowView v && v.IsNew) return GridControl.NewItemRowHandle;
+                if (Grid == null) return GridControl.InvalidRowHandle;
+                if (noFocus) return GridControl.NewItemRowHandle;
+                if (Binding.Count == 0 || Binding.Position < 0) return GridControl.InvalidRowHandle;
+                if (Binding[Binding.Position] is DataRowView v && v.IsNew) return GridControl.NewItemRowHandle;
                 return Binding.Position;
             }
             set
             {
                 var g = Grid;
                 if (g == null) return;
-                var first = g.Columns.Cast<DataGridViewColumn>().Where(c => c.Visible).OrderBy(c => c.DisplayIndex).FirstOrDefault();
-                if (value == GridControl.NewItemRowHandle && g.AllowUserToAddRows && first != null)
-                    g.CurrentCell = g.Rows[g.NewRowIndex].Cells[first.Index];
+                if (value == GridControl.NewItemRowHandle)
+                {
+                    if (GridControl.NewItemBar.Visible) StartNewRow();
+                    else { Commit(); noFocus = true; g.CurrentCell = null; }
+                }
                 else if (value == GridControl.AutoFilterRowHandle)
                     filterBoxes.Values.FirstOrDefault(b => b.Visible)?.Focus();
                 else if (value >= 0 && value < Binding.Count)
+                {
+                    noFocus = false;
                     Binding.Position = value;
+                }
                 CheckFocus();
             }
         }
 
         public bool IsDataRow(int rowHandle) => rowHandle >= 0 && Binding != null && rowHandle < Binding.Count;
-
-        public int RowCount => Binding?.Count ?? 0;
 
         /// <summary>The DataRow shown at the handle (the new row while it is being entered), or Nothing.</summary>
         public DataRow GetDataRow(int rowHandle)
@@ -440,42 +475,17 @@ namespace DevExpress.XtraGrid.Views.Grid
             return rowHandle >= 0 && rowHandle < Binding.Count ? (Binding[rowHandle] as DataRowView)?.Row : null;
         }
 
-        public DataRow GetFocusedDataRow() => GetDataRow(FocusedRowHandle);
-
-        int RowIndex(int rowHandle) => rowHandle == GridControl.NewItemRowHandle ? (Binding.Position >= 0 ? Binding.Position : Grid.NewRowIndex) : rowHandle;
-
-        public object GetRowCellValue(int rowHandle, GridColumn column) => GetRowCellValue(rowHandle, column.FieldName);
-        public object GetRowCellValue(int rowHandle, string fieldName)
-        {
-            var row = GetDataRow(rowHandle);
-            return row != null && row.Table.Columns.Contains(fieldName) ? row[fieldName] : null;
-        }
-
         public void SetRowCellValue(int rowHandle, GridColumn column, object value)
         {
-            int index = RowIndex(rowHandle);
+            int index = rowHandle == GridControl.NewItemRowHandle ? Binding.Position : rowHandle;
             if (index >= 0 && index < Grid.Rows.Count && column.GridColumnOf != null)
-            {
                 Grid.Rows[index].Cells[column.GridColumnOf.Index].Value = value ?? DBNull.Value;
-                return;
-            }
-            var row = GetDataRow(rowHandle);
-            if (row != null) row[column.FieldName] = value ?? DBNull.Value;
         }
 
         /// <summary>Removes the row from its table (a DataRow is marked deleted).</summary>
         public void DeleteRow(int rowHandle)
         {
             if (IsDataRow(rowHandle)) Binding.RemoveAt(rowHandle);
-        }
-
-        public void AddNewRow() => FocusedRowHandle = GridControl.NewItemRowHandle;
-
-        public bool UpdateCurrentRow()
-        {
-            Grid?.EndEdit();
-            if (Grid?.CurrentCell != null) CommitRow(Grid.CurrentCell.RowIndex);
-            return true;
         }
 
         /// <summary>Writes the columns' order, width, visibility and the sort to an XML file.</summary>

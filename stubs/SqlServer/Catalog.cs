@@ -39,8 +39,8 @@ namespace SqlServerStandIn
         public Catalog(SqliteConnection c) { _c = c; }
 
         const string SideTables =
-            "CREATE TABLE IF NOT EXISTS __tsql_tables(object_id INTEGER PRIMARY KEY AUTOINCREMENT, name nvarchar(128) COLLATE NOCASE UNIQUE, pk_name nvarchar(128));" +
-            "CREATE TABLE IF NOT EXISTS __tsql_columns(tbl nvarchar(128) COLLATE NOCASE, name nvarchar(128) COLLATE NOCASE, ord int, type nvarchar(128), len int, prec tinyint, scale int, " +
+            "CREATE TABLE IF NOT EXISTS __tsql_tables(object_id INTEGER PRIMARY KEY AUTOINCREMENT, name nvarchar(128) COLLATE TSQL_CI UNIQUE, pk_name nvarchar(128));" +
+            "CREATE TABLE IF NOT EXISTS __tsql_columns(tbl nvarchar(128) COLLATE TSQL_CI, name nvarchar(128) COLLATE TSQL_CI, ord int, type nvarchar(128), len int, prec tinyint, scale int, " +
             "nullable bit, is_identity bit, pk_ord int, dflt nvarchar(4000), PRIMARY KEY(tbl, name));";
 
         const string Views =
@@ -171,7 +171,7 @@ namespace SqlServerStandIn
             {
                 if (rowid && c.PkOrd > 0) { parts.Add(Q(c.Name) + " INTEGER PRIMARY KEY AUTOINCREMENT"); continue; }
                 var s = new StringBuilder(Q(c.Name) + " " + c.Type.Name);
-                if (c.Type.IsChar) s.Append(" COLLATE NOCASE");
+                if (c.Type.IsChar) s.Append(" COLLATE TSQL_CI");
                 if (!c.Nullable && !(c.Identity && !rowid)) s.Append(" NOT NULL");
                 if (c.Type.IsRowVersion) s.Append(" DEFAULT (randomblob(8))");
                 else if (c.Default != null) s.Append(" DEFAULT (" + c.Default + ")");
@@ -224,7 +224,7 @@ namespace SqlServerStandIn
 
         public void CreateTable(TableDef t)
         {
-            if (Table(t.Name) != null || Scalar("SELECT count(*) FROM sqlite_master WHERE name = @n COLLATE NOCASE", ("@n", t.Name)) is long n && n > 0)
+            if (Table(t.Name) != null || Scalar("SELECT count(*) FROM sqlite_master WHERE name = @n COLLATE TSQL_CI", ("@n", t.Name)) is long n && n > 0)
                 throw new TdsError(2714, $"There is already an object named '{t.Name}' in the database.");
             if (t.Cols.Any(c => c.PkOrd > 0) && t.PkName == null) t.PkName = "PK__" + t.Name + "__" + Guid.NewGuid().ToString("N").Substring(0, 16).ToUpperInvariant();
             Exec(TableSql(t, t.Name));
@@ -257,7 +257,7 @@ namespace SqlServerStandIn
             t.Cols.Add(c);
             bool simple = c.Nullable && !c.Identity && c.PkOrd == 0 && !c.Type.IsRowVersion && (c.Default == null || IsConstant(c.Default));
             if (!simple) { Rebuild(t, old); return; }
-            Exec($"ALTER TABLE {Q(t.Name)} ADD COLUMN {Q(c.Name)} {c.Type.Name}{(c.Type.IsChar ? " COLLATE NOCASE" : "")}{(c.Default != null ? " DEFAULT " + c.Default : "")}");
+            Exec($"ALTER TABLE {Q(t.Name)} ADD COLUMN {Q(c.Name)} {c.Type.Name}{(c.Type.IsChar ? " COLLATE TSQL_CI" : "")}{(c.Default != null ? " DEFAULT " + c.Default : "")}");
             SaveColumns(t);
             Triggers(t);
             Reload();
@@ -419,8 +419,13 @@ namespace SqlServerStandIn
         static readonly CultureInfo Inv = CultureInfo.InvariantCulture;
         static bool Null(object v) => v == null || v is DBNull;
 
+        /// <summary>Latin1_General_CI_AS-like comparison: case-insensitive, trailing blanks ignored.</summary>
+        public static int CompareCi(string a, string b) =>
+            string.Compare(a.TrimEnd(' '), b.TrimEnd(' '), CultureInfo.InvariantCulture, CompareOptions.IgnoreCase);
+
         public static void Register(SqliteConnection c)
         {
+            c.CreateCollation("TSQL_CI", CompareCi);
             c.CreateFunction("getdate", () => Values.DateText(DateTime.Now), false);
             c.CreateFunction("newid", () => Guid.NewGuid().ToString().ToUpperInvariant(), false);
             c.CreateFunction<object, object>("len", v => Null(v) ? DBNull.Value : (object)(long)Values.ToText(v).TrimEnd(' ').Length, true);

@@ -40,7 +40,7 @@ namespace SqlServerStandIn
         public static void Log(string s) { if (Program.Verbose) Console.Error.WriteLine(s); }
         static string OneLine(string s) => s.Replace("\r", " ").Replace("\n", " ");
 
-        static (int, string) Translate(Exception e)
+        (int, string) Translate(Exception e)
         {
             if (e is TdsError t) return (t.Number, t.Message);
             var m = e.Message;
@@ -50,7 +50,10 @@ namespace SqlServerStandIn
                 if (m.StartsWith("no such table: ")) return (208, $"Invalid object name '{m.Substring(15)}'.");
                 if (m.StartsWith("no such column: ")) return (207, $"Invalid column name '{m.Substring(16)}'.");
                 if (m.StartsWith("UNIQUE constraint failed: "))
-                    return (2627, $"Violation of PRIMARY KEY constraint. Cannot insert duplicate key in object 'dbo.{m.Substring(26).Split('.')[0]}' ({m.Substring(26)}).");
+                {
+                    var tab = m.Substring(26).Split('.')[0];
+                    return (2627, $"Violation of PRIMARY KEY constraint '{_cat.Table(tab)?.PkName}'. Cannot insert duplicate key in object 'dbo.{tab}'.");
+                }
                 if (m.StartsWith("NOT NULL constraint failed: "))
                 {
                     var p = m.Substring(28).Split('.');
@@ -208,6 +211,9 @@ namespace SqlServerStandIn
                 }
                 else if (!string.IsNullOrEmpty(bt) && row["DataTypeName"] is string dt && dt.Length > 0)
                     c.Type = Catalog.ParseType(dt);
+                // an expression without alias has no name, as on SQL Server
+                if (c.Expression && string.IsNullOrEmpty(bt) && (c.Name.IndexOfAny("()*+-/'| ".ToCharArray()) >= 0 || c.Name.Length > 0 && char.IsDigit(c.Name[0])))
+                    c.Name = "";
                 cols.Add(c);
             }
             return cols;
@@ -433,6 +439,7 @@ namespace SqlServerStandIn
             {
                 using var src = new SqliteConnection(new SqliteConnectionStringBuilder { DataSource = file, Mode = SqliteOpenMode.ReadOnly, Pooling = false }.ToString());
                 src.Open();
+                Functions.Register(src);
                 using (var k = src.CreateCommand()) { k.CommandText = "SELECT count(*) FROM __tsql_tables"; k.ExecuteScalar(); }
                 src.BackupDatabase(_s.Db);
             }

@@ -248,6 +248,7 @@ namespace SqlServerStandIn
             if (_tran == 0) throw new TdsError(3903, "The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.");
             _tran = 0;
             Exec("ROLLBACK");
+            new Catalog(Db).Reload(); // DDL of the transaction is gone again
         }
     }
 }

@@ -285,7 +285,7 @@ namespace SqlServerStandIn
                     var f = Function(k, inner);
                     if (f != null) { o.AddRange(f); i = j; continue; }
                 }
-                if (k.Is("COLLATE") && next != null) { o.Add(k); o.Add(Raw("NOCASE")); i++; continue; }
+                if (k.Is("COLLATE") && next != null) { o.Add(k); o.Add(Raw("TSQL_CI")); i++; continue; }
                 if (k.Is("WITH") && next != null && next.IsOp("(") && i + 2 < t.Count &&
                     (t[i + 2].Is("NOLOCK") || t[i + 2].Is("ROWLOCK") || t[i + 2].Is("UPDLOCK") || t[i + 2].Is("HOLDLOCK") || t[i + 2].Is("READUNCOMMITTED") || t[i + 2].Is("TABLOCK")))
                 { i = Match(t, i + 1); continue; }

@@ -142,16 +142,23 @@ namespace SqlServerStandIn
                 var t = c.Type;
                 I32(t.IsRowVersion ? 0x50 : 0);
                 int flags = (c.Nullable ? 1 : 0) | (c.Identity ? 0x10 : 0) | (c.Key ? 0x4000 : 0);
-                if (!c.Expression && !c.Identity && !t.IsRowVersion) flags |= 0x04; // read/write
-                if (t.IsChar) flags |= 0; // case-insensitive collation
+                if (!c.Expression && !c.Identity && !t.IsRowVersion) flags |= 0x08; // updatable "unknown", as the server reports table columns
                 U16(flags);
-                TypeInfo(t);
+                TypeInfo(t, c.Nullable);
                 BStr(c.Name);
             }
         }
 
-        void TypeInfo(SqlType t)
+        // A NOT NULL column of a fixed-size type goes as the fixed type (no length bytes), as the client expects.
+        static int Fixed(SqlType t) => t.Name switch
         {
+            "int" => 0x38, "bigint" => 0x7F, "smallint" => 0x34, "tinyint" => 0x30, "bit" => 0x32, "money" => 0x3C, "smallmoney" => 0x7A,
+            "float" => 0x3E, "real" => 0x3B, "datetime" or "smalldatetime" or "date" or "datetime2" or "datetimeoffset" => 0x3D, _ => 0
+        };
+
+        void TypeInfo(SqlType t, bool nullable)
+        {
+            if (!nullable && Fixed(t) != 0) { B(Fixed(t)); return; }
             switch (t.Name)
             {
                 case "bigint": B(0x26); B(8); break;
@@ -195,7 +202,24 @@ namespace SqlServerStandIn
         public void Row(IList<Col> cols, object[] vals)
         {
             B(0xD1);
-            for (int i = 0; i < cols.Count; i++) Value(cols[i].Type, vals[i]);
+            for (int i = 0; i < cols.Count; i++)
+            {
+                var c = cols[i];
+                bool fixedType = !c.Nullable && Fixed(c.Type) != 0;
+                var v = vals[i];
+                if (fixedType && v is null or DBNull) v = c.Type.IsDate ? "1900-01-01" : 0L;
+                var t = new TdsOut();
+                try { t.Value(c.Type, v); }
+                catch (Exception e) when (e is TdsError or FormatException or InvalidCastException or OverflowException)
+                {
+                    // a stored value the declared type cannot take goes out as NULL (or zero)
+                    t = new TdsOut();
+                    t.Value(c.Type, fixedType ? (c.Type.IsDate ? "1900-01-01" : 0L) : null);
+                }
+                var b = t.ToArray();
+                if (fixedType) M.Write(b, 1, b.Length - 1); // without the length byte
+                else Raw(b);
+            }
         }
 
         void Value(SqlType t, object v)
