@@ -242,7 +242,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         int lastHandle = GridControl.InvalidRowHandle;
         object lastRow;
         bool bound, noFocus;
-        DataRow dirtyRow;
+        DataRowView dirtyView;
         DataTable watched;
         readonly Dictionary<GridColumn, TextBox> filterBoxes = new Dictionary<GridColumn, TextBox>();
 
@@ -272,8 +272,15 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (g == null) return;
             Binding.PositionChanged += (s, e) => CheckFocus();
             Binding.ListChanged += (s, e) => { if (e.ListChangedType == ListChangedType.Reset) CheckFocus(); };
-            g.CurrentCellChanged += (s, e) => { if (g.CurrentCell != null) noFocus = false; CheckFocus(); };
-            g.CellValueChanged += (s, e) => { if (e.RowIndex >= 0 && e.RowIndex < Binding.Count) dirtyRow = (Binding[e.RowIndex] as DataRowView)?.Row; };
+            g.CurrentCellChanged += (s, e) => { if (g.CurrentCell != null) noFocus = false; EndRowEdit(); CheckFocus(); };
+            // The row being edited keeps its values until the user leaves it (Mono's grid would write each cell at once).
+            g.CellBeginEdit += (s, e) =>
+            {
+                var v = e.RowIndex >= 0 && e.RowIndex < Binding.Count ? Binding[e.RowIndex] as DataRowView : null;
+                if (v == null) return;
+                if (!v.IsEdit && !v.IsNew) v.BeginEdit();
+                dirtyView = v;
+            };
             g.DataError += (s, e) => { MessageBox.Show(e.Exception.Message); e.ThrowException = false; };
             g.ColumnWidthChanged += (s, e) => PlaceFilterBoxes();
             g.Scroll += (s, e) => PlaceFilterBoxes();
@@ -285,8 +292,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         /// <summary>A row the user changed in the grid is written to its table: RowUpdated follows.</summary>
         void OnRowChanged(object sender, DataRowChangeEventArgs e)
         {
-            if (e.Row != dirtyRow || (e.Action != DataRowAction.Add && e.Action != DataRowAction.Change)) return;
-            dirtyRow = null;
+            if (dirtyView == null || e.Row != dirtyView.Row || (e.Action != DataRowAction.Add && e.Action != DataRowAction.Change)) return;
+            dirtyView = null;
             RowUpdated?.Invoke(this, new RowObjectEventArgs(FocusedRowHandle, e.Row));
             // Mono's grid keeps an extra row for a committed new row; the rows are read again.
             if (e.Action == DataRowAction.Add && GridControl.IsHandleCreated)
@@ -297,6 +304,15 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             Grid.EndEdit();
             Binding.EndEdit();
+            EndRowEdit();
+        }
+
+        /// <summary>Ends the edit of a row the user left.</summary>
+        void EndRowEdit()
+        {
+            var v = dirtyView;
+            var current = Grid.CurrentCell != null && Grid.CurrentCell.RowIndex < Binding.Count ? Binding[Grid.CurrentCell.RowIndex] : null;
+            if (v != null && (v != current || !Grid.ContainsFocus) && (v.IsEdit || v.IsNew)) v.EndEdit();
         }
 
         /// <summary>The new item row: a new row of the list, focused, InitNewRow raised.</summary>
@@ -307,7 +323,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             object item = Binding.AddNew();
             Binding.Position = Binding.IndexOf(item);
             noFocus = false;
-            dirtyRow = (item as DataRowView)?.Row;
+            dirtyView = item as DataRowView;
             InitNewRow?.Invoke(this, new InitNewRowEventArgs(GridControl.NewItemRowHandle));
             CheckFocus();
             var first = Grid.Columns.Cast<DataGridViewColumn>().Where(c => c.Visible && !c.ReadOnly).OrderBy(c => c.DisplayIndex).FirstOrDefault();

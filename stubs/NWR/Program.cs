@@ -36,8 +36,9 @@ static class Program
 
     static readonly object Sperre = new object();
     static readonly Dictionary<string, Transaktion> Transaktionen = new Dictionary<string, Transaktion>();
-    static int laufendeId;
-    static int laufendeTransaktion;
+    // Ids continue from the seconds since 2020, so a restarted stand-in never repeats an id it gave
+    // out before; transaction ids are GUIDs for the same reason.
+    static int laufendeId = (int)(DateTime.UtcNow - new DateTime(2020, 1, 1)).TotalSeconds;
 
     static void Main(string[] args)
     {
@@ -132,7 +133,7 @@ static class Program
 
             var transaktion = new Transaktion
             {
-                Id = $"TX{DateTime.Now:yyyyMMdd}-{++laufendeTransaktion:D6}",
+                Id = "TX-" + Guid.NewGuid().ToString("N"),
                 NachrichtenId = Guid.NewGuid().ToString(),
             };
             if (bezug != null)
@@ -333,12 +334,12 @@ static class Program
         }
     }
 
-    // Ids look like W2025-00000001-K: kind letter, year, number, check letter. The check letter is
+    // Ids look like W2025-219876543-K: kind letter, year, number, check letter. The check letter is
     // the sum of all digits weighted 1, 3, 1, 3 ... plus (from 2023 on) the position of the kind
     // letter in the alphabet, modulo 26.
     static string NeueId(char art)
     {
-        string rumpf = $"{art}{DateTime.Now.Year}-{++laufendeId:D8}-";
+        string rumpf = $"{art}{DateTime.Now.Year}-{++laufendeId:D9}-";
         return rumpf + Alphabet[Pruefsumme(rumpf) % 26];
     }
 

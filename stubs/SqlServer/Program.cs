@@ -1,5 +1,5 @@
 // Stand-in for Microsoft SQL Server: a TDS server on 127.0.0.1 that keeps the program's database in one
-// SQLite file. Usage: SqlServerStandIn [port=14330] [database file=Ixsator.db] [-v]
+// SQLite file. Usage: SqlServerStandIn [port=14330] [database file=Ixsator.db] [script for a new database] [-v]
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -27,13 +27,13 @@ namespace SqlServerStandIn
             using (var c = Session.Open())
             {
                 new Catalog(c).Init();
-                string seed = Path.Combine(AppContext.BaseDirectory, "Ixsator.sql");
+                string seed = a.Length > 2 ? a[2] : "";
                 if (created && File.Exists(seed))
                 {
                     var s = new Session(null) { Db = c };
                     var o = new TdsOut();
                     if (!new Engine(s, new Catalog(c)).Run(File.ReadAllText(seed), null, o, false))
-                        Console.Error.WriteLine("seed script Ixsator.sql failed");
+                        Console.Error.WriteLine("script " + seed + " failed");
                 }
             }
             var l = new TcpListener(IPAddress.Loopback, port);

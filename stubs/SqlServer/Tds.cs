@@ -68,8 +68,6 @@ namespace SqlServerStandIn
         public bool IsDate => Name is "datetime" or "smalldatetime" or "date" or "datetime2" or "datetimeoffset";
         public bool IsBinary => Name is "binary" or "varbinary" or "image";
         public bool IsRowVersion => Name is "timestamp" or "rowversion";
-        public override string ToString() => IsChar || IsBinary ? $"{Name}({(Len < 0 ? "max" : Len.ToString())})"
-            : Name is "decimal" or "numeric" ? $"{Name}({Prec},{Scale})" : Name;
     }
 
     /// <summary>One result column as it goes into COLMETADATA.</summary>

@@ -1,7 +1,6 @@
--- Stand-in for Microsoft SQL Server: the base tables that the program's empty database (Ixsator.mdf) brings
--- and no statement of the program creates. Columns and widths follow the program's typed DataSets and
--- forms; the program's own schema update (frmMain.UpdateDatabase) adds and widens the rest.
--- The stand-in runs this once when it creates a new database file.
+-- The program's empty database (in place of Ixsator.mdf): the base tables that no statement of the program
+-- creates. Columns and widths follow the program's typed DataSets and forms; the program's own schema update
+-- (frmMain.UpdateDatabase) adds and widens the rest. The SQL Server stand-in runs it once on a new database file.
 
 IF OBJECT_ID('EVBEVIOWaHaWaffenbuch') IS NULL BEGIN
 CREATE TABLE [dbo].[EVBEVIOWaHaWaffenbuch](
