@@ -272,7 +272,13 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (g == null) return;
             Binding.PositionChanged += (s, e) => CheckFocus();
             Binding.ListChanged += (s, e) => { if (e.ListChangedType == ListChangedType.Reset) CheckFocus(); };
-            g.CurrentCellChanged += (s, e) => { if (g.CurrentCell != null) noFocus = false; EndRowEdit(); CheckFocus(); };
+            // What the code does on a move (reload the grid, ...) must not run inside the grid's own cell change.
+            g.CurrentCellChanged += (s, e) =>
+            {
+                if (g.CurrentCell != null) noFocus = false;
+                if (GridControl.IsHandleCreated) GridControl.BeginInvoke((Action)(() => { EndRowEdit(); CheckFocus(); }));
+                else CheckFocus();
+            };
             // The row being edited keeps its values until the user leaves it (Mono's grid would write each cell at once).
             g.CellBeginEdit += (s, e) =>
             {
