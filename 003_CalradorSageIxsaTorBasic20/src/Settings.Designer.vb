@@ -423,4 +423,31 @@ Friend NotInheritable Class Settings
             Me("S50_Port") = value
         End Set
     End Property
+
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Configuration.DefaultSettingValueAttribute("https://sync-backend.example/")> _
+    Public ReadOnly Property SYNC_Server() As String
+        Get
+            Return CType(Me("SYNC_Server"), String)
+        End Get
+    End Property
+
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Configuration.DefaultSettingValueAttribute("owa.vendor.example")> _
+    Public ReadOnly Property TICKET_SMTPServer() As String
+        Get
+            Return CType(Me("TICKET_SMTPServer"), String)
+        End Get
+    End Property
+
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Configuration.DefaultSettingValueAttribute("25")> _
+    Public ReadOnly Property TICKET_SMTPPort() As Integer
+        Get
+            Return CType(Me("TICKET_SMTPPort"), Integer)
+        End Get
+    End Property
 End Class

@@ -181,9 +181,8 @@ Friend Class clsFunctions
         Try
             'Part A: Get Key from File
             Dim sFileDirectory As String = sAppExePath
-            ' The key file sits next to the executable. A path without "\" makes Substring
-            ' throw, and the method then returns False.
-            sFileDirectory = sFileDirectory.Substring(0, sFileDirectory.LastIndexOf("\"c))
+            ' The key file sits next to the executable.
+            sFileDirectory = IO.Path.GetDirectoryName(sFileDirectory)
             sFileDirectory &= "\IxsaTor_Key.txt"
 
             If (New FileInfo(sFileDirectory)).Exists Then
@@ -226,7 +225,7 @@ Friend Class clsFunctions
         Try
             'Part A: Get Key from File
             Dim sFileDirectory As String = sAppExePath
-            sFileDirectory = sFileDirectory.Substring(0, sFileDirectory.LastIndexOf("\"c))
+            sFileDirectory = IO.Path.GetDirectoryName(sFileDirectory)
             sFileDirectory &= "\IxsaTorNWR_Key.txt"
 
             If (New FileInfo(sFileDirectory)).Exists Then

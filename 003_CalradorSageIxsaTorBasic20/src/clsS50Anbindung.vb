@@ -826,6 +826,7 @@ Public Class clsS50Anbindung
                 _atbAdressStammUpdate.Table.Rows.Add(dr)
             End If
 
+            Return True
 
         Catch ex As Exception
             MessageBox.Show("Fehler in clsS50Anbindung.UpdateAdressen(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)

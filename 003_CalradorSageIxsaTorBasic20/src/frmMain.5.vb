@@ -252,7 +252,7 @@ Partial Friend Class frmMain
 
     Private Async Function StartSignalR() As Task(Of Boolean)
         Try
-            Dim sServerAdress As String = "https://sync-backend.example/"
+            Dim sServerAdress As String = My.Settings.SYNC_Server
             Dim sSageId As String = cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(EvbevioBaGrundlagen.SageId))
             Dim nSyncSageId As Integer = cBasics.nConvertToInteger(clsEVBEVIOGrundlagen.GetGrundlagen(EvbevioBaGrundlagen.SyncSageId))
 

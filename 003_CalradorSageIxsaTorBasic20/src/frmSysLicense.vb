@@ -241,7 +241,7 @@ Public Class frmSysLicense
                         Dim sPath As String = Application.ExecutablePath
                         ' Keeps the directory of the executable without the trailing backslash, so
                         ' the file lands beside the program.
-                        sPath = sPath.Substring(0, sPath.LastIndexOf("\"c))
+                        sPath = IO.Path.GetDirectoryName(sPath)
                         sPath &= "\IxsaTor_Key.txt"
 
                         ' FileMode.Create replaces any existing key file.

@@ -205,7 +205,7 @@ Public Class frmSysLicenseNWR
                         ' any earlier activation. For example, C:\App\prog.exe leads to
                         ' C:\App\IxsaTorNWR_Key.txt.
                         Dim sFile As String = Application.ExecutablePath
-                        sFile = sFile.Substring(0, sFile.LastIndexOf("\"c))
+                        sFile = IO.Path.GetDirectoryName(sFile)
                         sFile = sFile & "\IxsaTorNWR_Key.txt"
 
                         Dim fs As New System.IO.FileStream(sFile, IO.FileMode.Create)

@@ -86,8 +86,8 @@ Public Class frmTicketErstellen
     End Function
 
     Private Function SendMail() As Boolean
-        Dim sServer As String = "owa.vendor.example"
-        Dim iPort As Integer = 25
+        Dim sServer As String = My.Settings.TICKET_SMTPServer
+        Dim iPort As Integer = My.Settings.TICKET_SMTPPort
         Dim sFrom As String = "servicemanager@vendor.example"
         Dim sTo As String = "SupportIxsator@vendor.example"
         Dim sBody As String = BuildBody()

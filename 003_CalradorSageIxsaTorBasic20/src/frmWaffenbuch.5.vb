@@ -40,7 +40,7 @@ Partial Friend Class frmWaffenbuch
                     ' take their clearing branches, so the three GetData calls are skipped.
                     _bNWRNeu = True
                 Else
-                    _bNew = False
+                    _bNWRNeu = False
                     GetDataNWRWaffenkategorie("")
                     GetDataNWRWaffentypAnlage1("")
                     GetDataNWRWaffentypFeingliederung("")

@@ -26,7 +26,7 @@ Partial Public Class frmWaffenteilebuch
         Dim snId As Integer = 0
         ' Read before WTBuch and Id are overwritten. Both the log line and
         ' SubWaffenteileuebernahme need the number the entry had in the old register.
-        Dim snLfdnr As Integer = cBasics.nConvertToInteger(_oRow("LfdNr"))
+        Dim snLfdnr As Integer = cBasics.nConvertToInteger(_oRow("Id"))
 
         Try
             If bSQLConnect() Then

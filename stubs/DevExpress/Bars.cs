@@ -211,7 +211,7 @@ namespace DevExpress.XtraBars
         public void BeginInit() { }
         public void EndInit() { }
 
-        public void ShowPopup(Point screenPoint)
+        internal void ShowPopup(Point screenPoint)
         {
             if (menu == null)
             {

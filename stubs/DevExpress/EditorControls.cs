@@ -42,11 +42,9 @@ namespace DevExpress.XtraEditors.Controls
     public class LookUpColumnInfo
     {
         public LookUpColumnInfo() { }
-        public LookUpColumnInfo(string fieldName) { FieldName = fieldName; Caption = fieldName; }
-        public LookUpColumnInfo(string fieldName, int width) : this(fieldName) { Width = width; }
+        public LookUpColumnInfo(string fieldName) { FieldName = fieldName; }
+        public LookUpColumnInfo(string fieldName, int width) : this(fieldName) { }
         public string FieldName { get; set; }
-        public string Caption { get; set; }
-        public int Width { get; set; }
         public bool Visible { get; set; } = true;
     }
 
@@ -74,6 +72,5 @@ namespace DevExpress.XtraEditors.Mask
     {
         public MaskType MaskType { get; set; }
         public string EditMask { get; set; } = "";
-        public bool UseMaskAsDisplayFormat { get; set; }
     }
 }

@@ -91,7 +91,6 @@ namespace DevExpress.XtraEditors
         }
 
         public new bool Focus() => inner.Focus();
-        public override bool Focused => inner.Focused;
         public object MenuManager { get; set; }
         public IStyleController StyleController { get; set; }
         public string ToolTip { get; set; }
@@ -134,11 +133,6 @@ namespace DevExpress.XtraEditors
         protected override void ApplyProperties() { base.ApplyProperties(); Box.ScrollBars = Properties.ScrollBars; }
     }
 
-    public class ButtonEdit : TextEdit
-    {
-        public new RepositoryItemButtonEdit Properties => (RepositoryItemButtonEdit)PropertiesBase;
-    }
-
     /// <summary>A number field; EditValue is a Decimal.</summary>
     public class CalcEdit : TextEdit
     {
@@ -148,7 +142,7 @@ namespace DevExpress.XtraEditors
         public override object EditValue
         {
             get => editValue ?? 0m;
-            set => base.EditValue = value == null || value is DBNull ? 0m : Convert.ToDecimal(value);
+            set => base.EditValue = value == null || value is DBNull || (value is string s && s.Trim() == "") ? 0m : Convert.ToDecimal(value);
         }
     }
 
@@ -183,7 +177,7 @@ namespace DevExpress.XtraEditors
             {
                 object v = value;
                 if (v is DBNull) v = null;
-                else if (v is string s) v = s.Trim() == "" ? null : (object)DateTime.Parse(s, CultureInfo.CurrentCulture);
+                else if (v is string s) v = s.Trim() == "" ? null : DateTime.TryParse(s, CultureInfo.CurrentCulture, DateTimeStyles.None, out var d) ? d : (object)s; // a text such as "(neu)" stays as it is
                 else if (v != null && !(v is DateTime)) v = Convert.ToDateTime(v);
                 base.EditValue = v;
             }
@@ -277,13 +271,14 @@ namespace DevExpress.XtraEditors
         {
             var c = new ComboBox { DropDownStyle = ComboBoxStyle.DropDownList };
             c.SelectedIndexChanged += (s, e) => { if (!updating) SetEditValue(Properties.ValueAt(c.SelectedIndex)); };
-            c.DropDown += (s, e) => FillList();
+            c.DropDown += (s, e) => ShowValue();
             return c;
         }
         public new RepositoryItemLookUpEdit Properties => (RepositoryItemLookUpEdit)PropertiesBase;
         ComboBox Combo => (ComboBox)inner;
 
         IBindingList watched;
+        bool stale = true, refreshQueued;
 
         protected override void ApplyProperties()
         {
@@ -296,14 +291,26 @@ namespace DevExpress.XtraEditors
                 watched = list;
                 if (watched != null) watched.ListChanged += OnListChanged;
             }
-            FillList();
+            stale = true;
+            ShowValue();
         }
 
-        void OnListChanged(object sender, ListChangedEventArgs e) => FillList();
+        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); if (stale) ShowValue(); }
 
-        /// <summary>Reads the rows again (the data source may have changed since).</summary>
+        /// <summary>Many row changes in a row (a table being filled) give one refresh of the list.</summary>
+        void OnListChanged(object sender, ListChangedEventArgs e)
+        {
+            stale = true;
+            if (refreshQueued || !IsHandleCreated) return;
+            refreshQueued = true;
+            BeginInvoke((Action)(() => { refreshQueued = false; ShowValue(); }));
+        }
+
+        /// <summary>Reads the display texts of the rows again when the data source changed since.</summary>
         void FillList()
         {
+            if (!stale) return;
+            stale = false;
             updating = true;
             try
             {
@@ -313,7 +320,6 @@ namespace DevExpress.XtraEditors
                 Combo.Items.AddRange(texts);
             }
             finally { updating = false; }
-            ShowValue();
         }
 
         protected override void OnInnerChanged() { }
@@ -323,9 +329,10 @@ namespace DevExpress.XtraEditors
             updating = true;
             try
             {
+                FillList();
+                updating = true;
                 int i = Properties.IndexOfValue(editValue);
-                if (i >= Combo.Items.Count) { updating = false; FillList(); return; }
-                Combo.SelectedIndex = i;
+                Combo.SelectedIndex = i < Combo.Items.Count ? i : -1;
             }
             finally { updating = false; }
         }
@@ -465,8 +472,6 @@ namespace DevExpress.XtraEditors
             }
             else Box.Image = null;
         }
-
-        public Image Image { get => Box.Image; set => EditValue = value; }
     }
 
     /// <summary>A link; clicking it opens EditValue (an address).</summary>
@@ -500,7 +505,8 @@ namespace DevExpress.XtraEditors
 
     public class LabelControl : Label
     {
-        public LabelControl() { Appearance.Changed += (s, e) => ApplyAppearance(); }
+        LabelAutoSizeMode autoSizeMode;
+        public LabelControl() { AutoSize = true; Appearance.Changed += (s, e) => ApplyAppearance(); }
         void ApplyAppearance()
         {
             Appearance.ApplyTo(this);
@@ -509,7 +515,12 @@ namespace DevExpress.XtraEditors
                     : Appearance.TextOptions.HAlignment == HorzAlignment.Far ? ContentAlignment.MiddleRight : ContentAlignment.MiddleLeft;
         }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public LabelAutoSizeMode AutoSizeMode { get; set; }
+        /// <summary>Horizontal (the default) sizes the label to its text; Vertical and None keep the width and wrap.</summary>
+        public LabelAutoSizeMode AutoSizeMode
+        {
+            get => autoSizeMode;
+            set { autoSizeMode = value; AutoSize = value == LabelAutoSizeMode.Default || value == LabelAutoSizeMode.Horizontal; }
+        }
         public IStyleController StyleController { get; set; }
     }
 
@@ -584,18 +595,5 @@ namespace DevExpress.XtraEditors
         readonly Form form;
         internal FormIconOptions(Form form) { this.form = form; }
         public Icon Icon { get => form.Icon; set { if (value != null) form.Icon = value; } }
-    }
-
-    public static class XtraMessageBox
-    {
-        public static DialogResult Show(string text) => MessageBox.Show(text);
-        public static DialogResult Show(string text, string caption) => MessageBox.Show(text, caption);
-        public static DialogResult Show(string text, string caption, MessageBoxButtons buttons) => MessageBox.Show(text, caption, buttons);
-        public static DialogResult Show(string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon) => MessageBox.Show(text, caption, buttons, icon);
-        public static DialogResult Show(string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon, MessageBoxDefaultButton defaultButton) => MessageBox.Show(text, caption, buttons, icon, defaultButton);
-        public static DialogResult Show(IWin32Window owner, string text) => MessageBox.Show(owner, text);
-        public static DialogResult Show(IWin32Window owner, string text, string caption) => MessageBox.Show(owner, text, caption);
-        public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons) => MessageBox.Show(owner, text, caption, buttons);
-        public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon) => MessageBox.Show(owner, text, caption, buttons, icon);
     }
 }

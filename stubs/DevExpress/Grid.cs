@@ -99,26 +99,17 @@ namespace DevExpress.XtraGrid
         public void AddRange(T[] items) { foreach (var i in items) Add(i); }
     }
 
-    public class GridSummaryItem
-    {
-        public GridSummaryItem() { }
-        public GridSummaryItem(SummaryItemType summaryType, string fieldName, string displayFormat)
-        { SummaryType = summaryType; FieldName = fieldName; DisplayFormat = displayFormat; }
-        public SummaryItemType SummaryType { get; set; }
-        public string FieldName { get; set; }
-        public string DisplayFormat { get; set; }
-    }
+    /// <summary>Summaries the designers set; the plain grid shows no footer, so they are kept only.</summary>
+    public class GridSummaryItem { }
 
     public class GridColumnSummaryItem : GridSummaryItem
     {
-        public GridColumnSummaryItem(SummaryItemType summaryType) { SummaryType = summaryType; }
+        public GridColumnSummaryItem(SummaryItemType summaryType) { }
     }
 
     public class GridGroupSummaryItem : GridSummaryItem
     {
-        public GridGroupSummaryItem(SummaryItemType summaryType, string fieldName, GridColumn showInColumn, string displayFormat)
-            : base(summaryType, fieldName, displayFormat) { ShowInGroupColumnFooter = showInColumn; }
-        public GridColumn ShowInGroupColumnFooter { get; set; }
+        public GridGroupSummaryItem(SummaryItemType summaryType, string fieldName, GridColumn showInColumn, string displayFormat) { }
     }
 }
 
@@ -241,7 +232,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         string activeFilter = "";
         int lastHandle = GridControl.InvalidRowHandle;
         object lastRow;
-        bool bound, noFocus;
+        bool bound;
+        int? pseudoHandle; // the new item row, the filter row or a group row focused instead of a data row
         DataRowView dirtyView;
         DataTable watched;
         readonly Dictionary<GridColumn, TextBox> filterBoxes = new Dictionary<GridColumn, TextBox>();
@@ -275,9 +267,18 @@ namespace DevExpress.XtraGrid.Views.Grid
             // What the code does on a move (reload the grid, ...) must not run inside the grid's own cell change.
             g.CurrentCellChanged += (s, e) =>
             {
-                if (g.CurrentCell != null) noFocus = false;
+                // The grid moving its current cell when the filter row's text filters the rows keeps the filter row focused.
+                if (g.CurrentCell != null && (pseudoHandle != GridControl.AutoFilterRowHandle || g.ContainsFocus)) pseudoHandle = null;
                 if (GridControl.IsHandleCreated) GridControl.BeginInvoke((Action)(() => { EndRowEdit(); CheckFocus(); }));
                 else CheckFocus();
+            };
+            // A click on a row ends the focus on the new item row or the filter row (also on the grid's current row).
+            g.CellClick += (s, e) =>
+            {
+                if (pseudoHandle == null || e.RowIndex < 0 || e.RowIndex >= Binding.Count) return;
+                pseudoHandle = null;
+                Binding.Position = e.RowIndex;
+                CheckFocus();
             };
             // The row being edited keeps its values until the user leaves it (Mono's grid would write each cell at once).
             g.CellBeginEdit += (s, e) =>
@@ -300,10 +301,16 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             if (dirtyView == null || e.Row != dirtyView.Row || (e.Action != DataRowAction.Add && e.Action != DataRowAction.Change)) return;
             dirtyView = null;
-            RowUpdated?.Invoke(this, new RowObjectEventArgs(FocusedRowHandle, e.Row));
-            // Mono's grid keeps an extra row for a committed new row; the rows are read again.
-            if (e.Action == DataRowAction.Add && GridControl.IsHandleCreated)
-                GridControl.BeginInvoke((Action)(() => Binding.ResetBindings(false)));
+            var args = new RowObjectEventArgs(FocusedRowHandle, e.Row);
+            bool added = e.Action == DataRowAction.Add;
+            // Raised after the grid has finished the move that wrote the row (the code may rebind the grid).
+            Action raise = () =>
+            {
+                // Mono's grid keeps an extra row for a committed new row; the rows are read again.
+                if (added) Binding.ResetBindings(false);
+                RowUpdated?.Invoke(this, args);
+            };
+            if (GridControl.IsHandleCreated) GridControl.BeginInvoke(raise); else raise();
         }
 
         void Commit()
@@ -328,7 +335,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             Commit();
             object item = Binding.AddNew();
             Binding.Position = Binding.IndexOf(item);
-            noFocus = false;
+            pseudoHandle = null;
             dirtyView = item as DataRowView;
             InitNewRow?.Invoke(this, new InitNewRowEventArgs(GridControl.NewItemRowHandle));
             CheckFocus();
@@ -378,7 +385,9 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (watched != null) watched.RowChanged += OnRowChanged;
             g.DataSource = Binding;
             bound = true;
-            noFocus = false;
+            pseudoHandle = null;
+            // A grouped view starts on its first group row (handle -1), not on a data row.
+            if (GroupCount > 0 && Binding.Count > 0) { pseudoHandle = -1; g.CurrentCell = null; }
             BuildFilterRow();
             CheckFocus();
         }
@@ -428,6 +437,8 @@ namespace DevExpress.XtraGrid.Views.Grid
             {
                 var box = new TextBox();
                 box.TextChanged += (s, e) => ApplyFilter();
+                // While the user types in the filter row, the filter row is the focused row (no data row).
+                box.Enter += (s, e) => { pseudoHandle = GridControl.AutoFilterRowHandle; CheckFocus(); };
                 filterBoxes[c] = box;
                 panel.Controls.Add(box);
             }
@@ -461,7 +472,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             get
             {
                 if (Grid == null) return GridControl.InvalidRowHandle;
-                if (noFocus) return GridControl.NewItemRowHandle;
+                if (pseudoHandle != null) return pseudoHandle.Value;
                 if (Binding.Count == 0 || Binding.Position < 0) return GridControl.InvalidRowHandle;
                 if (Binding[Binding.Position] is DataRowView v && v.IsNew) return GridControl.NewItemRowHandle;
                 return Binding.Position;
@@ -470,16 +481,19 @@ namespace DevExpress.XtraGrid.Views.Grid
             {
                 var g = Grid;
                 if (g == null) return;
-                if (value == GridControl.NewItemRowHandle)
+                if (value == GridControl.NewItemRowHandle && GridControl.NewItemBar.Visible)
+                    StartNewRow();
+                else if (value == GridControl.NewItemRowHandle || value == GridControl.AutoFilterRowHandle && OptionsView.ShowAutoFilterRow)
                 {
-                    if (GridControl.NewItemBar.Visible) StartNewRow();
-                    else { Commit(); noFocus = true; g.CurrentCell = null; }
+                    // No data row is focused until the user picks one.
+                    Commit();
+                    pseudoHandle = value;
+                    g.CurrentCell = null;
+                    if (value == GridControl.AutoFilterRowHandle) filterBoxes.Values.FirstOrDefault(b => b.Visible)?.Focus();
                 }
-                else if (value == GridControl.AutoFilterRowHandle)
-                    filterBoxes.Values.FirstOrDefault(b => b.Visible)?.Focus();
                 else if (value >= 0 && value < Binding.Count)
                 {
-                    noFocus = false;
+                    pseudoHandle = null;
                     Binding.Position = value;
                 }
                 CheckFocus();
@@ -520,13 +534,14 @@ namespace DevExpress.XtraGrid.Views.Grid
                     new XAttribute("VisibleIndex", c.GridColumnOf?.DisplayIndex ?? c.VisibleIndex),
                     new XAttribute("Width", c.GridColumnOf?.Width ?? c.Width))),
                 new XElement("Sort", Binding?.Sort ?? ""));
-            doc.Save(xmlFile);
+            using (var file = System.IO.File.Create(xmlFile)) doc.Save(file);
         }
 
         /// <summary>Reads a file written by SaveLayoutToXml.</summary>
         public void RestoreLayoutFromXml(string xmlFile)
         {
-            var doc = XElement.Load(xmlFile);
+            XElement doc;
+            using (var file = System.IO.File.OpenRead(xmlFile)) doc = XElement.Load(file);
             foreach (var e in doc.Elements("Column"))
             {
                 var c = Columns.FirstOrDefault(x => (x.Name ?? x.FieldName) == (string)e.Attribute("Name"));

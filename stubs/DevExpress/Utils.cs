@@ -9,7 +9,6 @@ namespace DevExpress.Utils
 {
     public enum DefaultBoolean { True, False, Default }
     public enum HorzAlignment { Default, Near, Center, Far }
-    public enum VertAlignment { Default, Top, Center, Bottom }
     public enum WordWrap { Default, Wrap, NoWrap }
     public enum Locations { Default, Left, Top, Right, Bottom }
     public enum ToolTipIconType { None, Application, Asterisk, Error, Exclamation, Hand, Information, Question, Warning, WindLogo }
@@ -29,13 +28,11 @@ namespace DevExpress.Utils
         public bool UseForeColor { get; set; }
         public bool UseBackColor { get; set; }
         public bool UseTextOptions { get; set; }
-        public bool UseBorderColor { get; set; }
     }
 
     public class TextOptions
     {
         public HorzAlignment HAlignment { get; set; }
-        public VertAlignment VAlignment { get; set; }
         public WordWrap WordWrap { get; set; }
     }
 
@@ -49,7 +46,6 @@ namespace DevExpress.Utils
         public Font Font { get => font; set { font = value; Options.UseFont = true; Changed?.Invoke(this, EventArgs.Empty); } }
         public Color ForeColor { get => foreColor; set { foreColor = value; Options.UseForeColor = true; Changed?.Invoke(this, EventArgs.Empty); } }
         public Color BackColor { get => backColor; set { backColor = value; Options.UseBackColor = true; Changed?.Invoke(this, EventArgs.Empty); } }
-        public Color BorderColor { get; set; }
 
         internal void ApplyTo(Control c)
         {
@@ -62,10 +58,7 @@ namespace DevExpress.Utils
 
     /// <summary>Serialized image list of the designer; carries its images.</summary>
     [Serializable]
-    public class ImageCollectionStreamer
-    {
-        public ImageList.ImageCollection Images { get; set; }
-    }
+    public class ImageCollectionStreamer { }
 
     public class ImageCollection : Component, ISupportInitialize
     {

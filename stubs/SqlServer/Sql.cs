@@ -425,7 +425,11 @@ namespace SqlServerStandIn
         bool IsDateColumn(List<Tok> o, int s, int e) =>
             e - s >= 1 && o[e - 1].IsName && (e - s == 1 || e - s >= 3 && o[e - 2].IsOp(".")) && _cat.ColumnIs(o[e - 1].V, t => t.IsDate);
 
-        // '+' between strings becomes '||'; a string literal compared with a datetime column is normalised.
+        bool IsBitColumn(List<Tok> o, int s, int e) =>
+            e - s >= 1 && o[e - 1].IsName && (e - s == 1 || e - s >= 3 && o[e - 2].IsOp(".")) && _cat.ColumnIs(o[e - 1].V, t => t.Name == "bit");
+
+        // '+' between strings becomes '||'; a string literal compared with a datetime column is normalised,
+        // 'True'/'False' compared with a bit column becomes 1/0.
         void Operators(List<Tok> o)
         {
             for (int i = 0; i < o.Count; i++)
@@ -461,6 +465,7 @@ namespace SqlServerStandIn
                     int ls = OperandStart(o, i), re = OperandEnd(o, i + 1);
                     if (re == i + 2 && o[i + 1].K == K.Str && IsDateColumn(o, ls, i)) o[i + 1] = DateLit(o[i + 1]);
                     else if (i - ls == 1 && o[i - 1].K == K.Str && IsDateColumn(o, i + 1, re)) o[i - 1] = DateLit(o[i - 1]);
+                    if (re == i + 2 && o[i + 1].K == K.Str && IsBitColumn(o, ls, i)) o[i + 1] = BitLit(o[i + 1]);
                 }
                 if (o[i].Is("BETWEEN") && i + 3 < o.Count && IsDateColumn(o, OperandStart(o, i), i) && o[i + 2].Is("AND"))
                 {
@@ -469,6 +474,9 @@ namespace SqlServerStandIn
                 }
             }
         }
+
+        static Tok BitLit(Tok t) =>
+            t.V.Equals("true", StringComparison.OrdinalIgnoreCase) ? new Tok(K.Num, "1") : t.V.Equals("false", StringComparison.OrdinalIgnoreCase) ? new Tok(K.Num, "0") : t;
 
         static Tok DateLit(Tok t)
         {
