@@ -410,6 +410,14 @@ Partial Class frmPulverbuch20
         End Try
     End Sub
     '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
+    Private Sub BarButtonItemPulverbuchabschluss_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPulverbuchabschluss.ItemClick
+        Try
+            Pulverbuchabschluss()
+        Catch ex As Exception
+            MessageBox.Show("Fehler in frmPulverbuch20.BarButtonItemPulverbuchabschluss_ItemClick(): " + ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
     Private Sub BarButtonItemExcelImport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExcelImport.ItemClick
         Try
             Schnittstellenimport()

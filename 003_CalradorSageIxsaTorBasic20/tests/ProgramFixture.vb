@@ -1,3 +1,5 @@
+Imports System.Configuration
+Imports System.Globalization
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Reflection
@@ -28,14 +30,52 @@ Public Class ProgramFixture
             _oServer = Process.GetProcessById(CInt(oScript.StandardOutput.ReadToEnd().Trim()))
         End Using
 
+        ' The program reads its state codes beside the running executable, which here is the test host.
+        Dim sStaatCodes As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "StaatCodes", "Tabelle_Staat.xml")
+        If Not File.Exists(sStaatCodes) Then
+            Directory.CreateDirectory(Path.GetDirectoryName(sStaatCodes))
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "StaatCodes", "Tabelle_Staat.xml"), sStaatCodes)
+        End If
+
+        ' Mono's settings read the test host's config, not this assembly's copy of App.config: take them from here.
+        Dim oConfig As SettingElementCollection = CType(ConfigurationManager.GetSection("applicationSettings/" & GetType(Settings).FullName), ClientSettingsSection).Settings
         For Each sName As String In {"IxsatorConnectionString", "DB_Constring"}
-            Settings.Default(sName) = Regex.Replace(CStr(Settings.Default(sName)), "127\.0\.0\.1,\d+", "127.0.0.1," & nPort)
+            Settings.Default(sName) = Regex.Replace(oConfig.Get(sName).Value.ValueXml.InnerText, "127\.0\.0\.1,\d+", "127.0.0.1," & nPort)
         Next
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _oServer.Kill()
     End Sub
+
+    ''' <summary>
+    ''' Starts frmMain as Program.Main does on a first start (today's licence date, no key file), on a UI thread of
+    ''' its own in the German culture; once frmMain_Shown is done, runs oAfterShown and closes the window. Returns
+    ''' the caption and text of each modal window that came up: a timer closes them, so that none blocks the test.
+    ''' </summary>
+    Friend Shared Function RunMain(oAfterShown As Action(Of frmMain)) As List(Of String)
+        Dim oModal As New List(Of String)
+        Dim oUi As New Thread(
+            Sub()
+                Settings.Default.LICENSE_Datestring = Date.Now.ToString("dd.MM.yyyy")
+                Settings.Default.Save()
+                Using oTimer As New Windows.Forms.Timer With {.Interval = 200}
+                    AddHandler oTimer.Tick, Sub() CloseModalWindows(oModal)
+                    oTimer.Start()
+                    Dim oMain As New frmMain()
+                    ' Added after frmMain's own handler, so it runs once frmMain_Shown is done.
+                    AddHandler oMain.Shown, Sub()
+                                                oAfterShown(oMain)
+                                                oMain.Close()
+                                            End Sub
+                    Application.Run(oMain)
+                End Using
+            End Sub) With {.CurrentCulture = New CultureInfo("de-DE")}
+        oUi.SetApartmentState(ApartmentState.STA)
+        oUi.Start()
+        Assert.True(oUi.Join(TimeSpan.FromMinutes(2)), "frmMain did not close")
+        Return oModal
+    End Function
 
     ''' <summary>
     ''' Closes every modal window (message boxes, dialogs) and records its caption and text; a test's timer calls

@@ -1,41 +1,33 @@
-Imports System.Globalization
-
 <Collection("Program")>
 Public Class StartupTests
+
+    Private Const TrialTitle As String = "Hauptmenü - CALRADOR IxsaTor Basic (30 Tage-Testversion)"
 
     <Fact>
     Public Sub FirstStart_IsTheTrialAndUpdateDatabaseCreatesTheSchema()
         Dim sTitle As String = Nothing
-        Dim oBoxes As New List(Of String)
-        Dim oUi As New Thread(
-            Sub()
-                ' What Program.Main stores on a first start (no licence date yet, no key file).
-                Settings.Default.LICENSE_Datestring = Date.Now.ToString("dd.MM.yyyy")
-                Settings.Default.Save()
-                Dim oMain As New frmMain()
-                ' Added after frmMain's own handler, so it runs once frmMain_Shown is done.
-                AddHandler oMain.Shown, Sub()
-                                            sTitle = oMain.Text
-                                            oMain.Close()
-                                        End Sub
-                Using oTimer As New Windows.Forms.Timer With {.Interval = 200}
-                    AddHandler oTimer.Tick, Sub() ProgramFixture.CloseModalWindows(oBoxes)
-                    oTimer.Start()
-                    Application.Run(oMain)
-                End Using
-            End Sub) With {.CurrentCulture = New CultureInfo("de-DE")}
-        oUi.SetApartmentState(ApartmentState.STA)
-        oUi.Start()
+        Dim oModal As List(Of String) = ProgramFixture.RunMain(Sub(oMain) sTitle = oMain.Text)
 
-        Assert.True(oUi.Join(TimeSpan.FromMinutes(2)), "frmMain did not finish its start")
-        Assert.Empty(oBoxes)
-        Assert.Equal("Hauptmenü - CALRADOR IxsaTor Basic (30 Tage-Testversion)", sTitle)
+        Assert.True(oModal.Count = 0, String.Join(vbLf, oModal))
+        Assert.Equal(TrialTitle, sTitle)
         Dim oSQLData As New clsSQLData(Settings.Default.IxsatorConnectionString)
         Dim oTables = oSQLData.GetDataTable("SELECT Table_Name FROM Information_Schema.Tables", "Tables").AsEnumerable().Select(Function(r) CStr(r(0))).ToList()
         Assert.Subset(New HashSet(Of String)(oTables, StringComparer.OrdinalIgnoreCase),
                       New HashSet(Of String)({"EVBEVIOWaHaAdressstamm", "EVBEVIOWaHaPulverbuch20", "EVBEVIOWaHaWTBuch", "EVBEVIOWaHaBerechtigungen", "XWaffeStaatCode", "SlOut"}))
         Assert.True(oSQLData.GetIntFromDB("XWaffeStaatCode", "COUNT(*)", "Version = '2024-08-01'") > 0, "no state codes imported")
         oSQLData.CloseDatabaseConnection()
+    End Sub
+
+    <Fact>
+    Public Sub LicenceActivation_WithoutKeyShowsTheLicenceDialogAndTheTrialGoesOn()
+        Dim sTitle As String = Nothing
+        Dim oModal As List(Of String) = ProgramFixture.RunMain(Sub(oMain)
+                                                                   oMain.BarButtonItemLizenzFreischalten.PerformClick()
+                                                                   sTitle = oMain.Text
+                                                               End Sub)
+
+        Assert.Equal({"Lizenz freischalten - CALRADOR IxsaTor Basic"}, oModal)
+        Assert.Equal(TrialTitle, sTitle)
     End Sub
 
 End Class

@@ -97,6 +97,9 @@ namespace DevExpress.XtraBars
 
         protected virtual void OnItemClick(object link) => ItemClick?.Invoke(this, new ItemClickEventArgs(this, link));
 
+        /// <summary>A click on the item, as from its menu entry (nothing while it is disabled).</summary>
+        public void PerformClick() { if (enabled) OnItemClick(null); }
+
         protected virtual void UpdateEntry(ToolStripItem entry)
         {
             entry.Text = caption;

@@ -105,7 +105,7 @@ namespace DevExpress.XtraLayout
         public bool TextVisible { get => textVisible; set { textVisible = value; owner?.UpdateItems(); } }
         public Locations TextLocation { get; set; }
         public int TextToControlDistance { get; set; } = 5;
-        public Utils.Padding Padding { get; set; }
+        public Utils.Padding Padding { get; set; } = new Utils.Padding(2);
         public Utils.Padding Spacing { get; set; }
         public bool AllowHotTrack { get; set; }
         public LayoutVisibility Visibility { get => visibility; set { visibility = value; owner?.UpdateItems(); } }
@@ -145,6 +145,14 @@ namespace DevExpress.XtraLayout
             if (Control == null) return;
             caption = new Label { Text = Text, AutoEllipsis = true, TextAlign = ContentAlignment.MiddleLeft, BackColor = Color.Transparent };
             Size ts = TextSize.Width > 0 ? TextSize : TextRenderer.MeasureText(Text, owner.Font);
+            // A control the designer left without bounds (a localizable form whose resources name none) takes its
+            // item's place: the root's 10 pixels, the item's padding and its caption.
+            if (Control.Location.IsEmpty && !Size.IsEmpty)
+            {
+                int tw = TextVisible && TextLocation != Locations.Top ? ts.Width + TextToControlDistance : 0;
+                Control.SetBounds(Location.X + 10 + Padding.Left + tw, Location.Y + 10 + Padding.Top,
+                    Size.Width - Padding.Left - Padding.Right - tw, Size.Height - Padding.Top - Padding.Bottom);
+            }
             var b = Control.Bounds;
             if (TextLocation == Locations.Top)
                 caption.SetBounds(b.Left, b.Top - ts.Height - 4, Math.Max(ts.Width, b.Width), ts.Height + 2);
