@@ -6,6 +6,11 @@ cd "$(dirname "$0")"
 need=()
 command -v mono >/dev/null || need+=(mono-complete)
 command -v xvfb-run >/dev/null || need+=(xvfb xauth)
+# The service tests start the Sage 50 (MariaDB), FTP (vsftpd), mail (python3) and sync (curl) stand-ins.
+command -v mariadbd >/dev/null || need+=(mariadb-server)
+command -v vsftpd >/dev/null || need+=(vsftpd)
+command -v python3 >/dev/null || need+=(python3)
+command -v curl >/dev/null || need+=(curl)
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
 fi

@@ -8,7 +8,7 @@ Partial Friend Class frmGrundlagen
 
 #Region "Events"
 
-    Private Sub frmGrundlagen_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmGrundlagen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Try
             ' Daten einlesen
@@ -35,7 +35,7 @@ Partial Friend Class frmGrundlagen
 
     End Sub
 
-    Private Sub frmGrundlagen_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmGrundlagen_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' Both stores are written on every close, whichever of the two loaders filled the form
             ' at Load.

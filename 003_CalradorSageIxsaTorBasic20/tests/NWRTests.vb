@@ -249,19 +249,26 @@ Public Class NWRTests
     End Sub
 
     <Fact>
-    Public Sub ReportWithoutCategory_IsRejectedAndTheRejectionIsShown()
+    Public Sub ReportsTheRegisterRefusesOrDoesNotGet_AreShownAndLeaveTheBookUnreported()
         RunInProgram("NWR2",
             Sub()
                 NeueWaffe("NWR2", "K-1", String.Empty)
                 Melde("NWR2", "K-1", Function(f) f.cmdHandelErwerb, "Erwerb von einem Waffenhändler")
+                ' A register that cannot be reached.
+                clsEVBEVIOGrundlagen.SetGrundlagen(36, "http://127.0.0.1:1/")
+                NeueWaffe("NWR2", "K-2")
+                Melde("NWR2", "K-2", Function(f) f.cmdBestand)
             End Sub)
 
-        Dim sBox As String = _oBoxes.Single(Function(b) b.StartsWith("NWR-Meldung"))
-        Assert.StartsWith("NWR-Meldung: Die Meldung ", sBox)
-        Assert.EndsWith("wurde vom NWR nicht angenommen:" & vbNewLine & "Pflichtangaben fehlen: waffe.kategorie (Fehler 1001)", sBox)
-        Assert.Equal(String.Empty, Eintrag("K-1")("NWRLetzteMeldungID").ToString())
-        Dim nMeldungID As Integer = CInt(Sql("SELECT K_MeldungID FROM SlIn WHERE K_Seriennummer = 'K-1'").Rows(0)(0))
-        Assert.Equal({"1 5 Meldung abgelehnt"}, Antworten(nMeldungID))
+        Dim oBoxes As List(Of String) = _oBoxes.Where(Function(b) b.StartsWith("NWR-Meldung")).ToList()
+        Assert.Equal(2, oBoxes.Count)
+        Assert.Matches("^NWR-Meldung: Die Meldung \d+ wurde vom NWR nicht angenommen:\r?\nPflichtangaben fehlen: waffe.kategorie \(Fehler 1001\)$", oBoxes(0))
+        Assert.Matches("^NWR-Meldung: Die Meldung \d+ wurde vom NWR nicht angenommen:\r?\n.+", oBoxes(1))
+        For Each sNr As String In {"K-1", "K-2"}
+            Assert.Equal(String.Empty, Eintrag(sNr)("NWRLetzteMeldungID").ToString())
+        Next
+        Assert.Equal({"1 5 Meldung abgelehnt"}, Antworten(CInt(Sql("SELECT K_MeldungID FROM SlIn WHERE K_Seriennummer = 'K-1'").Rows(0)(0))))
+        Assert.Equal({"9 5 Meldung nicht übermittelt"}, Antworten(CInt(Sql("SELECT K_MeldungID FROM SlIn WHERE K_Seriennummer = 'K-2'").Rows(0)(0))))
     End Sub
 
     <Fact>

@@ -586,7 +586,6 @@ namespace DevExpress.XtraEditors
     public class XtraForm : Form
     {
         public XtraForm() { IconOptions = new FormIconOptions(this); }
-        public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
         public FormIconOptions IconOptions { get; }
     }
 

@@ -3,9 +3,11 @@
 # a private vsftpd instance on 127.0.0.1 that takes anonymous uploads (passive mode) into
 # FOLDER/upload, i.e. ftp://127.0.0.1:PORT/upload (vsftpd refuses a writable anonymous root).
 # Log in as "anonymous" (any password). Runs as root (vsftpd drops to user ftp for uploads).
-# Usage: start.sh [PORT=2121] [FOLDER=/tmp/ftp-upload]. Stop: kill "$(cat /tmp/vsftpd-stub/vsftpd.pid)"
+# Usage: start.sh [PORT=2121] [FOLDER=/tmp/ftp-upload]; prints the pid.
+# Stop: kill <pid> (also in /tmp/vsftpd-stub/vsftpd.pid, /tmp/vsftpd-stub-PORT/ for another port)
 set -e
-PORT="${1:-2121}"; FOLDER="${2:-/tmp/ftp-upload}"; STATE=/tmp/vsftpd-stub
+PORT="${1:-2121}"; FOLDER="${2:-/tmp/ftp-upload}"
+STATE=/tmp/vsftpd-stub; [ "$PORT" = 2121 ] || STATE="/tmp/vsftpd-stub-$PORT"
 mkdir -p "$STATE/empty" "$FOLDER/upload"
 chmod 755 "$STATE/empty" "$FOLDER"; chmod 777 "$FOLDER/upload"
 cat >"$STATE/vsftpd.conf" <<CONF
@@ -38,4 +40,5 @@ for i in $(seq 40); do
     (exec 3<>"/dev/tcp/127.0.0.1/$PORT") 2>/dev/null && break
     sleep 0.25
 done
-echo "FTP stand-in (vsftpd) on ftp://127.0.0.1:$PORT/ (pid $(cat "$STATE/vsftpd.pid")), uploads into $FOLDER/upload"
+echo "FTP stand-in (vsftpd) on ftp://127.0.0.1:$PORT/, uploads into $FOLDER/upload" >&2
+cat "$STATE/vsftpd.pid"

@@ -1,11 +1,11 @@
 #!/bin/bash
 # Stand-in for the Sage 50 database server (MySQL): starts a private MariaDB instance on
-# 127.0.0.1 and loads schema.sql (the tables clsS50Anbindung reads), emptying them.
-# Usage: start.sh [DATADIR] [PORT]; database/user/password from S50_DB, S50_USER, S50_PASS.
-# Stop: kill "$(cat DATADIR/mariadb.pid)"
+# 127.0.0.1 and loads schema.sql (the tables clsS50Anbindung reads), emptying them; prints the pid.
+# Usage: start.sh [PORT=13306] [DATADIR=/tmp/sage50-mariadb]; database/user/password from S50_DB,
+# S50_USER, S50_PASS. Stop: kill <pid> (also in DATADIR/mariadb.pid)
 set -e
 HERE="$(cd "$(dirname "$0")" && pwd)"
-DATA="${1:-/tmp/sage50-mariadb}"; PORT="${2:-13306}"
+PORT="${1:-13306}"; DATA="${2:-/tmp/sage50-mariadb}"
 DB="${S50_DB:-sage50}"; DBUSER="${S50_USER:-sage50}"; DBPASS="${S50_PASS:-sage50}"
 SOCK="$DATA/mariadb.sock"
 mkdir -p "$DATA"
@@ -28,4 +28,5 @@ CREATE USER IF NOT EXISTS '$DBUSER'@'%' IDENTIFIED BY '$DBPASS';
 GRANT ALL ON \`$DB\`.* TO '$DBUSER'@'%';
 SQL
 mariadb --no-defaults --socket="$SOCK" -uroot "$DB" <"$HERE/schema.sql"
-echo "Sage 50 stand-in: MariaDB on 127.0.0.1:$PORT database=$DB user=$DBUSER (pid $(cat "$DATA/mariadb.pid"))"
+echo "Sage 50 stand-in: MariaDB on 127.0.0.1:$PORT database=$DB user=$DBUSER" >&2
+cat "$DATA/mariadb.pid"

@@ -1,0 +1,57 @@
+<Collection("Program")>
+Public Class BuchverwaltungTests
+
+    <Fact>
+    Public Sub FourBooksAreMade_OneIsClosedOneRemoved_AndDeleteBookDataEmptiesThem()
+        Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmMunitionsbuchabschluss), Sub(f) CType(f, frmMunitionsbuchabschluss).cmdOK.PerformClick()}}
+        Dim oNachAbschluss As List(Of String) = Nothing
+        Dim oBoxes = Programmlauf.Run(
+            Sub(oMain)
+                Using oFrm As New frmBuchverwaltung()
+                    oFrm.Show()
+                    Application.DoEvents()
+                    NeuesBuch(oFrm, "BV1", "Waffenbuch")
+                    NeuesBuch(oFrm, "BV2", "Munitionsbuch")
+                    NeuesBuch(oFrm, "BV3", "Pulverbuch")
+                    NeuesBuch(oFrm, "BV4", "Waffenteilebuch")
+                    Using oMunitionsbuch As New frmMunitionsbuch()
+                        oMunitionsbuch.Show()
+                        Application.DoEvents()
+                        oMunitionsbuch.lueBuch.EditValue = "BV2"
+                        oMunitionsbuch.BarButtonItemMunitionsbuchabschluss.PerformClick()
+                    End Using
+                    ' The empty powder book is removed without a question.
+                    oFrm.GridView.FocusedRowHandle = Enumerable.Range(0, 100).TakeWhile(AddressOf oFrm.GridView.IsDataRow).First(Function(i) oFrm.GridView.GetDataRow(i)("Buch").ToString() = "BV3")
+                    oFrm.cmdDelete.PerformClick()
+                End Using
+                oNachAbschluss = Buecher()
+                oMain.BarButtonItemBuecherLoeschen.PerformClick()
+            End Sub, poDialogs:=oDialogs)
+
+        Assert.Subset(New HashSet(Of String)(oNachAbschluss), New HashSet(Of String)({"BV1 Waffenbuch False", "BV2 Munitionsbuch True", "BV4 Waffenteilebuch False"}))
+        Assert.DoesNotContain("BV3 Pulverbuch False", oNachAbschluss)
+        Assert.Contains("Buchabschluss erfolgreich durchgeführt!: Munitionsbuch 'BV2 wurde erfolgreich abgeschlossen!", oBoxes)
+        Assert.Contains("Löschvorgang erfolgreich!: Alle vorhandenen Bücher wurden gelöscht!", oBoxes)
+        Assert.Empty(Buecher())
+    End Sub
+
+    <Fact>
+    Public Sub BookWithoutNameOrWithATakenName_ShowsTheProgramsMessageAndIsNotSaved()
+        Dim oBoxes = Programmlauf.Run(
+            Sub(oMain)
+                Using oFrm As New frmBuchverwaltung()
+                    oFrm.Show()
+                    Application.DoEvents()
+                    NeuesBuch(oFrm, "BVN1", "Waffenbuch")
+                    NeuesBuch(oFrm, "", "Waffenbuch")
+                    NeuesBuch(oFrm, "BVN1", "Munitionsbuch")
+                End Using
+            End Sub)
+
+        Assert.Equal({"Eingabeprüfung: Bitte geben Sie einen Buchnamen ein!",
+                      "Eingabeprüfung: Dieser Buchname ist bereits in Verwendung! Bitte geben Sie einen anderen Buchnamen ein!"}, oBoxes)
+        Assert.Equal({"BVN1 Waffenbuch False"}, Buecher().Where(Function(s) s.StartsWith("BVN")))
+    End Sub
+
+End Class
