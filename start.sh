@@ -19,17 +19,17 @@ trap stop EXIT
 pids+=("$(stubs/SqlServer/start.sh 14330)")
 # The other stand-ins are optional: one that cannot start leaves only its job without a server;
 # one already listening on its port is used as it is (and not stopped here).
-optional() { # name, port, pid file, start command...
-  local name=$1 port=$2 pidfile=$3; shift 3
+optional() { # name, port, start command... (each prints its pid last)
+  local name=$1 port=$2 pid; shift 2
   if (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null; then return; fi
-  if "$@" >/dev/null 2>&1 && [ -f "$pidfile" ]; then pids+=("$(cat "$pidfile")")
-  else echo "start.sh: $name stand-in not started" >&2; fi
+  pid=$("$@" 2>/dev/null | tail -n 1) || true
+  if [[ "$pid" =~ ^[0-9]+$ ]]; then pids+=("$pid"); else echo "start.sh: $name stand-in not started" >&2; fi
 }
-optional NWR 15090 /tmp/nwr.pid stubs/NWR/start.sh
-optional SyncHub 15080 /tmp/synchub.pid stubs/SyncHub/start.sh
-optional Mail 2525 /tmp/smtp_sink.pid stubs/Mail/start.sh
-if command -v mariadbd >/dev/null; then optional "Sage 50" 13306 /tmp/sage50-mariadb/mariadb.pid stubs/Sage50/start.sh; fi
-if command -v vsftpd >/dev/null; then optional FTP 2121 /tmp/vsftpd-stub/vsftpd.pid stubs/FTP/start.sh; fi
+optional NWR 15090 stubs/NWR/start.sh
+optional SyncHub 15080 stubs/SyncHub/start.sh
+optional Mail 2525 stubs/Mail/start.sh
+if command -v mariadbd >/dev/null; then optional "Sage 50" 13306 stubs/Sage50/start.sh; fi
+if command -v vsftpd >/dev/null; then optional FTP 2121 stubs/FTP/start.sh; fi
 
 # The program is German: its dates are written and read as dd.MM.yyyy in the current culture.
 run=(env LANG=de_DE.UTF-8 LC_ALL=de_DE.UTF-8 MONO_IOMAP=all mono "$exe")

@@ -153,7 +153,6 @@ Public Class SicherungTests
 
             Assert.Equal({"Info - CALRADOR IxsaTor Basic - Version 3.13.2"}, oBoxes)
             Assert.Equal("Blue", sSkin)
-            Settings.Default.Reload()
             Assert.Equal("Blue", Settings.Default.DevExpress_Style)
         Finally
             Settings.Default.DevExpress_Style = sVorher

@@ -3,7 +3,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The weapon parts book as frmMain opens it (F5), on parts books made in the book management: parts in and out,
-''' part selection and installing, take-over into another book, closing, and the reports.
+''' part selection, installing and taking out (transfer), take-over into another book, closing, and the reports.
 ''' </summary>
 <Collection("Program")>
 Public Class WaffenteilebuchTests
@@ -57,7 +57,6 @@ Public Class WaffenteilebuchTests
                                                         oBuecher.cmdSave.PerformClick()
                                                     End Using
                                                 Next
-                                                File.AppendAllLines("/tmp/wt5/boxes.txt", oBoxes) 'DEBUG
                                                 oBoxes.Clear()
                                                 oMain.cmdTeileverwaltung.PerformClick()
                                                 oMain.Close()
@@ -68,7 +67,6 @@ Public Class WaffenteilebuchTests
         oUi.SetApartmentState(ApartmentState.STA)
         oUi.Start()
         Assert.True(oUi.Join(TimeSpan.FromMinutes(3)), "the program did not finish")
-        File.AppendAllLines("/tmp/wt5/boxes.txt", oBoxes.Concat({If(oError Is Nothing, "-", oError.ToString())}))  'DEBUG
         If oError IsNot Nothing Then Throw New Exception("error on the UI thread", oError)
         Return oBoxes
     End Function
@@ -109,6 +107,10 @@ Public Class WaffenteilebuchTests
                                                  Zeile(oAuswahl.GridView, 2)
                                                  oAuswahl.cmdOK.PerformClick()
                                              End Sub},
+            {GetType(frmWaffenteiltransfer), Sub(f)
+                                                  CType(f, frmWaffenteiltransfer).lueBuch.EditValue = "WTT2"
+                                                  CType(f, frmWaffenteiltransfer).cmdOk.PerformClick()
+                                              End Sub},
             {GetType(frmWaffenteilebuchuebernahme), Sub(f)
                                                          CType(f, frmWaffenteilebuchuebernahme).lueBuch.EditValue = "WTT2"
                                                          CType(f, frmWaffenteilebuchuebernahme).cmdOK.PerformClick()
@@ -136,6 +138,13 @@ Public Class WaffenteilebuchTests
                 oFrm.cmdWTHinzufuegen.PerformClick()
                 Zeile(oFrm.GridViewWTBuch, 1)
                 oFrm.BarButtonItemWaffenteilUebernehmen.PerformClick()
+                ' In WTT2 the Lauf is taken out of the Gehäuse again and booked into WTT2.
+                oFrm.lueBuch.EditValue = "WTT2"
+                Zeile(oFrm.GridViewWTBuch, 1)
+                oFrm.TabbedGroupWTBuch.SelectedTabPage = oFrm.tabUnterWT
+                oFrm.GridViewWaffenteile.FocusedRowHandle = 0
+                oFrm.cmdWaffenteilEntfernen.PerformClick()
+                oFrm.lueBuch.EditValue = "WTT1"
                 oFrm.BarButtonItemWaffenteilebuchDrucken.PerformClick()
                 oFrm.BarButtonItemBuchAbschließen.PerformClick()
             End Sub, oDialogs)
@@ -144,11 +153,12 @@ Public Class WaffenteilebuchTests
                       "Übernahme erfolgreich durchgeführt!: Das Waffenteil wurde erfolgreich eingebaut!",
                       "Waffenteil nachmelden: Sie haben ein unregistriertes Waffenteil eingebaut. Möchten Sie dieses nun ans NWR nachmelden?",
                       "Übernahme erfolgreich durchgeführt!: Das Waffenteil wurde erfolgreich in Waffenteilebuch 'WTT2' übernommen!",
+                      "Übernahme erfolgreich durchgeführt!: Das Waffentei wurde erfolgreich aus dem übergeordneten Waffenteil ausgebaut!",
+                      "Waffenteil entfernen: Möchten Sie die Waffenteilentnahme gleich an das NWR melden?",
                       "Druckvorschau - rptWTBuch",
                       "Übernahme erfolgreich durchgeführt!: Waffenteilebuch 'WTT1' wurde erfolgreich in Waffenbuch 'WTT3' übernommen!"}, oBoxes)
-        Assert.Equal({"WTT2 1  0 G-1"}, Teile("WTBuch = 'WTT2'"))
-        ' The installed Lauf follows the Gehäuse to its new book and number.
-        Assert.Matches("^Eingebaut \d+ WTT2 1 L-1$", Teile("WTBuch = 'Eingebaut' AND Seriennummer = 'L-1'").Single())
+        ' The Lauf can be taken out in WTT2 only because it followed the Gehäuse to its new book and number.
+        Assert.Equal({"WTT2 1  0 G-1", "WTT2 2  0 L-1"}, Teile("WTBuch = 'WTT2'"))
         ' Only the part still held is carried into WTT3; the sold Verschluss and the installed Lauf stay behind.
         Assert.Equal({"WTT3 1  0 S-1"}, Teile("WTBuch = 'WTT3'"))
         Dim oSQLData As New clsSQLData(Settings.Default.IxsatorConnectionString)

@@ -93,7 +93,10 @@ namespace DevExpress.XtraEditors
         public new bool Focus() => inner.Focus();
         public object MenuManager { get; set; }
         public IStyleController StyleController { get; set; }
-        public string ToolTip { get; set; }
+        static readonly System.Windows.Forms.ToolTip tips = new System.Windows.Forms.ToolTip();
+        string toolTip;
+        /// <summary>Shown when the mouse rests on the editor.</summary>
+        public string ToolTip { get => toolTip; set { toolTip = value; tips.SetToolTip(inner, value); } }
         public ToolTipIconType ToolTipIconType { get; set; }
     }
 
@@ -303,7 +306,7 @@ namespace DevExpress.XtraEditors
             stale = true;
             if (refreshQueued || !IsHandleCreated) return;
             refreshQueued = true;
-            BeginInvoke((Action)(() => { refreshQueued = false; ShowValue(); }));
+            BeginInvoke((Action)(() => { refreshQueued = false; if (!IsDisposed) ShowValue(); }));
         }
 
         /// <summary>Reads the display texts of the rows again when the data source changed since.</summary>

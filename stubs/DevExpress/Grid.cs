@@ -269,7 +269,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             {
                 // The grid moving its current cell when the filter row's text filters the rows keeps the filter row focused.
                 if (g.CurrentCell != null && (pseudoHandle != GridControl.AutoFilterRowHandle || g.ContainsFocus)) pseudoHandle = null;
-                if (GridControl.IsHandleCreated) GridControl.BeginInvoke((Action)(() => { EndRowEdit(); CheckFocus(); }));
+                if (GridControl.IsHandleCreated) GridControl.BeginInvoke((Action)(() => { if (GridControl.IsDisposed) return; EndRowEdit(); CheckFocus(); }));
                 else CheckFocus();
             };
             // A click on a row ends the focus on the new item row or the filter row (also on the grid's current row).
@@ -306,6 +306,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             // Raised after the grid has finished the move that wrote the row (the code may rebind the grid).
             Action raise = () =>
             {
+                if (GridControl.IsDisposed) return;
                 // Mono's grid keeps an extra row for a committed new row; the rows are read again.
                 if (added) Binding.ResetBindings(false);
                 RowUpdated?.Invoke(this, args);

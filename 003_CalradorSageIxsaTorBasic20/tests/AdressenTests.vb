@@ -1,0 +1,177 @@
+Imports DevExpress.XtraGrid
+
+<Collection("Program")>
+Public Class AdressenTests
+
+    Private Shared Function Zeilen(psSQL As String) As List(Of String)
+        Dim oSQLData As New clsSQLData(Settings.Default.IxsatorConnectionString)
+        Dim oTable As DataTable = oSQLData.GetDataTable(psSQL, "Zeilen")
+        oSQLData.CloseDatabaseConnection()
+        Return oTable.AsEnumerable().Select(Function(r) String.Join("|", r.ItemArray)).ToList()
+    End Function
+
+    ''' <summary>The row of the grid whose psSpalte holds psWert.</summary>
+    Private Shared Function Zeile(poView As Views.Grid.GridView, psSpalte As String, psWert As String) As Integer
+        Dim nZeile As Integer = 0
+        Do Until CStr(poView.GetDataRow(nZeile)(psSpalte)) = psWert
+            nZeile += 1
+        Loop
+        Return nZeile
+    End Function
+
+    ''' <summary>The book psBuch of the kind psBuchart, made in the book management as frmMain opens it.</summary>
+    Private Shared Sub NeuesBuch(poDialogs As Dictionary(Of Type, Action(Of Form)), psBuch As String, psBuchart As String)
+        poDialogs(GetType(frmBuchverwaltung)) = Sub(f)
+                                                    Dim oFrm = CType(f, frmBuchverwaltung)
+                                                    oFrm.txtBuch.EditValue = psBuch
+                                                    oFrm.txtBezeichnung.EditValue = psBuchart & " " & psBuch
+                                                    oFrm.cboBuchart.EditValue = psBuchart
+                                                    oFrm.dteEroeffnungsdatum.EditValue = New Date(2026, 1, 1)
+                                                    oFrm.cmdSave.PerformClick()
+                                                    oFrm.Close()
+                                                End Sub
+    End Sub
+
+    <Fact>
+    Public Sub AuthorityAddressAndPermits_AreEnteredAndPickedInTheWeaponsBook()
+        Dim oGewaehlt As New List(Of String)
+        Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmBehoerdenstamm), Sub(f)
+                                             Dim oFrm = CType(f, frmBehoerdenstamm)
+                                             oFrm.GridView.FocusedRowHandle = GridControl.NewItemRowHandle
+                                             oFrm.GridView.SetRowCellValue(GridControl.NewItemRowHandle, oFrm.gcBundesland, "Bayern")
+                                             oFrm.GridView.SetRowCellValue(GridControl.NewItemRowHandle, oFrm.gcBezeichnung, "Landratsamt Passau")
+                                             oFrm.GridView.SetRowCellValue(GridControl.NewItemRowHandle, oFrm.gcPLZ, "94032")
+                                             oFrm.GridView.SetRowCellValue(GridControl.NewItemRowHandle, oFrm.gcOrt, "Passau")
+                                             oFrm.cmdImport.Focus()
+                                             Application.DoEvents()
+                                             oFrm.Close()
+                                         End Sub},
+            {GetType(frmAdressstamm), Sub(f)
+                                          Dim oFrm = CType(f, frmAdressstamm)
+                                          oFrm.cmdNeu.PerformClick()
+                                          oFrm.txtFirmenname.Text = "Gruber Jagdwaffen"
+                                          oFrm.txtNachname.Text = "Huber"
+                                          oFrm.txtOrt.Text = "Linz"
+                                          oFrm.lueNWRStaatCode.EditValue = "151"
+                                          oFrm.cmdSpeichern.PerformClick()
+                                          ' The stored address is loaded again and gets two permits.
+                                          oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Firmenname", "Gruber Jagdwaffen")
+                                          oFrm.TabbedControlGroup1.SelectedTabPage = oFrm.tabWaffenberechtigungen
+                                          For Each sEWB As String In {"WBK gelb|12/24", "WBK grün|77/25"}
+                                              oFrm.cmdBerNeu.PerformClick()
+                                              oFrm.txtBerBerechtigung.Text = sEWB.Split("|"c)(0)
+                                              oFrm.txtBerNummer.Text = sEWB.Split("|"c)(1)
+                                              oFrm.txtBerAusstellungsbehoerde.Text = "BH Linz"
+                                              oFrm.dteBerGueltigVon.EditValue = New Date(2025, 2, 1)
+                                              oFrm.cmdBerSpeichern.PerformClick()
+                                          Next
+                                          oFrm.Close()
+                                      End Sub},
+            {GetType(frmWaffenbuch), Sub(f)
+                                         Dim oFrm = CType(f, frmWaffenbuch)
+                                         oFrm.lueBuch.EditValue = "ADR1"
+                                         oFrm.cmdNew.PerformClick()
+                                         oFrm.TabbedGroupWaffenbuch.SelectedTabPage = oFrm.tabZusatzdaten
+                                         oFrm.cmdBehoerdenauswahl.PerformClick()
+                                         oFrm.TabbedGroupWaffenbuch.SelectedTabPage = oFrm.tabAusgangsdaten
+                                         oFrm.cmdAusgangsadresse.PerformClick()
+                                         oGewaehlt.AddRange({oFrm.txtMeldebehoerde.Text.Split(ControlChars.Cr)(0), oFrm.txtErwerber_Firma.Text, CStr(oFrm.lueErwerber_NWRStaatCode.EditValue),
+                                                             oFrm.txtErwerber_EWB.Text, oFrm.txtErwerber_EWB_Nummer.Text, CDate(oFrm.dteErwerber_EWB_GueltigVon.EditValue).ToString("dd.MM.yyyy")})
+                                         oFrm.Close()
+                                     End Sub},
+            {GetType(frmBehoerdenauswahl), Sub(f)
+                                               Dim oFrm = CType(f, frmBehoerdenauswahl)
+                                               oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Bezeichnung", "Landratsamt Passau")
+                                               oFrm.cmdOK.PerformClick()
+                                           End Sub},
+            {GetType(frmAdressauswahl), Sub(f)
+                                            Dim oFrm = CType(f, frmAdressauswahl)
+                                            oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Firmenname", "Gruber Jagdwaffen")
+                                            oFrm.cmdOK.PerformClick()
+                                        End Sub},
+            {GetType(frmBerechtigungsauswahl), Sub(f)
+                                                   Dim oFrm = CType(f, frmBerechtigungsauswahl)
+                                                   oFrm.GridView.FocusedRowHandle = 1
+                                                   oFrm.cmdOk.PerformClick()
+                                               End Sub}}
+        NeuesBuch(oDialogs, "ADR1", "Waffenbuch")
+        Dim oBoxes = GrundlagenTests.RunInProgram(
+            Sub(oMain)
+                oMain.BarButtonItemBehoerdenstamm.PerformClick()
+                oMain.BarButtonItemAdressstamm.PerformClick()
+                oMain.cmdBuchverwaltung.PerformClick()
+                oMain.cmdWaffenbuch.PerformClick()
+            End Sub, oDialogs)
+
+        Assert.Empty(oBoxes)
+        Assert.Equal({"Bayern|Landratsamt Passau|94032|Passau"}, Zeilen("SELECT Bundesland, Bezeichnung, PLZ, Ort FROM EVBEVIOWaHaBehoerdenstamm WHERE Ort = 'Passau'"))
+        Assert.Equal({"1|WBK gelb|12/24", "2|WBK grün|77/25"}, Zeilen("SELECT b.LfdNr, b.EWB, b.EWBNummer FROM EVBEVIOWaHaBerechtigungen b JOIN EVBEVIOWaHaAdressstamm a ON a.ID = b.AdressId WHERE a.Firmenname = 'Gruber Jagdwaffen' ORDER BY b.LfdNr"))
+        Assert.Equal({"Landratsamt Passau", "Gruber Jagdwaffen", "151", "WBK grün", "77/25", "01.02.2025"}, oGewaehlt)
+    End Sub
+
+    <Fact>
+    Public Sub AddressOfTheAmmunitionBook_IsStoredOnceWithANumberedPermitPerSave()
+        Dim oGewaehlt As New List(Of String)
+        Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmMunitionsbuch), Sub(f)
+                                            Dim oFrm = CType(f, frmMunitionsbuch)
+                                            oFrm.lueBuch.EditValue = "ADR2"
+                                            oFrm.cmdNew.PerformClick()
+                                            oFrm.TabbedGroupMunitionsbuch.SelectedTabPage = oFrm.tabBuchungsdaten
+                                            oFrm.txtFirmenname.Text = "Schützenverein Tell"
+                                            oFrm.txtVorname.Text = "Wilhelm"
+                                            oFrm.txtNachname.Text = "Tell"
+                                            oFrm.txtOrt.Text = "Altdorf"
+                                            oFrm.txtEWB.Text = "Munitionserwerbsschein"
+                                            For Each sNummer As String In {"M-1", "M-2"}
+                                                oFrm.txtEWB_Nummer.Text = sNummer
+                                                oFrm.cmdAdresseSpeichern.PerformClick()
+                                            Next
+                                            ' A new entry takes the address and its first permit from the register.
+                                            oFrm.cmdNew.PerformClick()
+                                            oFrm.TabbedGroupMunitionsbuch.SelectedTabPage = oFrm.tabBuchungsdaten
+                                            oFrm.cmdAdresse.PerformClick()
+                                            oGewaehlt.AddRange({oFrm.txtNachname.Text, oFrm.txtOrt.Text, oFrm.txtEWB.Text, oFrm.txtEWB_Nummer.Text})
+                                            oFrm.Close()
+                                        End Sub},
+            {GetType(frmAdressauswahl), Sub(f)
+                                            Dim oFrm = CType(f, frmAdressauswahl)
+                                            oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Nachname", "Tell")
+                                            oFrm.cmdOK.PerformClick()
+                                        End Sub},
+            {GetType(frmBerechtigungsauswahl), Sub(f)
+                                                   Dim oFrm = CType(f, frmBerechtigungsauswahl)
+                                                   oFrm.GridView.FocusedRowHandle = 0
+                                                   oFrm.cmdOk.PerformClick()
+                                               End Sub}}
+        NeuesBuch(oDialogs, "ADR2", "Munitionsbuch")
+        Dim oBoxes = GrundlagenTests.RunInProgram(
+            Sub(oMain)
+                oMain.cmdBuchverwaltung.PerformClick()
+                oMain.Munitionsbuch.PerformClick()
+            End Sub, oDialogs)
+
+        Assert.Equal({"Adresse Speichern: Adresse und Berechtigung wurden gespeichert", "Adresse Speichern: Adresse und Berechtigung wurden gespeichert"}, oBoxes)
+        Assert.Equal({"1|Munitionserwerbsschein|M-1", "2|Munitionserwerbsschein|M-2"}, Zeilen("SELECT b.LfdNr, b.EWB, b.EWBNummer FROM EVBEVIOWaHaBerechtigungen b JOIN EVBEVIOWaHaAdressstamm a ON a.ID = b.AdressId WHERE a.Nachname = 'Tell' ORDER BY b.LfdNr"))
+        Assert.Equal({"Tell", "Altdorf", "Munitionserwerbsschein", "M-1"}, oGewaehlt)
+    End Sub
+
+    <Fact>
+    Public Sub PermitWithoutAnAddress_ShowsTheProgramsMessageAndIsNotStored()
+        Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmAdressstamm), Sub(f)
+                                          Dim oFrm = CType(f, frmAdressstamm)
+                                          oFrm.cmdNeu.PerformClick()
+                                          oFrm.TabbedControlGroup1.SelectedTabPage = oFrm.tabWaffenberechtigungen
+                                          oFrm.txtBerBerechtigung.Text = "WBK rot"
+                                          oFrm.cmdBerSpeichern.PerformClick()
+                                          oFrm.Close()
+                                      End Sub}}
+        Dim oBoxes = GrundlagenTests.RunInProgram(Sub(oMain) oMain.BarButtonItemAdressstamm.PerformClick(), oDialogs)
+
+        Assert.Equal({"Fehler: Für eine neue oder aktualisierte Berechtigung muss eine Adresse vorhanden sein!"}, oBoxes)
+        Assert.Empty(Zeilen("SELECT ID FROM EVBEVIOWaHaBerechtigungen WHERE EWB = 'WBK rot'"))
+    End Sub
+
+End Class
