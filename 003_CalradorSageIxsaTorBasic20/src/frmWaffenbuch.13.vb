@@ -100,7 +100,7 @@ Partial Friend Class frmWaffenbuch
             End If
 
             If cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(eNWRGrundlagen.WaffenBesitztumsBerechtigung)) = String.Empty OrElse _
-               cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(eNWRGrundlagen.NWR_CertificateFile)) = String.Empty Then
+               cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(ENUM_INOGRUNDLAGEN.Eigen_NWREID)) = String.Empty Then
                 MessageBox.Show("Sie haben in den Grundlagen keine Personen-Id und/oder Erlaubnis-Id hinterlegt" & Chr(13) & Chr(10) & _
                                 "Bitte geben Sie zuerst diese Daten ein!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
