@@ -1,5 +1,6 @@
 // Stand-in for DevExpress (commercial, not served by any registry): DevExpress.XtraLayout, written from the
-// program's callers only. No layout engine: each control keeps its designer Location/Size; the items add the
+// program's callers only. No layout engine: each control keeps its designer Location/Size (one left without bounds
+// takes its item's place); the items add the
 // caption labels, group frames and tab strips around them, and LayoutVisibility/Enabled/tab selection show,
 // hide or disable what an item holds.
 using System;
