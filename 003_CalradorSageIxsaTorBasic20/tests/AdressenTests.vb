@@ -3,35 +3,6 @@ Imports DevExpress.XtraGrid
 <Collection("Program")>
 Public Class AdressenTests
 
-    Private Shared Function Zeilen(psSQL As String) As List(Of String)
-        Dim oSQLData As New clsSQLData(Settings.Default.IxsatorConnectionString)
-        Dim oTable As DataTable = oSQLData.GetDataTable(psSQL, "Zeilen")
-        oSQLData.CloseDatabaseConnection()
-        Return oTable.AsEnumerable().Select(Function(r) String.Join("|", r.ItemArray)).ToList()
-    End Function
-
-    ''' <summary>The row of the grid whose psSpalte holds psWert.</summary>
-    Private Shared Function Zeile(poView As Views.Grid.GridView, psSpalte As String, psWert As String) As Integer
-        Dim nZeile As Integer = 0
-        Do Until CStr(poView.GetDataRow(nZeile)(psSpalte)) = psWert
-            nZeile += 1
-        Loop
-        Return nZeile
-    End Function
-
-    ''' <summary>The book psBuch of the kind psBuchart, made in the book management as frmMain opens it.</summary>
-    Private Shared Sub NeuesBuch(poDialogs As Dictionary(Of Type, Action(Of Form)), psBuch As String, psBuchart As String)
-        poDialogs(GetType(frmBuchverwaltung)) = Sub(f)
-                                                    Dim oFrm = CType(f, frmBuchverwaltung)
-                                                    oFrm.txtBuch.EditValue = psBuch
-                                                    oFrm.txtBezeichnung.EditValue = psBuchart & " " & psBuch
-                                                    oFrm.cboBuchart.EditValue = psBuchart
-                                                    oFrm.dteEroeffnungsdatum.EditValue = New Date(2026, 1, 1)
-                                                    oFrm.cmdSave.PerformClick()
-                                                    oFrm.Close()
-                                                End Sub
-    End Sub
-
     <Fact>
     Public Sub AuthorityAddressAndPermits_AreEnteredAndPickedInTheWeaponsBook()
         Dim oGewaehlt As New List(Of String)
@@ -68,18 +39,6 @@ Public Class AdressenTests
                                           Next
                                           oFrm.Close()
                                       End Sub},
-            {GetType(frmWaffenbuch), Sub(f)
-                                         Dim oFrm = CType(f, frmWaffenbuch)
-                                         oFrm.lueBuch.EditValue = "ADR1"
-                                         oFrm.cmdNew.PerformClick()
-                                         oFrm.TabbedGroupWaffenbuch.SelectedTabPage = oFrm.tabZusatzdaten
-                                         oFrm.cmdBehoerdenauswahl.PerformClick()
-                                         oFrm.TabbedGroupWaffenbuch.SelectedTabPage = oFrm.tabAusgangsdaten
-                                         oFrm.cmdAusgangsadresse.PerformClick()
-                                         oGewaehlt.AddRange({oFrm.txtMeldebehoerde.Text.Split(ControlChars.Cr)(0), oFrm.txtErwerber_Firma.Text, CStr(oFrm.lueErwerber_NWRStaatCode.EditValue),
-                                                             oFrm.txtErwerber_EWB.Text, oFrm.txtErwerber_EWB_Nummer.Text, CDate(oFrm.dteErwerber_EWB_GueltigVon.EditValue).ToString("dd.MM.yyyy")})
-                                         oFrm.Close()
-                                     End Sub},
             {GetType(frmBehoerdenauswahl), Sub(f)
                                                Dim oFrm = CType(f, frmBehoerdenauswahl)
                                                oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Bezeichnung", "Landratsamt Passau")
@@ -95,13 +54,21 @@ Public Class AdressenTests
                                                    oFrm.GridView.FocusedRowHandle = 1
                                                    oFrm.cmdOk.PerformClick()
                                                End Sub}}
-        NeuesBuch(oDialogs, "ADR1", "Waffenbuch")
-        Dim oBoxes = GrundlagenTests.RunInProgram(
+        Dim oBoxes = RunBuch(Of frmWaffenbuch)({"ADR1|Waffenbuch"},
             Sub(oMain)
                 oMain.BarButtonItemBehoerdenstamm.PerformClick()
                 oMain.BarButtonItemAdressstamm.PerformClick()
-                oMain.cmdBuchverwaltung.PerformClick()
                 oMain.cmdWaffenbuch.PerformClick()
+            End Sub,
+            Sub(oFrm)
+                oFrm.lueBuch.EditValue = "ADR1"
+                oFrm.cmdNew.PerformClick()
+                oFrm.TabbedGroupWaffenbuch.SelectedTabPage = oFrm.tabZusatzdaten
+                oFrm.cmdBehoerdenauswahl.PerformClick()
+                oFrm.TabbedGroupWaffenbuch.SelectedTabPage = oFrm.tabAusgangsdaten
+                oFrm.cmdAusgangsadresse.PerformClick()
+                oGewaehlt.AddRange({oFrm.txtMeldebehoerde.Text.Split(ControlChars.Cr)(0), oFrm.txtErwerber_Firma.Text, CStr(oFrm.lueErwerber_NWRStaatCode.EditValue),
+                                    oFrm.txtErwerber_EWB.Text, oFrm.txtErwerber_EWB_Nummer.Text, CDate(oFrm.dteErwerber_EWB_GueltigVon.EditValue).ToString("dd.MM.yyyy")})
             End Sub, oDialogs)
 
         Assert.Empty(oBoxes)
@@ -114,27 +81,6 @@ Public Class AdressenTests
     Public Sub AddressOfTheAmmunitionBook_IsStoredOnceWithANumberedPermitPerSave()
         Dim oGewaehlt As New List(Of String)
         Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
-            {GetType(frmMunitionsbuch), Sub(f)
-                                            Dim oFrm = CType(f, frmMunitionsbuch)
-                                            oFrm.lueBuch.EditValue = "ADR2"
-                                            oFrm.cmdNew.PerformClick()
-                                            oFrm.TabbedGroupMunitionsbuch.SelectedTabPage = oFrm.tabBuchungsdaten
-                                            oFrm.txtFirmenname.Text = "Schützenverein Tell"
-                                            oFrm.txtVorname.Text = "Wilhelm"
-                                            oFrm.txtNachname.Text = "Tell"
-                                            oFrm.txtOrt.Text = "Altdorf"
-                                            oFrm.txtEWB.Text = "Munitionserwerbsschein"
-                                            For Each sNummer As String In {"M-1", "M-2"}
-                                                oFrm.txtEWB_Nummer.Text = sNummer
-                                                oFrm.cmdAdresseSpeichern.PerformClick()
-                                            Next
-                                            ' A new entry takes the address and its first permit from the register.
-                                            oFrm.cmdNew.PerformClick()
-                                            oFrm.TabbedGroupMunitionsbuch.SelectedTabPage = oFrm.tabBuchungsdaten
-                                            oFrm.cmdAdresse.PerformClick()
-                                            oGewaehlt.AddRange({oFrm.txtNachname.Text, oFrm.txtOrt.Text, oFrm.txtEWB.Text, oFrm.txtEWB_Nummer.Text})
-                                            oFrm.Close()
-                                        End Sub},
             {GetType(frmAdressauswahl), Sub(f)
                                             Dim oFrm = CType(f, frmAdressauswahl)
                                             oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Nachname", "Tell")
@@ -145,11 +91,25 @@ Public Class AdressenTests
                                                    oFrm.GridView.FocusedRowHandle = 0
                                                    oFrm.cmdOk.PerformClick()
                                                End Sub}}
-        NeuesBuch(oDialogs, "ADR2", "Munitionsbuch")
-        Dim oBoxes = GrundlagenTests.RunInProgram(
-            Sub(oMain)
-                oMain.cmdBuchverwaltung.PerformClick()
-                oMain.Munitionsbuch.PerformClick()
+        Dim oBoxes = RunBuch(Of frmMunitionsbuch)({"ADR2|Munitionsbuch"}, Sub(oMain) oMain.Munitionsbuch.PerformClick(),
+            Sub(oFrm)
+                oFrm.lueBuch.EditValue = "ADR2"
+                oFrm.cmdNew.PerformClick()
+                oFrm.TabbedGroupMunitionsbuch.SelectedTabPage = oFrm.tabBuchungsdaten
+                oFrm.txtFirmenname.Text = "Schützenverein Tell"
+                oFrm.txtVorname.Text = "Wilhelm"
+                oFrm.txtNachname.Text = "Tell"
+                oFrm.txtOrt.Text = "Altdorf"
+                oFrm.txtEWB.Text = "Munitionserwerbsschein"
+                For Each sNummer As String In {"M-1", "M-2"}
+                    oFrm.txtEWB_Nummer.Text = sNummer
+                    oFrm.cmdAdresseSpeichern.PerformClick()
+                Next
+                ' A new entry takes the address and its first permit from the register.
+                oFrm.cmdNew.PerformClick()
+                oFrm.TabbedGroupMunitionsbuch.SelectedTabPage = oFrm.tabBuchungsdaten
+                oFrm.cmdAdresse.PerformClick()
+                oGewaehlt.AddRange({oFrm.txtNachname.Text, oFrm.txtOrt.Text, oFrm.txtEWB.Text, oFrm.txtEWB_Nummer.Text})
             End Sub, oDialogs)
 
         Assert.Equal({"Adresse Speichern: Adresse und Berechtigung wurden gespeichert", "Adresse Speichern: Adresse und Berechtigung wurden gespeichert"}, oBoxes)
@@ -168,7 +128,7 @@ Public Class AdressenTests
                                           oFrm.cmdBerSpeichern.PerformClick()
                                           oFrm.Close()
                                       End Sub}}
-        Dim oBoxes = GrundlagenTests.RunInProgram(Sub(oMain) oMain.BarButtonItemAdressstamm.PerformClick(), oDialogs)
+        Dim oBoxes = RunMain(Sub(oMain) oMain.BarButtonItemAdressstamm.PerformClick(), oDialogs)
 
         Assert.Equal({"Fehler: Für eine neue oder aktualisierte Berechtigung muss eine Adresse vorhanden sein!"}, oBoxes)
         Assert.Empty(Zeilen("SELECT ID FROM EVBEVIOWaHaBerechtigungen WHERE EWB = 'WBK rot'"))

@@ -6,15 +6,13 @@ Public Class BuchverwaltungTests
         Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
             {GetType(frmMunitionsbuchabschluss), Sub(f) CType(f, frmMunitionsbuchabschluss).cmdOK.PerformClick()}}
         Dim oNachAbschluss As List(Of String) = Nothing
-        Dim oBoxes = Programmlauf.Run(
+        Dim oBoxes = RunMain(
             Sub(oMain)
                 Using oFrm As New frmBuchverwaltung()
-                    oFrm.Show()
-                    Application.DoEvents()
-                    NeuesBuch(oFrm, "BV1", "Waffenbuch")
-                    NeuesBuch(oFrm, "BV2", "Munitionsbuch")
-                    NeuesBuch(oFrm, "BV3", "Pulverbuch")
-                    NeuesBuch(oFrm, "BV4", "Waffenteilebuch")
+                    NeuesBuch("BV1", "Waffenbuch", oFrm)
+                    NeuesBuch("BV2", "Munitionsbuch", oFrm)
+                    NeuesBuch("BV3", "Pulverbuch", oFrm)
+                    NeuesBuch("BV4", "Waffenteilebuch", oFrm)
                     Using oMunitionsbuch As New frmMunitionsbuch()
                         oMunitionsbuch.Show()
                         Application.DoEvents()
@@ -22,12 +20,12 @@ Public Class BuchverwaltungTests
                         oMunitionsbuch.BarButtonItemMunitionsbuchabschluss.PerformClick()
                     End Using
                     ' The empty powder book is removed without a question.
-                    oFrm.GridView.FocusedRowHandle = Enumerable.Range(0, 100).TakeWhile(AddressOf oFrm.GridView.IsDataRow).First(Function(i) oFrm.GridView.GetDataRow(i)("Buch").ToString() = "BV3")
+                    oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Buch", "BV3")
                     oFrm.cmdDelete.PerformClick()
                 End Using
                 oNachAbschluss = Buecher()
                 oMain.BarButtonItemBuecherLoeschen.PerformClick()
-            End Sub, poDialogs:=oDialogs)
+            End Sub, oDialogs, True)
 
         Assert.Subset(New HashSet(Of String)(oNachAbschluss), New HashSet(Of String)({"BV1 Waffenbuch False", "BV2 Munitionsbuch True", "BV4 Waffenteilebuch False"}))
         Assert.DoesNotContain("BV3 Pulverbuch False", oNachAbschluss)
@@ -38,16 +36,14 @@ Public Class BuchverwaltungTests
 
     <Fact>
     Public Sub BookWithoutNameOrWithATakenName_ShowsTheProgramsMessageAndIsNotSaved()
-        Dim oBoxes = Programmlauf.Run(
+        Dim oBoxes = RunMain(
             Sub(oMain)
                 Using oFrm As New frmBuchverwaltung()
-                    oFrm.Show()
-                    Application.DoEvents()
-                    NeuesBuch(oFrm, "BVN1", "Waffenbuch")
-                    NeuesBuch(oFrm, "", "Waffenbuch")
-                    NeuesBuch(oFrm, "BVN1", "Munitionsbuch")
+                    NeuesBuch("BVN1", "Waffenbuch", oFrm)
+                    NeuesBuch("", "Waffenbuch", oFrm)
+                    NeuesBuch("BVN1", "Munitionsbuch", oFrm)
                 End Using
-            End Sub)
+            End Sub, pbBestaetigen:=True)
 
         Assert.Equal({"Eingabeprüfung: Bitte geben Sie einen Buchnamen ein!",
                       "Eingabeprüfung: Dieser Buchname ist bereits in Verwendung! Bitte geben Sie einen anderen Buchnamen ein!"}, oBoxes)

@@ -1,62 +1,7 @@
-Imports System.Globalization
-Imports System.Reflection
 Imports Calrador.Shared.Cryptv6
 
 <Collection("Program")>
 Public Class GrundlagenTests
-
-    ''' <summary>
-    ''' Starts frmMain (trial, database update) on a UI thread and runs pAction once it is shown. A modal window whose
-    ''' type is in poDialogs is answered once by its action (from the message loop, so that the timer goes on answering
-    ''' what the action brings up); every other modal window is recorded as "caption: text" and closed. Returns what
-    ''' was recorded.
-    ''' </summary>
-    Friend Shared Function RunInProgram(pAction As Action(Of frmMain), Optional poDialogs As Dictionary(Of Type, Action(Of Form)) = Nothing) As List(Of String)
-        Dim oBoxes As New List(Of String)
-        Dim oSeen As New HashSet(Of Form)
-        Dim oError As Exception = Nothing
-        Dim oUi As New Thread(
-            Sub()
-                Settings.Default.LICENSE_Datestring = Date.Now.ToString("dd.MM.yyyy")
-                Using oTimer As New Windows.Forms.Timer With {.Interval = 200}
-                    AddHandler oTimer.Tick,
-                        Sub()
-                            For Each oForm As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso oSeen.Add(f)).ToList()
-                                If poDialogs IsNot Nothing AndAlso poDialogs.ContainsKey(oForm.GetType()) Then
-                                    oForm.BeginInvoke(Sub()
-                                                          Try
-                                                              poDialogs(oForm.GetType())(oForm)
-                                                          Catch ex As Exception
-                                                              oError = ex
-                                                              oForm.Close()
-                                                          End Try
-                                                      End Sub)
-                                Else
-                                    Dim oText As FieldInfo = oForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                    oBoxes.Add(oForm.Text & If(oText Is Nothing, String.Empty, ": " & CStr(oText.GetValue(oForm))))
-                                    oForm.Close()
-                                End If
-                            Next
-                        End Sub
-                    oTimer.Start()
-                    Dim oMain As New frmMain()
-                    AddHandler oMain.Shown, Sub()
-                                                Try
-                                                    pAction(oMain)
-                                                Catch ex As Exception
-                                                    oError = ex
-                                                End Try
-                                                oMain.Close()
-                                            End Sub
-                    Application.Run(oMain)
-                End Using
-            End Sub) With {.CurrentCulture = New CultureInfo("de-DE")}
-        oUi.SetApartmentState(ApartmentState.STA)
-        oUi.Start()
-        Assert.True(oUi.Join(TimeSpan.FromMinutes(3)), "the program did not finish")
-        If oError IsNot Nothing Then Throw New Exception("error on the UI thread", oError)
-        Return oBoxes
-    End Function
 
     Private Shared Function Grundlage(pnEigenschaft As Integer) As String
         Return Calrador.Common.Functions.cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(pnEigenschaft))
@@ -108,7 +53,7 @@ Public Class GrundlagenTests
                                              oGelesen.Add(f.Text)
                                              f.Close()
                                          End Sub}}
-        Dim oBoxes = RunInProgram(
+        Dim oBoxes = RunMain(
             Sub(oMain)
                 oMain.BarButtonItemGrundlagen.PerformClick()
                 oMain.cmdBuchverwaltung.PerformClick()
@@ -149,7 +94,7 @@ Public Class GrundlagenTests
                                          End If
                                          oFrm.Close()
                                      End Sub}}
-        Dim oBoxes = RunInProgram(
+        Dim oBoxes = RunMain(
             Sub(oMain)
                 Do While oEingaben.Count > 0
                     oMain.BarButtonItemGrundlagen.PerformClick()

@@ -1,6 +1,3 @@
-Imports System.Globalization
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports Calrador.Sage.IxsaTor.XWaffeKatalogImport
 Imports Calrador.Shared.Cryptv6
@@ -14,32 +11,11 @@ Imports Calrador.Shared.Cryptv6
 Public Class NWRTests
     Implements IClassFixture(Of NWRTests.Register)
 
-    ''' <summary>The register stand-in on a port of its own.</summary>
+    ''' <summary>The register stand-in (stubs/NWR) on a port of its own.</summary>
     Public Class Register
-        Implements IDisposable
-
-        Public ReadOnly Root As String
-        Public ReadOnly Adresse As String
-        Private ReadOnly _oServer As Process
-
+        Inherits StandIn
         Public Sub New()
-            Dim oListener As New TcpListener(IPAddress.Loopback, 0)
-            oListener.Start()
-            Dim nPort As Integer = CType(oListener.LocalEndpoint, IPEndPoint).Port
-            oListener.Stop()
-            Root = AppDomain.CurrentDomain.BaseDirectory
-            Do Until File.Exists(Path.Combine(Root, "stubs/NWR/start.sh"))
-                Root = Path.GetDirectoryName(Root.TrimEnd("/"c))
-            Loop
-            Dim oStart As New ProcessStartInfo("bash", String.Format("""{0}"" {1}", Path.Combine(Root, "stubs/NWR/start.sh"), nPort)) With {.UseShellExecute = False, .RedirectStandardOutput = True}
-            Using oScript As Process = Process.Start(oStart)
-                _oServer = Process.GetProcessById(CInt(oScript.StandardOutput.ReadToEnd().Trim()))
-            End Using
-            Adresse = "http://127.0.0.1:" & nPort & "/"
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            _oServer.Kill()
+            MyBase.New("NWR", "nwr.log")
         End Sub
     End Class
 
@@ -47,85 +23,36 @@ Public Class NWRTests
     ''' <summary>Caption and text of each message box; every box is answered with Yes (or OK).</summary>
     Private ReadOnly _oBoxes As New List(Of String)
     ''' <summary>What a test does with a dialog of the given type when it opens.</summary>
-    Private ReadOnly _oDialogs As New Dictionary(Of String, Action(Of Form))
-    Private ReadOnly _oHandled As New HashSet(Of Form)
+    Private ReadOnly _oDialogs As New Dictionary(Of Type, Action(Of Form))
 
     Public Sub New(oRegister As Register)
         _oRegister = oRegister
     End Sub
 
-    ''' <summary>Starts frmMain on a UI thread, prepares the NWR basics and book psBuch, then runs pAction.</summary>
+    ''' <summary>Starts frmMain, prepares the NWR basics and book psBuch, then runs pAction.</summary>
     Private Sub RunInProgram(psBuch As String, pAction As Action)
-        Dim oError As Exception = Nothing
-        Dim oUi As New Thread(
-            Sub()
-                Settings.Default.LICENSE_Datestring = Date.Now.ToString("dd.MM.yyyy")
-                Dim oMain As New frmMain()
-                AddHandler oMain.Shown, Sub()
-                                            Try
-                                                Vorbereiten(psBuch)
-                                                pAction()
-                                            Catch ex As Exception
-                                                oError = ex
-                                            End Try
-                                            oMain.Close()
-                                        End Sub
-                Using oTimer As New Windows.Forms.Timer With {.Interval = 150}
-                    AddHandler oTimer.Tick, AddressOf Dialoge
-                    oTimer.Start()
-                    Application.Run(oMain)
-                End Using
-            End Sub) With {.CurrentCulture = New CultureInfo("de-DE")}
-        oUi.SetApartmentState(ApartmentState.STA)
-        oUi.Start()
-        Assert.True(oUi.Join(TimeSpan.FromMinutes(3)), "the program did not finish")
-        If oError IsNot Nothing Then Throw New Exception("error on the UI thread: " & String.Join(vbLf, _oBoxes), oError)
-    End Sub
-
-    Private Sub Dialoge(sender As Object, e As EventArgs)
-        For Each oForm As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible AndAlso Not _oHandled.Contains(f)).ToList()
-            _oHandled.Add(oForm)
-            Dim oText As FieldInfo = oForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            If oText IsNot Nothing Then
-                _oBoxes.Add(oForm.Text & ": " & CStr(oText.GetValue(oForm)))
-                oForm.DialogResult = DialogResult.Yes
-            ElseIf _oDialogs.ContainsKey(oForm.GetType().Name) Then
-                ' Run from the message loop, not inside this tick, so that the boxes the dialog opens are answered too.
-                Dim oAction As Action(Of Form) = _oDialogs(oForm.GetType().Name)
-                oForm.BeginInvoke(Sub() oAction(oForm))
-            End If
-        Next
+        RunMain(Sub(oMain)
+                    Vorbereiten(psBuch)
+                    pAction()
+                End Sub, _oDialogs, True, poBoxes:=_oBoxes)
     End Sub
 
     Private Sub Vorbereiten(psBuch As String)
         Dim sCs As String = Settings.Default.IxsatorConnectionString
-        Assert.True(New XWaffeKatalog(Path.Combine(_oRegister.Root, "003_CalradorSageIxsaTorBasic20/tests/XWaffeKatalog")).import(sCs))
+        Assert.True(New XWaffeKatalog(Path.Combine(StandIn.Root, "003_CalradorSageIxsaTorBasic20/tests/XWaffeKatalog")).import(sCs))
         ' What frmGrundlagen saves on its tab "Grundlagen NWR": the platform is the register's address.
         clsEVBEVIOGrundlagen.SetGrundlagen(31, "ANW-1")
         clsEVBEVIOGrundlagen.SetGrundlagen(32, "P2024-000000017-P")
         clsEVBEVIOGrundlagen.SetGrundlagen(33, "E2024-000000018-F")
-        clsEVBEVIOGrundlagen.SetGrundlagen(36, _oRegister.Adresse)
+        clsEVBEVIOGrundlagen.SetGrundlagen(36, "http://127.0.0.1:" & _oRegister.Port & "/")
         clsEVBEVIOGrundlagen.SetGrundlagen(37, New Crypt().Encryp("1234", "ANW-1"))
-        Using oFrm As New frmBuchverwaltung()
-            oFrm.Show()
-            oFrm.txtBuch.EditValue = psBuch
-            oFrm.txtBezeichnung.EditValue = "Waffenbuch " & psBuch
-            oFrm.cboBuchart.EditValue = "Waffenbuch"
-            oFrm.dteEroeffnungsdatum.EditValue = Date.Today.AddYears(-1)
-            oFrm.cmdSave.PerformClick()
-        End Using
+        NeuesBuch(psBuch, "Waffenbuch", pdEroeffnung:=Date.Today.AddYears(-1))
     End Sub
 
     ''' <summary>The weapons book (F2) on psBuch with the entry psNr focused, on the NWR tab.</summary>
     Private Shared Function Waffenbuch(psBuch As String, psNr As String) As frmWaffenbuch
-        Dim oFrm As New frmWaffenbuch()
-        oFrm.Show()
-        oFrm.lueBuch.EditValue = psBuch
-        Dim nRow As Integer = 0
-        While oFrm.GridView.IsDataRow(nRow)
-            If oFrm.GridView.GetDataRow(nRow)("Waffennummer").ToString() = psNr Then oFrm.GridView.FocusedRowHandle = nRow
-            nRow += 1
-        End While
+        Dim oFrm As frmWaffenbuch = OpenWaffenbuch(psBuch)
+        If psNr IsNot Nothing Then oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Waffennummer", psNr)
         oFrm.TabbedGroupWaffenbuch.SelectedTabPage = oFrm.tabNWRFunktionen
         Return oFrm
     End Function
@@ -153,7 +80,7 @@ Public Class NWRTests
 
     ''' <summary>Clicks an NWR button of the weapons book; frmNWRMeldungErstellen is confirmed with psArt.</summary>
     Private Sub Melde(psBuch As String, psNr As String, pfButton As Func(Of frmWaffenbuch, Button), Optional psArt As String = Nothing)
-        _oDialogs("frmNWRMeldungErstellen") = Sub(f)
+        _oDialogs(GetType(frmNWRMeldungErstellen)) = Sub(f)
                                                   Dim oDialog = CType(f, frmNWRMeldungErstellen)
                                                   If psArt IsNot Nothing Then oDialog.cboNWRArt.EditValue = psArt
                                                   oDialog.cmdSave.PerformClick()
@@ -170,35 +97,19 @@ Public Class NWRTests
     Private Shared Sub Meldecenter(pfFertig As Func(Of frmNWRMeldeCenter, Boolean), Optional pPruefe As Action(Of frmNWRMeldeCenter) = Nothing)
         Using oFrm As New frmNWRMeldeCenter()
             oFrm.Show()
-            Warte(Function() pfFertig(oFrm))
+            WaitFor(Function() pfFertig(oFrm))
             If pPruefe IsNot Nothing Then pPruefe(oFrm)
             oFrm.Close()
         End Using
     End Sub
 
-    Private Shared Sub Warte(pfFertig As Func(Of Boolean))
-        Dim dEnde As Date = Date.Now.AddSeconds(45)
-        While Not pfFertig() AndAlso Date.Now < dEnde
-            Application.DoEvents()
-            Thread.Sleep(50)
-        End While
-        Assert.True(pfFertig(), "the report centre did not finish")
-    End Sub
-
-    Private Shared Function Sql(psSql As String) As DataTable
-        Dim oSQLData As New clsSQLData(Settings.Default.IxsatorConnectionString)
-        Dim oTable As DataTable = oSQLData.GetDataTable(psSql, "NWR")
-        oSQLData.CloseDatabaseConnection()
-        Return oTable
-    End Function
-
     Private Shared Function Eintrag(psNr As String) As DataRow
-        Return Sql("SELECT * FROM EVBEVIOWaHaWaffenbuch WHERE Waffennummer = '" & psNr & "'").Rows(0)
+        Return Tabelle("SELECT * FROM EVBEVIOWaHaWaffenbuch WHERE Waffennummer = '" & psNr & "'").Rows(0)
     End Function
 
     ''' <summary>The register's answers to the report, oldest first.</summary>
     Private Shared Function Antworten(pnMeldungID As Integer) As List(Of String)
-        Return Sql("SELECT Meldungsart, Statuscode, Statustext FROM SlOut WHERE MeldungID = " & pnMeldungID & " ORDER BY Aenderungsdatum").AsEnumerable().
+        Return Tabelle("SELECT Meldungsart, Statuscode, Statustext FROM SlOut WHERE MeldungID = " & pnMeldungID & " ORDER BY Aenderungsdatum").AsEnumerable().
             Select(Function(r) String.Join(" ", r.ItemArray)).ToList()
     End Function
 
@@ -217,7 +128,7 @@ Public Class NWRTests
             Sub()
                 NeueWaffe("NWR1", "E-1")
                 ' A kind of acquisition that needs a reason is refused by the dialog without one.
-                _oDialogs("frmNWRMeldungErstellen") = Sub(f)
+                _oDialogs(GetType(frmNWRMeldungErstellen)) = Sub(f)
                                                           Dim oDialog = CType(f, frmNWRMeldungErstellen)
                                                           oDialog.cboNWRArt.EditValue = "Erwerb mit Entfall der Anzeigepflicht"
                                                           oDialog.cmdSave.PerformClick()
@@ -267,8 +178,8 @@ Public Class NWRTests
         For Each sNr As String In {"K-1", "K-2"}
             Assert.Equal(String.Empty, Eintrag(sNr)("NWRLetzteMeldungID").ToString())
         Next
-        Assert.Equal({"1 5 Meldung abgelehnt"}, Antworten(CInt(Sql("SELECT K_MeldungID FROM SlIn WHERE K_Seriennummer = 'K-1'").Rows(0)(0))))
-        Assert.Equal({"9 5 Meldung nicht übermittelt"}, Antworten(CInt(Sql("SELECT K_MeldungID FROM SlIn WHERE K_Seriennummer = 'K-2'").Rows(0)(0))))
+        Assert.Equal({"1 5 Meldung abgelehnt"}, Antworten(CInt(Tabelle("SELECT K_MeldungID FROM SlIn WHERE K_Seriennummer = 'K-1'").Rows(0)(0))))
+        Assert.Equal({"9 5 Meldung nicht übermittelt"}, Antworten(CInt(Tabelle("SELECT K_MeldungID FROM SlIn WHERE K_Seriennummer = 'K-2'").Rows(0)(0))))
     End Sub
 
     <Fact>
@@ -276,7 +187,7 @@ Public Class NWRTests
         RunInProgram("NWR3",
             Sub()
                 GemeldeteWaffe("NWR3", "U-1")
-                _oDialogs("frmNWRUmbauMeldung") = Sub(f)
+                _oDialogs(GetType(frmNWRUmbauMeldung)) = Sub(f)
                                                       Dim oDialog = CType(f, frmNWRUmbauMeldung)
                                                       oDialog.lueNWRKaliber1Neu.EditValue = "2002"
                                                       oDialog.txtNWRModellbezeichnungNeu.EditValue = "P1 umgebaut"
@@ -297,7 +208,7 @@ Public Class NWRTests
         RunInProgram("NWR4",
             Sub()
                 GemeldeteWaffe("NWR4", "D-1")
-                _oDialogs("frmNWRDatenKorrektur") = Sub(f)
+                _oDialogs(GetType(frmNWRDatenKorrektur)) = Sub(f)
                                                         Dim oDialog = CType(f, frmNWRDatenKorrektur)
                                                         oDialog.txtSeriennrNeu.EditValue = "D-2"
                                                         oDialog.cmdOK.PerformClick()
@@ -308,7 +219,7 @@ Public Class NWRTests
             End Sub)
 
         Assert.Equal({"20 1 Meldung angenommen", "20 4 Verarbeitet"}, Antworten(CInt(Eintrag("D-2")("NWRLetzteMeldungID"))))
-        Assert.Equal("D-2", Sql("SELECT K_Seriennummer FROM SlIn WHERE K_Meldungsart = '20' AND K_MeldungID = " & CInt(Eintrag("D-2")("NWRLetzteMeldungID"))).Rows(0)(0))
+        Assert.Equal("D-2", Tabelle("SELECT K_Seriennummer FROM SlIn WHERE K_Meldungsart = '20' AND K_MeldungID = " & CInt(Eintrag("D-2")("NWRLetzteMeldungID"))).Rows(0)(0))
     End Sub
 
     <Fact>
@@ -323,12 +234,12 @@ Public Class NWRTests
                     oFrm.GridViewSlIn.ActiveFilterString = "K_MeldungID = " & nMeldungID
                     oFrm.GridViewSlIn.FocusedRowHandle = 0
                     oFrm.cmdRueckabwicklung.PerformClick()
-                    Warte(Function() Eintrag("R-1")("NWRWaffeID").ToString() = String.Empty)
+                    WaitFor(Function() Eintrag("R-1")("NWRWaffeID").ToString() = String.Empty)
                     oFrm.Close()
                 End Using
             End Sub)
 
-        Dim oRueckabwicklung As DataRow = Sql("SELECT * FROM SlIn WHERE K_RecursiveMeldungID = " & nMeldungID).Rows(0)
+        Dim oRueckabwicklung As DataRow = Tabelle("SELECT * FROM SlIn WHERE K_RecursiveMeldungID = " & nMeldungID).Rows(0)
         Assert.Equal({"19 1 Meldung angenommen", "19 4 Verarbeitet"}, Antworten(CInt(oRueckabwicklung("K_MeldungID"))))
         Assert.Contains("Rückabwicklung: Wollen Sie diese Meldung wirklich Rückabwickeln?", _oBoxes)
     End Sub
@@ -340,12 +251,12 @@ Public Class NWRTests
             Sub()
                 NeueWaffe("NWR6", "P-1")
                 Melde("NWR6", "P-1", Function(f) f.cmdBestand)
-                _oDialogs("frmNWRMeldeProtokollFilter") = Sub(f)
+                _oDialogs(GetType(frmNWRMeldeProtokollFilter)) = Sub(f)
                                                               Dim oFilter = CType(f, frmNWRMeldeProtokollFilter)
                                                               oFilter.lueNWRMeldearten.EditValue = "9"
                                                               oFilter.btnOk.PerformClick()
                                                           End Sub
-                _oDialogs("PreviewForm") = Sub(f)
+                _oDialogs(GetType(DevExpress.XtraGrid.GridControl).Assembly.GetType("DevExpress.XtraPrinting.PlainDocument+PreviewForm")) = Sub(f)
                                                Dim oDocument As Object = f.GetType().GetField("_doc", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                                                For Each oSeite As IEnumerable In oDocument.Pages
                                                    For Each oItem As Object In oSeite
@@ -354,11 +265,10 @@ Public Class NWRTests
                                                Next
                                                f.Close()
                                            End Sub
-                Using oFrm As New frmNWRMeldeCenter()
-                    oFrm.Show()
-                    oFrm.cmdProtokollDrucken.PerformClick()
-                    oFrm.Close()
-                End Using
+                ' Printed once the centre's background round is done: that round shares the program's database connection.
+                Dim nMeldungID As Integer = CInt(Eintrag("P-1")("NWRLetzteMeldungID"))
+                Meldecenter(Function(c) CType(c.GridControlSLOut.DataSource, DataTable).Select("Statuscode = 4 AND MeldungID = " & nMeldungID).Length = 1,
+                            Sub(oFrm) oFrm.cmdProtokollDrucken.PerformClick())
             End Sub)
 
         Dim nZeile As Integer = oTexte.IndexOf("P-1")

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 ''' <summary>
 ''' The powder book 2.0 as frmMain opens it (F4) and the historical powder book (menu "Pulverbuch 1.0").
 ''' </summary>
@@ -44,8 +42,8 @@ Public Class PulverbuchTests
                       "Gesamteingänge in diesem Monat: 2" & vbCrLf & "Gesamtausgänge in diesem Monat: 1" & vbCrLf & vbCrLf & "Pulvereinheiten insgesamt im Buch: 1",
                       "Übernahme erfolgreich durchgeführt!: Pulverbuch 'PU1' wurde erfolgreich in Pulverbuch 'PU2' übernommen!"}, oBoxes)
         Assert.Equal({"PU1|1|VV-1|Maier", "PU1|2|VV-2|", "PU2|1|VV-2|"},
-                     BuchZeilen("SELECT Buch, LfdNr, Pulvercode, Erwerber_Nachname FROM EVBEVIOWaHaPulverbuch20 WHERE Buch IN ('PU1', 'PU2') ORDER BY Buch, LfdNr"))
-        Assert.Equal({"PU1|True", "PU2|False"}, BuchZeilen("SELECT Buch, Abgeschlossen FROM EVBEVIOWaHaBuecher WHERE Buch IN ('PU1', 'PU2') ORDER BY Buch"))
+                     Zeilen("SELECT Buch, LfdNr, Pulvercode, Erwerber_Nachname FROM EVBEVIOWaHaPulverbuch20 WHERE Buch IN ('PU1', 'PU2') ORDER BY Buch, LfdNr"))
+        Assert.Equal({"PU1|True", "PU2|False"}, Zeilen("SELECT Buch, Abgeschlossen FROM EVBEVIOWaHaBuecher WHERE Buch IN ('PU1', 'PU2') ORDER BY Buch"))
     End Sub
 
     <Fact>
@@ -62,21 +60,13 @@ Public Class PulverbuchTests
 
         Assert.Equal({"Eingabeprüfung: Register: 'Pulverdaten' - Bitte geben Sie einen Pulvercode ein!",
                       "Eingabeprüfung: Register: 'Ausgangsdaten' - Das Ausgangsdatum darf nicht vor dem Eröffnungsdatum des Pulverbuchs liegen!"}, oBoxes)
-        Assert.Empty(BuchZeilen("SELECT LfdNr FROM EVBEVIOWaHaPulverbuch20 WHERE Buch = 'PU3'"))
+        Assert.Empty(Zeilen("SELECT LfdNr FROM EVBEVIOWaHaPulverbuch20 WHERE Buch = 'PU3'"))
     End Sub
 
     <Fact>
     Public Sub HistoricalPulverbuch_ReceiptSalePrintAndClose()
         ' A book of the historical powder book, as the database update leaves it from before version 2.0.
-        Using oConnection As New SqlConnection(Settings.Default.IxsatorConnectionString)
-            oConnection.Open()
-            Using oCommand As New SqlCommand("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Eroeffnungsdatum, Abgeschlossen) VALUES (@Buch, @Buch, @Buchart, @Datum, 0)", oConnection)
-                oCommand.Parameters.AddWithValue("@Buch", "PU10")
-                oCommand.Parameters.AddWithValue("@Buchart", "Pulverbuch 1.0")
-                oCommand.Parameters.AddWithValue("@Datum", New Date(2010, 1, 1))
-                oCommand.ExecuteNonQuery()
-            End Using
-        End Using
+        Exec("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Eroeffnungsdatum, Abgeschlossen) VALUES (@p0, @p0, @p1, @p2, 0)", "PU10", "Pulverbuch 1.0", New Date(2010, 1, 1))
         Dim oBoxes = RunBuch(Of frmPulverbuch)({}, Sub(m) m.BarButtonItemPulverbuchHistorisch.PerformClick(),
             Sub(f)
                 f.lueBuch.EditValue = "PU10"
@@ -104,8 +94,8 @@ Public Class PulverbuchTests
                       "Druckvorschau - rptPulverbuch",
                       "Buchabschluss erfolgreich durchgeführt!: Pulverbuch 'PU10 wurde erfolgreich abgeschlossen!"}, oBoxes)
         Assert.Equal({"1|Eingang|5.0000||", "2|Ausgang|1.0000|Ulm|Hauptstraße 1"},
-                     BuchZeilen("SELECT LfdNr, Buchungsart, Buchungsmenge, Geburtsort, Straße FROM EVBEVIOWaHaPulverbuch WHERE Buch = 'PU10' ORDER BY LfdNr"))
-        Assert.Equal({"True"}, BuchZeilen("SELECT Abgeschlossen FROM EVBEVIOWaHaBuecher WHERE Buch = 'PU10'"))
+                     Zeilen("SELECT LfdNr, Buchungsart, Buchungsmenge, Geburtsort, Straße FROM EVBEVIOWaHaPulverbuch WHERE Buch = 'PU10' ORDER BY LfdNr"))
+        Assert.Equal({"True"}, Zeilen("SELECT Abgeschlossen FROM EVBEVIOWaHaBuecher WHERE Buch = 'PU10'"))
     End Sub
 
 End Class

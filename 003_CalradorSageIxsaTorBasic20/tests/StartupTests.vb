@@ -1,12 +1,10 @@
 <Collection("Program")>
 Public Class StartupTests
 
-    Private Const TrialTitle As String = "Hauptmenü - CALRADOR IxsaTor Basic (30 Tage-Testversion)"
-
     <Fact>
     Public Sub FirstStart_IsTheTrialAndUpdateDatabaseCreatesTheSchema()
         Dim sTitle As String = Nothing
-        Dim oModal As List(Of String) = ProgramFixture.RunMain(Sub(oMain) sTitle = oMain.Text)
+        Dim oModal As List(Of String) = RunMain(Sub(oMain) sTitle = oMain.Text)
 
         Assert.True(oModal.Count = 0, String.Join(vbLf, oModal))
         Assert.Equal(TrialTitle, sTitle)
@@ -21,10 +19,10 @@ Public Class StartupTests
     <Fact>
     Public Sub LicenceActivation_WithoutKeyShowsTheLicenceDialogAndTheTrialGoesOn()
         Dim sTitle As String = Nothing
-        Dim oModal As List(Of String) = ProgramFixture.RunMain(Sub(oMain)
-                                                                   oMain.BarButtonItemLizenzFreischalten.PerformClick()
-                                                                   sTitle = oMain.Text
-                                                               End Sub)
+        Dim oModal As List(Of String) = RunMain(Sub(oMain)
+                                                    oMain.BarButtonItemLizenzFreischalten.PerformClick()
+                                                    sTitle = oMain.Text
+                                                End Sub)
 
         Assert.Equal({"Lizenz freischalten - CALRADOR IxsaTor Basic"}, oModal)
         Assert.Equal(TrialTitle, sTitle)

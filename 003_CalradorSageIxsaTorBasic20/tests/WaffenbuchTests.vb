@@ -1,72 +1,8 @@
-Imports System.Globalization
-
 <Collection("Program")>
 Public Class WaffenbuchTests
 
-    ''' <summary>
-    ''' Starts the program's main window (trial, database update) on a UI thread and runs pAction once it is shown.
-    ''' Dialogs whose type is in poDialogs are answered by their action; every other modal window (message boxes,
-    ''' print previews) is recorded with its text and closed. Returns what was recorded.
-    ''' </summary>
-    Private Shared Function RunInProgram(pAction As Action(Of List(Of String)), Optional poDialogs As Dictionary(Of Type, Action(Of Form)) = Nothing) As List(Of String)
-        Dim oBoxes As New List(Of String)
-        Dim oError As Exception = Nothing
-        Dim oUi As New Thread(
-            Sub()
-                Settings.Default.LICENSE_Datestring = Date.Now.ToString("dd.MM.yyyy")
-                Using oTimer As New Windows.Forms.Timer With {.Interval = 200}
-                    AddHandler oTimer.Tick, Sub()
-                                                Dim oDialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso poDialogs IsNot Nothing AndAlso poDialogs.ContainsKey(f.GetType()))
-                                                If oDialog IsNot Nothing Then poDialogs(oDialog.GetType())(oDialog) Else ProgramFixture.CloseModalWindows(oBoxes)
-                                            End Sub
-                    oTimer.Start()
-                    Dim oMain As New frmMain()
-                    AddHandler oMain.Shown, Sub()
-                                                Try
-                                                    pAction(oBoxes)
-                                                Catch ex As Exception
-                                                    oError = ex
-                                                End Try
-                                                oMain.Close()
-                                            End Sub
-                    Application.Run(oMain)
-                End Using
-            End Sub) With {.CurrentCulture = New CultureInfo("de-DE")}
-        oUi.SetApartmentState(ApartmentState.STA)
-        oUi.Start()
-        Assert.True(oUi.Join(TimeSpan.FromMinutes(3)), "the program did not finish")
-        If oError IsNot Nothing Then Throw New Exception("error on the UI thread", oError)
-        Return oBoxes
-    End Function
-
-    ''' <summary>A weapons book made through the book management, as the user makes one.</summary>
-    Private Shared Sub NeuesWaffenbuch(psBuch As String, pdEroeffnung As Date)
-        Using oFrm As New frmBuchverwaltung()
-            oFrm.Show()
-            Application.DoEvents()
-            oFrm.txtBuch.EditValue = psBuch
-            oFrm.txtBezeichnung.EditValue = "Waffenbuch " & psBuch
-            oFrm.cboBuchart.EditValue = "Waffenbuch"
-            oFrm.dteEroeffnungsdatum.EditValue = pdEroeffnung
-            oFrm.cmdSave.PerformClick()
-            oFrm.Close()
-        End Using
-    End Sub
-
-    ''' <summary>The weapons book as frmMain opens it (F2), on the book psBuch.</summary>
-    Private Shared Function OpenWaffenbuch(psBuch As String) As frmWaffenbuch
-        Dim oFrm As New frmWaffenbuch()
-        oFrm.Show()
-        Application.DoEvents()
-        oFrm.lueBuch.EditValue = psBuch
-        Return oFrm
-    End Function
-
     Private Shared Function Eintraege(psBuch As String) As DataTable
-        Dim oSQLData As New clsSQLData(Settings.Default.IxsatorConnectionString)
-        Dim oTable As DataTable = oSQLData.GetDataTable("SELECT * FROM EVBEVIOWaHaWaffenbuch WHERE Buch = '" & psBuch & "' ORDER BY LfdNr", "Eintraege")
-        oSQLData.CloseDatabaseConnection()
-        Return oTable
+        Return Tabelle("SELECT * FROM EVBEVIOWaHaWaffenbuch WHERE Buch = '" & psBuch & "' ORDER BY LfdNr")
     End Function
 
     <Fact>
@@ -74,7 +10,7 @@ Public Class WaffenbuchTests
         Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
             {GetType(frmAdressauswahl), Sub(f)
                                              Dim oAuswahl = CType(f, frmAdressauswahl)
-                                             oAuswahl.GridView.FocusedRowHandle = 0
+                                             oAuswahl.GridView.FocusedRowHandle = Zeile(oAuswahl.GridView, "Firmenname", "Jagd Huber")
                                              oAuswahl.cmdOK.PerformClick()
                                          End Sub},
             {GetType(frmDatensatzKopieren), Sub(f)
@@ -91,11 +27,10 @@ Public Class WaffenbuchTests
                                                    oUebernahme.cmdOK.PerformClick()
                                                End Sub}}
         Dim sProtokoll As String = Nothing
-        Dim oBoxes = RunInProgram(
-            Sub(oRecorded)
-                NeuesWaffenbuch("WBT1", New Date(2026, 1, 1))
-                NeuesWaffenbuch("WBT2", New Date(2026, 1, 1))
-                oRecorded.Clear()
+        Dim oBoxes = RunMain(
+            Sub(oMain)
+                NeuesBuch("WBT1", "Waffenbuch")
+                NeuesBuch("WBT2", "Waffenbuch")
                 Using oFrm = OpenWaffenbuch("WBT1")
                     ' Receipt from a supplier, whose address is kept in the address register.
                     oFrm.cmdNew.PerformClick()
@@ -140,10 +75,9 @@ Public Class WaffenbuchTests
 
     <Fact>
     Public Sub EntryWithoutName_ShowsTheProgramsMessageAndIsNotSaved()
-        Dim oBoxes = RunInProgram(
-            Sub(oRecorded)
-                NeuesWaffenbuch("WBT3", New Date(2026, 1, 1))
-                oRecorded.Clear()
+        Dim oBoxes = RunMain(
+            Sub(oMain)
+                NeuesBuch("WBT3", "Waffenbuch")
                 Using oFrm = OpenWaffenbuch("WBT3")
                     oFrm.cmdNew.PerformClick()
                     oFrm.txtWaffennummer.EditValue = "X-1"
@@ -157,10 +91,9 @@ Public Class WaffenbuchTests
 
     <Fact>
     Public Sub SaleBeforeTheBooksOpening_IsRefusedAndTheEscortNoteNeedsASaleDate()
-        Dim oBoxes = RunInProgram(
-            Sub(oRecorded)
-                NeuesWaffenbuch("WBT4", New Date(2026, 6, 1))
-                oRecorded.Clear()
+        Dim oBoxes = RunMain(
+            Sub(oMain)
+                NeuesBuch("WBT4", "Waffenbuch", pdEroeffnung:=New Date(2026, 6, 1))
                 Using oFrm = OpenWaffenbuch("WBT4")
                     oFrm.cmdNew.PerformClick()
                     oFrm.txtWaffenbezeichnung.EditValue = "Flinte F"
@@ -181,17 +114,14 @@ Public Class WaffenbuchTests
     <Fact>
     Public Sub LeavingTheWeaponTypeOfAStoredEntry_KeepsItsClassification()
         Dim sAnlage1 As String = Nothing
-        RunInProgram(
-            Sub(oRecorded)
+        RunMain(
+            Sub(oMain)
                 ' Catalogue and matrix: type 1 allows the types of annex 1 "10" and "11", both of category "A".
-                Dim oSQLData As New clsSQLData(Settings.Default.IxsatorConnectionString)
-                oSQLData.Command.CommandText = "INSERT INTO XWaffeKatalog (xw_ShortName, xw_Version, xw_Code, xw_CodeName) VALUES " &
-                    "('waffentypfeingliederung', '1', '1', 'Typ 1'), ('waffentypanlage1', '1', '10', 'Anlage 10'), " &
-                    "('waffentypanlage1', '1', '11', 'Anlage 11'), ('waffenkategorie', '1', 'A', 'Kategorie A'); " &
-                    "INSERT INTO XWaffeMatrix (Id, Kategorie, WaffentypAnlage1, WaffentypFeingliederung, Bezeichnung) VALUES (1, 'A', 10, 1, 'W10'), (2, 'A', 11, 1, 'W11')"
-                oSQLData.Command.ExecuteNonQuery()
-                oSQLData.CloseDatabaseConnection()
-                NeuesWaffenbuch("WBT5", New Date(2026, 1, 1))
+                Exec("INSERT INTO XWaffeKatalog (xw_ShortName, xw_Version, xw_Code, xw_CodeName) VALUES " &
+                     "('waffentypfeingliederung', '1', '1', 'Typ 1'), ('waffentypanlage1', '1', '10', 'Anlage 10'), " &
+                     "('waffentypanlage1', '1', '11', 'Anlage 11'), ('waffenkategorie', '1', 'A', 'Kategorie A'); " &
+                     "INSERT INTO XWaffeMatrix (Id, Kategorie, WaffentypAnlage1, WaffentypFeingliederung, Bezeichnung) VALUES (1, 'A', 10, 1, 'W10'), (2, 'A', 11, 1, 'W11')")
+                NeuesBuch("WBT5", "Waffenbuch")
                 Using oFrm = OpenWaffenbuch("WBT5")
                     oFrm.Activate()
                     oFrm.cmdNew.PerformClick()

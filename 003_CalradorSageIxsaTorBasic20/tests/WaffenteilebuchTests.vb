@@ -1,75 +1,9 @@
-Imports System.Globalization
-Imports System.Reflection
-
 ''' <summary>
 ''' The weapon parts book as frmMain opens it (F5), on parts books made in the book management: parts in and out,
 ''' part selection, installing and taking out (transfer), take-over into another book, closing, and the reports.
 ''' </summary>
 <Collection("Program")>
 Public Class WaffenteilebuchTests
-
-    ''' <summary>
-    ''' Starts frmMain (trial, database update) on a UI thread, makes the parts books psBuecher in the book
-    ''' management, opens the parts book with F5 and runs pAction on it. Dialogs of a type in poDialogs are answered
-    ''' by their action; every other modal window (message boxes, print previews) is recorded with its text and
-    ''' closed, so no question is answered with Yes. Returns what was recorded.
-    ''' </summary>
-    Private Shared Function RunF5(psBuecher As String(), pAction As Action(Of frmWaffenteilebuch), Optional poDialogs As Dictionary(Of Type, Action(Of Form)) = Nothing) As List(Of String)
-        Dim oBoxes As New List(Of String)
-        Dim oSeen As New HashSet(Of Form)
-        Dim oError As Exception = Nothing
-        Dim oUi As New Thread(
-            Sub()
-                Settings.Default.LICENSE_Datestring = Date.Now.ToString("dd.MM.yyyy")
-                Using oTimer As New Windows.Forms.Timer With {.Interval = 200}
-                    AddHandler oTimer.Tick,
-                        Sub()
-                            For Each oForm As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso oSeen.Add(f)).ToList()
-                                If TypeOf oForm Is frmWaffenteilebuch Then
-                                    ' Run from the message loop, not inside this tick, so the timer answers the dialogs it opens.
-                                    oForm.BeginInvoke(Sub()
-                                                          Try
-                                                              pAction(CType(oForm, frmWaffenteilebuch))
-                                                          Catch ex As Exception
-                                                              oError = ex
-                                                          End Try
-                                                          oForm.Close()
-                                                      End Sub)
-                                ElseIf poDialogs IsNot Nothing AndAlso poDialogs.ContainsKey(oForm.GetType()) Then
-                                    poDialogs(oForm.GetType())(oForm)
-                                Else
-                                    Dim oText As FieldInfo = oForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                    oBoxes.Add(oForm.Text & If(oText Is Nothing, String.Empty, ": " & CStr(oText.GetValue(oForm))))
-                                    oForm.Close()
-                                End If
-                            Next
-                        End Sub
-                    oTimer.Start()
-                    Dim oMain As New frmMain()
-                    AddHandler oMain.Shown, Sub()
-                                                For Each sBuch As String In psBuecher
-                                                    Using oBuecher As New frmBuchverwaltung()
-                                                        oBuecher.Show()
-                                                        oBuecher.txtBuch.EditValue = sBuch
-                                                        oBuecher.txtBezeichnung.EditValue = "Teilebuch " & sBuch
-                                                        oBuecher.cboBuchart.EditValue = "Waffenteilebuch"
-                                                        oBuecher.dteEroeffnungsdatum.EditValue = New Date(2026, 1, 1)
-                                                        oBuecher.cmdSave.PerformClick()
-                                                    End Using
-                                                Next
-                                                oBoxes.Clear()
-                                                oMain.cmdTeileverwaltung.PerformClick()
-                                                oMain.Close()
-                                            End Sub
-                    Application.Run(oMain)
-                End Using
-            End Sub) With {.CurrentCulture = New CultureInfo("de-DE")}
-        oUi.SetApartmentState(ApartmentState.STA)
-        oUi.Start()
-        Assert.True(oUi.Join(TimeSpan.FromMinutes(3)), "the program did not finish")
-        If oError IsNot Nothing Then Throw New Exception("error on the UI thread", oError)
-        Return oBoxes
-    End Function
 
     ''' <summary>A part received from a supplier, saved as a new entry of the shown book.</summary>
     Private Shared Sub Eingang(poFrm As frmWaffenteilebuch, psBezeichnung As String, psSeriennummer As String)
@@ -83,19 +17,12 @@ Public Class WaffenteilebuchTests
 
     ''' <summary>Loads the entry with Id pnId, as a click on its row does.</summary>
     Private Shared Sub Zeile(poView As DevExpress.XtraGrid.Views.Grid.GridView, pnId As Integer)
-        Dim nHandle As Integer = 0
-        Do Until CInt(poView.GetDataRow(nHandle)("Id")) = pnId
-            nHandle += 1
-        Loop
-        poView.FocusedRowHandle = nHandle
+        poView.FocusedRowHandle = Programm.Zeile(poView, "Id", pnId)
         Application.DoEvents()
     End Sub
 
     Private Shared Function Teile(psWhere As String) As List(Of String)
-        Dim oSQLData As New clsSQLData(Settings.Default.IxsatorConnectionString)
-        Dim oTable As DataTable = oSQLData.GetDataTable("SELECT WTBuch, Id, WaBuch, LfdNr, Seriennummer FROM EVBEVIOWaHaWTBuch WHERE " & psWhere & " ORDER BY Id", "Teile")
-        oSQLData.CloseDatabaseConnection()
-        Return oTable.AsEnumerable().Select(Function(r) String.Join(" ", r.ItemArray)).ToList()
+        Return Zeilen("SELECT WTBuch, Id, WaBuch, LfdNr, Seriennummer FROM EVBEVIOWaHaWTBuch WHERE " & psWhere & " ORDER BY Id", " ")
     End Function
 
     <Fact>
@@ -119,7 +46,7 @@ Public Class WaffenteilebuchTests
                                                         CType(f, frmWaffenteilebuchabschluss).lueBuch.EditValue = "WTT3"
                                                         CType(f, frmWaffenteilebuchabschluss).cmdOK.PerformClick()
                                                     End Sub}}
-        Dim oBoxes = RunF5({"WTT1", "WTT2", "WTT3"},
+        Dim oBoxes = RunBuch(Of frmWaffenteilebuch)({"WTT1|Waffenteilebuch", "WTT2|Waffenteilebuch", "WTT3|Waffenteilebuch"}, Sub(m) m.cmdTeileverwaltung.PerformClick(),
             Sub(oFrm)
                 oFrm.lueBuch.EditValue = "WTT1"
                 Eingang(oFrm, "Gehäuse", "G-1")
@@ -168,7 +95,7 @@ Public Class WaffenteilebuchTests
 
     <Fact>
     Public Sub EntryWithoutName_OutBeforeOpeningAndClosingInstalledParts_ShowTheProgramsMessages()
-        Dim oBoxes = RunF5({"WTT4"},
+        Dim oBoxes = RunBuch(Of frmWaffenteilebuch)({"WTT4|Waffenteilebuch"}, Sub(m) m.cmdTeileverwaltung.PerformClick(),
             Sub(oFrm)
                 oFrm.lueBuch.EditValue = "WTT4"
                 oFrm.cmdNeu.PerformClick()
