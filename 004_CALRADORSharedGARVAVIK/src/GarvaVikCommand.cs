@@ -117,11 +117,11 @@ namespace CALRADOR.Shared.GARVAVIK
             {
                 // The full exception text, including the stack trace, becomes the message, and the
                 // original is kept as the inner exception.
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -150,11 +150,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -199,11 +199,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -229,11 +229,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -283,11 +283,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -318,11 +318,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 

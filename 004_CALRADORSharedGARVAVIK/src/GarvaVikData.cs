@@ -132,11 +132,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -162,11 +162,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -185,11 +185,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -214,11 +214,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -253,14 +253,14 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -297,14 +297,14 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -334,14 +334,14 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -376,14 +376,14 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -418,14 +418,14 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -480,14 +480,14 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -510,13 +510,13 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Rolls back the session transaction before rethrowing.
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -539,13 +539,13 @@ namespace CALRADOR.Shared.GARVAVIK
             {
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -567,13 +567,13 @@ namespace CALRADOR.Shared.GARVAVIK
             {
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -592,13 +592,13 @@ namespace CALRADOR.Shared.GARVAVIK
             {
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -615,13 +615,13 @@ namespace CALRADOR.Shared.GARVAVIK
             {
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -638,13 +638,13 @@ namespace CALRADOR.Shared.GARVAVIK
             {
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -691,11 +691,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -721,11 +721,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -770,11 +770,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -798,11 +798,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -853,11 +853,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -889,11 +889,11 @@ namespace CALRADOR.Shared.GARVAVIK
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
         
@@ -923,14 +923,14 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -955,14 +955,14 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
                 // Desfaz o executado em caso de erro inesperado.
                 this.Rollback(true);
 
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
             }
         }
 
@@ -987,7 +987,7 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Repassa o erro somente se solicitado.
                 if (withError)
                 {
-                    throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                    throw new GarvaVikException(GarvaVikType.UNDEFINED, ex.ToString(), ex);
                 }
             }
             catch (Exception ex)
@@ -995,7 +995,7 @@ namespace CALRADOR.Shared.GARVAVIK
                 // Repassa o erro somente se solicitado.
                 if (withError)
                 {
-                    throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                    throw new EvbevioAppException(EvbevioAppType.UNDEFINED, ex.ToString(), ex);
                 }
             }
         }

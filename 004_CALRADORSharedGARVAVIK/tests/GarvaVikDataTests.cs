@@ -96,7 +96,7 @@ namespace CALRADOR.Shared.GARVAVIK.Tests
                 db.Open();
                 Insert(db, "lost");
                 var ex = Assert.Throws<GarvaVikException>(() => db.Fill("select * from NoSuchTable" + _table));
-                Assert.Equal(GarvaVikType.General, ex.Type);
+                Assert.Equal(GarvaVikType.UNDEFINED, ex.Type);
                 Assert.IsType<SqlException>(ex.InnerException);
                 db.Close();
             }

@@ -7,5 +7,8 @@ public enum EvbevioAppType
 {
     Error,
     Validation,
-    Compatibility
+    Compatibility,
+    UNDEFINED,
+    Unspecified,
+    GeneralException
 }

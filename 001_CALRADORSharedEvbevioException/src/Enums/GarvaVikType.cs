@@ -8,5 +8,8 @@ public enum GarvaVikType
     General,
     Connection,
     Transaction,
-    Command
+    Command,
+    UNDEFINED,
+    Unspecified,
+    SqlException
 }

@@ -91,10 +91,10 @@ namespace CALRADOR.Shared.GARVAVIK.Services
                     }
                 }
             catch (SqlException ex) {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.SqlException, ex.ToString(), ex);
                 }
             catch (Exception ex) {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.GeneralException, ex.ToString(), ex);
                 }
             }
 
@@ -119,10 +119,10 @@ namespace CALRADOR.Shared.GARVAVIK.Services
                     }
                 }
             catch (SqlException ex) {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.SqlException, ex.ToString(), ex);
                 }
             catch (Exception ex) {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.GeneralException, ex.ToString(), ex);
                 }
             }
 
@@ -148,10 +148,10 @@ namespace CALRADOR.Shared.GARVAVIK.Services
                     }
                 }
             catch (SqlException ex) {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.SqlException, ex.ToString(), ex);
                 }
             catch (Exception ex) {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.GeneralException, ex.ToString(), ex);
                 }
             }
         #endregion 
@@ -182,10 +182,10 @@ namespace CALRADOR.Shared.GARVAVIK.Services
                 return lInstances;
                 }
             catch (SqlException ex) {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.SqlException, ex.ToString(), ex);
                 }
             catch (Exception ex) {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.GeneralException, ex.ToString(), ex);
                 }
             }
 
@@ -210,10 +210,10 @@ namespace CALRADOR.Shared.GARVAVIK.Services
                 return lDatabases;
                 }
             catch (SqlException ex) {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.SqlException, ex.ToString(), ex);
                 }
             catch (Exception ex) {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.GeneralException, ex.ToString(), ex);
                 }
             }
 
@@ -240,10 +240,10 @@ namespace CALRADOR.Shared.GARVAVIK.Services
                 return lDatabases;
                 }
             catch (SqlException ex) {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.SqlException, ex.ToString(), ex);
                 }
             catch (Exception ex) {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.GeneralException, ex.ToString(), ex);
                 }
             }
         #endregion

@@ -121,11 +121,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
             }
             catch (SqlException ex)
             {
-                throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+                throw new GarvaVikException(GarvaVikType.SqlException, ex.ToString(), ex);
             }
             catch (Exception ex)
             {
-                throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+                throw new EvbevioAppException(EvbevioAppType.GeneralException, ex.ToString(), ex);
             }
         }
 

@@ -77,11 +77,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -142,11 +142,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -188,11 +188,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -247,11 +247,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -298,11 +298,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -399,11 +399,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -445,11 +445,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -501,11 +501,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -570,11 +570,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -666,11 +666,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -840,11 +840,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -881,11 +881,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
@@ -928,11 +928,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 			}
 			catch (SqlException ex)
 			{
-				throw new GarvaVikException(GarvaVikType.General, ex.ToString(), ex);
+				throw new GarvaVikException(GarvaVikType.Unspecified, ex.ToString(), ex);
 			}
 			catch (Exception ex)
 			{
-				throw new EvbevioAppException(EvbevioAppType.Error, ex.ToString(), ex);
+				throw new EvbevioAppException(EvbevioAppType.Unspecified, ex.ToString(), ex);
 			}
 		}
 
