@@ -365,8 +365,6 @@ Partial Friend Class frmAdressstamm
                     InitForm()
                 End If
 
-                _bNew = False
-
             Else
                 Throw New SQLConnectionFailedException("Verbindung zur Datenbank gescheitert!")
             End If

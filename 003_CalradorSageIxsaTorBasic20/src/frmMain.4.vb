@@ -80,6 +80,8 @@ Partial Class frmMain
                 strSql = "IF OBJECT_ID('EVBEVIOWaHaPulverbuch20') IS NULL BEGIN " &
                             "UPDATE EVBEVIOWaHaBuecher SET Buchart = 'Pulverbuch 1.0' WHERE Buchart = 'Pulverbuch' " &
                          "END; "
+                SQLData.Command.CommandText = strSql
+                SQLData.Command.ExecuteNonQuery()
                 strSql = "IF OBJECT_ID('EVBEVIOWaHaPulverbuch20') IS NULL BEGIN " &
                             "CREATE TABLE [dbo].[EVBEVIOWaHaPulverbuch20](" &
                               " [Buch] [varchar](20) NOT NULL," &

@@ -247,18 +247,18 @@ Partial Friend Class frmMunitionsbuch
                                 oAdresse.Id = clsAdresspeicherung.GetAdressId(oAdresse.Firmenname, oAdresse.Vorname, oAdresse.Nachname)
                             End If
                             iNewLfdNr = clsAdresspeicherung.GetLfdNrBerechtigung(oWaffe.EWBNummer, oAdresse.Id)
-                            If iNewLfdNr > -1 Then
+                            If iNewLfdNr = 0 Then
                                 bNewLfdNr = True
                                 iNewLfdNr = clsAdresspeicherung.GetNeuLfdNrBerechtigung(oAdresse.Id)
                             End If
                             oWaffe.LfdNr = iNewLfdNr
                             'Berechtigung
-                            If clsAdresspeicherung.SaveBerechtigung(oWaffe, oAdresse.Id, bNewLfdNr) Then
+                            If iNewLfdNr > -1 AndAlso clsAdresspeicherung.SaveBerechtigung(oWaffe, oAdresse.Id, bNewLfdNr) Then
                                 MessageBox.Show("Adresse und Berechtigung wurden gespeichert", "Adresse Speichern", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             End If
+                        Else
+                            MessageBox.Show("Die Adresse wurde gespeichert", "Adresse Speichern", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If
-                    Else
-                        MessageBox.Show("Die Adresse wurde gespeichert", "Adresse Speichern", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 End If
             End If

@@ -26,6 +26,9 @@ Public Class AdressenTests
                                           oFrm.txtOrt.Text = "Linz"
                                           oFrm.lueNWRStaatCode.EditValue = "151"
                                           oFrm.cmdSpeichern.PerformClick()
+                                          ' The emptied form takes a second new address.
+                                          oFrm.txtNachname.Text = "Moser"
+                                          oFrm.cmdSpeichern.PerformClick()
                                           ' The stored address is loaded again and gets two permits.
                                           oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Firmenname", "Gruber Jagdwaffen")
                                           oFrm.TabbedControlGroup1.SelectedTabPage = oFrm.tabWaffenberechtigungen
@@ -72,13 +75,14 @@ Public Class AdressenTests
             End Sub, oDialogs)
 
         Assert.Empty(oBoxes)
+        Assert.Equal({"Moser"}, Zeilen("SELECT Nachname FROM EVBEVIOWaHaAdressstamm WHERE Nachname = 'Moser'"))
         Assert.Equal({"Bayern|Landratsamt Passau|94032|Passau"}, Zeilen("SELECT Bundesland, Bezeichnung, PLZ, Ort FROM EVBEVIOWaHaBehoerdenstamm WHERE Ort = 'Passau'"))
         Assert.Equal({"1|WBK gelb|12/24", "2|WBK grün|77/25"}, Zeilen("SELECT b.LfdNr, b.EWB, b.EWBNummer FROM EVBEVIOWaHaBerechtigungen b JOIN EVBEVIOWaHaAdressstamm a ON a.ID = b.AdressId WHERE a.Firmenname = 'Gruber Jagdwaffen' ORDER BY b.LfdNr"))
         Assert.Equal({"Landratsamt Passau", "Gruber Jagdwaffen", "151", "WBK grün", "77/25", "01.02.2025"}, oGewaehlt)
     End Sub
 
     <Fact>
-    Public Sub AddressOfTheAmmunitionBook_IsStoredOnceWithANumberedPermitPerSave()
+    Public Sub AddressOfTheAmmunitionBook_IsStoredOnceWithANumberedPermitPerPermitNumber()
         Dim oGewaehlt As New List(Of String)
         Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
             {GetType(frmAdressauswahl), Sub(f)
@@ -101,10 +105,14 @@ Public Class AdressenTests
                 oFrm.txtNachname.Text = "Tell"
                 oFrm.txtOrt.Text = "Altdorf"
                 oFrm.txtEWB.Text = "Munitionserwerbsschein"
-                For Each sNummer As String In {"M-1", "M-2"}
+                For Each sNummer As String In {"M-1", "M-2", "M-2"}
                     oFrm.txtEWB_Nummer.Text = sNummer
                     oFrm.cmdAdresseSpeichern.PerformClick()
                 Next
+                ' A birth date that the database cannot hold: only the error of the address save is shown.
+                oFrm.dteGeburtsdatum.EditValue = New Date(1500, 1, 1)
+                oFrm.cmdAdresseSpeichern.PerformClick()
+                oFrm.dteGeburtsdatum.EditValue = Nothing
                 ' A new entry takes the address and its first permit from the register.
                 oFrm.cmdNew.PerformClick()
                 oFrm.TabbedGroupMunitionsbuch.SelectedTabPage = oFrm.tabBuchungsdaten
@@ -112,7 +120,8 @@ Public Class AdressenTests
                 oGewaehlt.AddRange({oFrm.txtNachname.Text, oFrm.txtOrt.Text, oFrm.txtEWB.Text, oFrm.txtEWB_Nummer.Text})
             End Sub, oDialogs)
 
-        Assert.Equal({"Adresse Speichern: Adresse und Berechtigung wurden gespeichert", "Adresse Speichern: Adresse und Berechtigung wurden gespeichert"}, oBoxes)
+        Assert.Equal(Enumerable.Repeat("Adresse Speichern: Adresse und Berechtigung wurden gespeichert", 3), oBoxes.Take(3))
+        Assert.StartsWith("Fehler: Fehler in clsAdresspeicherung.SaveAdresse(): ", oBoxes.Skip(3).Single())
         Assert.Equal({"1|Munitionserwerbsschein|M-1", "2|Munitionserwerbsschein|M-2"}, Zeilen("SELECT b.LfdNr, b.EWB, b.EWBNummer FROM EVBEVIOWaHaBerechtigungen b JOIN EVBEVIOWaHaAdressstamm a ON a.ID = b.AdressId WHERE a.Nachname = 'Tell' ORDER BY b.LfdNr"))
         Assert.Equal({"Tell", "Altdorf", "Munitionserwerbsschein", "M-1"}, oGewaehlt)
     End Sub

@@ -44,4 +44,22 @@ Public Class DatenbankTests
         Assert.DoesNotContain(oAdapter.GetData(), Function(r) r.Buch = "DB1")
     End Sub
 
+    <Fact>
+    Public Sub Start_OnADatabaseFromBeforePulverbuch20_ListsTheOldPowderBookWithItsEntriesUnderPulverbuch10()
+        ' A powder book with an entry from before version 2.0, and no EVBEVIOWaHaPulverbuch20 table.
+        Exec("IF OBJECT_ID('EVBEVIOWaHaPulverbuch20') IS NOT NULL BEGIN DROP TABLE EVBEVIOWaHaPulverbuch20 END;")
+        Exec("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Eroeffnungsdatum, Abgeschlossen) VALUES (@p0, @p0, 'Pulverbuch', @p1, 0)", "DB10", New Date(2010, 1, 1))
+        Exec("INSERT INTO EVBEVIOWaHaPulverbuch (Buch, LfdNr, Pulverbezeichnung, Buchungsart, Buchungsmenge, Buchungsdatum, ErstelltAm, GeaendertAm) VALUES (@p0, 1, 'Rottweil P805', 'Eingang', 5, @p1, @p1, @p1)", "DB10", New Date(2010, 2, 1))
+        Dim oBuecher As List(Of String) = Nothing, nEintraege As Integer
+        RunBuch(Of frmPulverbuch)({}, Sub(m) m.BarButtonItemPulverbuchHistorisch.PerformClick(),
+            Sub(f)
+                oBuecher = CType(f.lueBuch.Properties.DataSource, DataTable).AsEnumerable().Select(Function(r) CStr(r("Buch"))).ToList()
+                f.lueBuch.EditValue = "DB10"
+                nEintraege = CType(f.GridControl.DataSource, DataTable).Rows.Count
+            End Sub)
+
+        Assert.Contains("DB10", oBuecher)
+        Assert.Equal(1, nEintraege)
+    End Sub
+
 End Class
