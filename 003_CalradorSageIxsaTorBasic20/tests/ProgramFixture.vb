@@ -20,10 +20,15 @@ Public Class ProgramFixture
             Settings.Default(oProperty.Name) = New SettingsPropertyValue(oProperty).PropertyValue
         Next
 
-        ' The program reads its state codes beside the running executable, which here is the SDK's test host.
+        ' The program reads its state codes and import templates beside the running executable, which here is the SDK's
+        ' test host.
         Dim sStaatCodes As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "StaatCodes")
         Directory.CreateDirectory(sStaatCodes)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "StaatCodes", "Tabelle_Staat.xml"), Path.Combine(sStaatCodes, "Tabelle_Staat.xml"), True)
+        Dim sVorlagen As String = Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "Vorlagen")).FullName
+        For Each sVorlage As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Vorlagen"))
+            File.Copy(sVorlage, Path.Combine(sVorlagen, Path.GetFileName(sVorlage)), True)
+        Next
 
         ' Mono's settings read the test host's config, not this assembly's copy of App.config: take them from here.
         Dim oConfig As SettingElementCollection = CType(ConfigurationManager.GetSection("applicationSettings/" & GetType(Settings).FullName), ClientSettingsSection).Settings
