@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports <xmlns="http://schemas.openxmlformats.org/spreadsheetml/2006/main">
 
 ''' <summary>
-''' "Vorlage speichern" in the import window as each book's "Import aus Datei" opens it: the blank template of the
-''' book type is written to the chosen file, one worksheet whose first row names the columns the import reads.
+''' "Vorlage speichern" in the import window as each book's "Import aus Datei" opens it: the template of the book
+''' type is written to the chosen file, one worksheet whose first row names the columns the import reads, then two example rows.
 ''' </summary>
 <Collection("Program")>
 Public Class SchnittstellenimportTests
@@ -25,8 +25,11 @@ Public Class SchnittstellenimportTests
                 Dim fXml = Function(psTeil As String) XDocument.Load(oZip(psTeil).OpenReader())
                 Assert.Single(fXml("xl/workbook.xml")...<sheet>)
                 Dim oTexte As List(Of String) = fXml("xl/sharedStrings.xml")...<si>.Select(Function(s) s.Value).ToList()
-                Dim oZeile As XElement = Assert.Single(fXml("xl/worksheets/sheet1.xml")...<row>)
-                Assert.Equal(oSpalten, oZeile.<c>.Select(Function(c) oTexte(CInt(c.Value))))
+                Dim oZeilen As List(Of XElement) = fXml("xl/worksheets/sheet1.xml")...<row>.ToList()
+                Assert.Equal(oSpalten, oZeilen(0).<c>.Select(Function(c) oTexte(CInt(c.Value))))
+                ' The two example rows that the import skips while "Importdatei enthält die Beispielzeilen" is ticked.
+                Assert.Equal({"2", "3"}, oZeilen.Skip(1).Select(Function(z) z.@r))
+                Assert.All(oZeilen.Skip(1), Sub(z) Assert.NotEmpty(oTexte(CInt(z.<c>.Single(Function(c) c.@r = "A" & z.@r).Value))))
             End Using
         Next
     End Sub
