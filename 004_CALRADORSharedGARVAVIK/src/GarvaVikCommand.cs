@@ -103,13 +103,18 @@ namespace CALRADOR.Shared.GARVAVIK
                             }
                         }
 
-                        int affectedRows = command.ExecuteNonQuery();
+                        try
+                        {
+                            int affectedRows = command.ExecuteNonQuery();
 
-                        // Detaches the caller's parameters so the same SqlParameter objects can be
-                        // added to a later command.
-                        command.Parameters.Clear();
-
-                        return affectedRows;
+                            return affectedRows;
+                        }
+                        finally
+                        {
+                            // Detaches the caller's parameters so the same SqlParameter objects can be
+                            // added to a later command.
+                            command.Parameters.Clear();
+                        }
                     }
                 }
             }
@@ -186,14 +191,19 @@ namespace CALRADOR.Shared.GARVAVIK
                             }
                         }
 
-                        // Returns the first column of the first row. This is null when there are
-                        // no rows, and DBNull.Value when the value is SQL NULL.
-                        object affectedRows = command.ExecuteScalar();
+                        try
+                        {
+                            // Returns the first column of the first row. This is null when there are
+                            // no rows, and DBNull.Value when the value is SQL NULL.
+                            object affectedRows = command.ExecuteScalar();
 
-                        // Detaches the caller's parameters so they can be reused elsewhere.
-                        command.Parameters.Clear();
-
-                        return affectedRows;
+                            return affectedRows;
+                        }
+                        finally
+                        {
+                            // Detaches the caller's parameters so they can be reused elsewhere.
+                            command.Parameters.Clear();
+                        }
                     }
                 }
             }
@@ -268,12 +278,17 @@ namespace CALRADOR.Shared.GARVAVIK
                         {
                             using (var dt = new DataTable())
                             {
-                                // An empty result still yields a table with its columns and zero
-                                // rows.
-                                sqlda.Fill(dt);
-
-                                // Detaches the caller's parameters after the fill.
-                                command.Parameters.Clear();
+                                try
+                                {
+                                    // An empty result still yields a table with its columns and zero
+                                    // rows.
+                                    sqlda.Fill(dt);
+                                }
+                                finally
+                                {
+                                    // Detaches the caller's parameters after the fill.
+                                    command.Parameters.Clear();
+                                }
 
                                 return dt;
                             }
