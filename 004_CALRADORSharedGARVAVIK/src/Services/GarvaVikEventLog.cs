@@ -184,11 +184,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
             {
             bool isWrite = true;
 
-            // A missing priority is replaced by 1 and stored. Later calls and the property then
-            // report 1, not null.
+            // A missing priority is replaced by 3 and stored. Later calls and the property then
+            // report 3, not null.
             if (EventLogPriority == null)
                 {
-                EventLogPriority = 1;
+                EventLogPriority = 3;
                 }
             
             // Logging von Read
