@@ -785,10 +785,9 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 				{
 					Type propType = Nullable.GetUnderlyingType(prop.PropertyType) ?? prop.PropertyType;
 					object rowValue = row[fieldname];
-					// Null and DBNull are passed on as DBNull.Value. SetValue then fails for most
-					// property types, and the failure is swallowed, so the property keeps its old
-					// value.
-					datarowValue = (rowValue == null || rowValue.Equals(DBNull.Value) ? DBNull.Value : Convert.ChangeType(rowValue, propType));
+					// Null and DBNull are passed on as null, which clears nullable and reference
+					// properties.
+					datarowValue = (rowValue == null || rowValue.Equals(DBNull.Value) ? null : Convert.ChangeType(rowValue, propType));
 				}
 
 				// The property is looked up again here. If it does not exist, the call throws and
