@@ -681,12 +681,17 @@ namespace CALRADOR.Shared.GARVAVIK
                         }
                     }
                     
-                    int affectedRows = command.ExecuteNonQuery();
+                    try
+                    {
+                        int affectedRows = command.ExecuteNonQuery();
 
-                    // Detaches the caller's parameters so they can be reused in another command.
-                    command.Parameters.Clear();
-
-                    return affectedRows;
+                        return affectedRows;
+                    }
+                    finally
+                    {
+                        // Detaches the caller's parameters so they can be reused in another command.
+                        command.Parameters.Clear();
+                    }
                 }
             }
             catch (SqlException ex)
@@ -760,12 +765,17 @@ namespace CALRADOR.Shared.GARVAVIK
                         }
                     }
 
-                    // null for no rows, DBNull.Value for a SQL NULL.
-                    object affectedRows = command.ExecuteScalar();
+                    try
+                    {
+                        // null for no rows, DBNull.Value for a SQL NULL.
+                        object affectedRows = command.ExecuteScalar();
 
-                    command.Parameters.Clear();
-
-                    return affectedRows;
+                        return affectedRows;
+                    }
+                    finally
+                    {
+                        command.Parameters.Clear();
+                    }
                 }
             }
             catch (SqlException ex)
@@ -841,10 +851,15 @@ namespace CALRADOR.Shared.GARVAVIK
                     {
                         using (var dt = new DataTable())
                         {
-                            // Runs on the open session connection, which Fill leaves open.
-                            sqlda.Fill(dt);
-
-                            command.Parameters.Clear();
+                            try
+                            {
+                                // Runs on the open session connection, which Fill leaves open.
+                                sqlda.Fill(dt);
+                            }
+                            finally
+                            {
+                                command.Parameters.Clear();
+                            }
 
                             return dt;
                         }
