@@ -104,6 +104,24 @@ namespace CALRADOR.Shared.GARVAVIK.Tests
         }
 
         [Fact]
+        public void FailedCommand_LeavesTheParameterListFreeForARetry()
+        {
+            var parameters = new List<SqlParameter> { new SqlParameter("@name", "retried") };
+            using (var cmd = new GarvaVikCommand(SqlStandIn.ConnectionString))
+            {
+                Assert.Throws<GarvaVikException>(() => cmd.ExecuteNonQuery("INSERT INTO NoSuchTable" + _table + " (name) VALUES (@name)", parameters));
+                Assert.Equal(1, cmd.ExecuteNonQuery("INSERT INTO " + _table + " (name) VALUES (@name)", parameters));
+            }
+            using (var db = new GarvaVikData(SqlStandIn.ConnectionString))
+            {
+                db.Open(false, false);
+                Assert.Throws<GarvaVikException>(() => db.ExecuteScalar("SELECT COUNT(*) FROM NoSuchTable" + _table + " WHERE name = @name", parameters));
+                Assert.Equal(1, Convert.ToInt32(db.ExecuteScalar("SELECT COUNT(*) FROM " + _table + " WHERE name = @name", parameters)));
+                db.Close();
+            }
+        }
+
+        [Fact]
         public void Constructor_TagsAppNameAndRefusesAnUnreachableServer()
         {
             var builder = new SqlConnectionStringBuilder(SqlStandIn.ConnectionString) { ApplicationName = "Fremd" };
