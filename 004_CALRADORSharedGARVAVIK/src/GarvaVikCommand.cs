@@ -195,9 +195,7 @@ namespace CALRADOR.Shared.GARVAVIK
                         {
                             // Returns the first column of the first row. This is null when there are
                             // no rows, and DBNull.Value when the value is SQL NULL.
-                            object affectedRows = command.ExecuteScalar();
-
-                            return affectedRows;
+                            return command.ExecuteScalar();
                         }
                         finally
                         {

@@ -768,9 +768,7 @@ namespace CALRADOR.Shared.GARVAVIK
                     try
                     {
                         // null for no rows, DBNull.Value for a SQL NULL.
-                        object affectedRows = command.ExecuteScalar();
-
-                        return affectedRows;
+                        return command.ExecuteScalar();
                     }
                     finally
                     {
