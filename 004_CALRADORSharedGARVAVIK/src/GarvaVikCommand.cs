@@ -105,9 +105,7 @@ namespace CALRADOR.Shared.GARVAVIK
 
                         try
                         {
-                            int affectedRows = command.ExecuteNonQuery();
-
-                            return affectedRows;
+                            return command.ExecuteNonQuery();
                         }
                         finally
                         {

@@ -683,9 +683,7 @@ namespace CALRADOR.Shared.GARVAVIK
                     
                     try
                     {
-                        int affectedRows = command.ExecuteNonQuery();
-
-                        return affectedRows;
+                        return command.ExecuteNonQuery();
                     }
                     finally
                     {
