@@ -19,20 +19,20 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 		{
 			// The entry assembly is null when hosted without a managed entry point. The calling
 			// assembly is used instead, to name the application in the connection string.
-			var mainAssemblybuild = System.Reflection.Assembly.GetEntryAssembly() ?? System.Reflection.Assembly.GetCallingAssembly();
-			ConnectionString = GarvaVikInternal.AddAppName(mainAssemblybuild, connectionstring);
+			var entryAssembly = System.Reflection.Assembly.GetEntryAssembly() ?? System.Reflection.Assembly.GetCallingAssembly();
+			ConnectionString = GarvaVikInternal.AddAppName(entryAssembly, connectionstring);
 		}
 
 		public GarvaVikHelpers(string server, string database, int? pool = null)
 		{
-			var mainAssemblybuild = System.Reflection.Assembly.GetEntryAssembly() ?? System.Reflection.Assembly.GetCallingAssembly();
-			ConnectionString = GarvaVikInternal.BuildWindowsString(mainAssemblybuild, server, database, pool);
+			var entryAssembly = System.Reflection.Assembly.GetEntryAssembly() ?? System.Reflection.Assembly.GetCallingAssembly();
+			ConnectionString = GarvaVikInternal.BuildWindowsString(entryAssembly, server, database, pool);
 		}
 
 		public GarvaVikHelpers(string server, string database, string user, string password, int? pool = null)
 		{
-			var mainAssemblybuild = System.Reflection.Assembly.GetEntryAssembly() ?? System.Reflection.Assembly.GetCallingAssembly();
-			ConnectionString = GarvaVikInternal.BuildServerString(mainAssemblybuild, server, database, user, password, pool);
+			var entryAssembly = System.Reflection.Assembly.GetEntryAssembly() ?? System.Reflection.Assembly.GetCallingAssembly();
+			ConnectionString = GarvaVikInternal.BuildServerString(entryAssembly, server, database, user, password, pool);
 		}
 
 		/// <summary>
