@@ -285,9 +285,7 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 								{
 									// Only the first matching column is used. A table name that
 									// exists in several schemas can give any one of them.
-									GarvaVikFieldInfo info = BuildFieldInfo(dt.Rows[0]);
-
-									return info;
+									return BuildFieldInfo(dt.Rows[0]);
 								}
 							}
 						}
