@@ -201,8 +201,8 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 
                 // Connects to master because it exists on every instance. The result includes the
                 // system databases.
-                using (GarvaVikCommand evbevioTry = new GarvaVikCommand(server, "master")) {
-                    foreach (DataRow dr in evbevioTry.ExecuteDataTable("select name from sys.databases", null, System.Data.CommandType.Text).Rows) {
+                using (GarvaVikCommand dbCmd = new GarvaVikCommand(server, "master")) {
+                    foreach (DataRow dr in dbCmd.ExecuteDataTable("select name from sys.databases", null, System.Data.CommandType.Text).Rows) {
                         lDatabases.Add(dr[0].ToString());
                         }
                     }
@@ -231,8 +231,8 @@ namespace CALRADOR.Shared.GARVAVIK.Services
 
                 // Same query as the integrated-security overload, but it signs in with SQL Server
                 // credentials.
-                using (GarvaVikCommand evbevioTry = new GarvaVikCommand(server, "master", user, password)) {
-                    foreach (DataRow dr in evbevioTry.ExecuteDataTable("select name from sys.databases", null, System.Data.CommandType.Text).Rows) {
+                using (GarvaVikCommand dbCmd = new GarvaVikCommand(server, "master", user, password)) {
+                    foreach (DataRow dr in dbCmd.ExecuteDataTable("select name from sys.databases", null, System.Data.CommandType.Text).Rows) {
                         lDatabases.Add(dr[0].ToString());
                         }
                     }
