@@ -150,27 +150,27 @@ namespace CALRADOR.Shared.GARVAVIK.Services
             string methodName = eMethod.Name;
 
             // "Class.Methode(Parameter) - Fehler: Message"
-            string typ = "";
+            string text = "";
             if (!string.IsNullOrWhiteSpace(className) || !string.IsNullOrWhiteSpace(methodName))
             {
                 if (!string.IsNullOrWhiteSpace(className))
                 {
-                    typ += className;
+                    text += className;
                     if (!string.IsNullOrWhiteSpace(methodName))
-                        typ += ".";
+                        text += ".";
                 }
                 if (!string.IsNullOrWhiteSpace(methodName))
                 {
-                    typ += methodName + "(";
+                    text += methodName + "(";
                     if (!string.IsNullOrWhiteSpace(ds))
-                        typ += ds;
-                    typ += ") - ";
+                        text += ds;
+                    text += ") - ";
                 }
             }
-            typ += "Fehler: " + ex.Message;
+            text += "Fehler: " + ex.Message;
 
             // Errors always go through the filtered overload as EvbevioEventLogType.Error.
-            return WriteEventLog(EvbevioEventLogType.Error, username, typ);
+            return WriteEventLog(EvbevioEventLogType.Error, username, text);
         }
 
         /// <summary>
