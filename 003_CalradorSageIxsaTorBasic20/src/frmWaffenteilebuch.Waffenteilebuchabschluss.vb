@@ -108,19 +108,19 @@ Partial Public Class frmWaffenteilebuch
     Private Function Waffenteilebuchabschluss() As Boolean
 
         Try
-            Dim sDa As String = sConvertToString(lueBuch.EditValue)
+            Dim sAltesBuch As String = sConvertToString(lueBuch.EditValue)
             Dim sNeuesBuch As String = String.Empty
             Dim oFrmWaffenteilebuchabschluss As New frmWaffenteilebuchabschluss()
 
 
-            If sDa = "Eingebaut" Then
+            If sAltesBuch = "Eingebaut" Then
                 MessageBox.Show("Das Waffenteilebuch der eingebauten Waffenteile darf nicht abgeschlossen werden!", "Gesperrtes Waffenteilebuch!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
-                sNeuesBuch = oFrmWaffenteilebuchabschluss.Waffenteilebuchabschluss(sDa)
+                sNeuesBuch = oFrmWaffenteilebuchabschluss.Waffenteilebuchabschluss(sAltesBuch)
                 If (oFrmWaffenteilebuchabschluss.DialogResult = Windows.Forms.DialogResult.OK) Then
                     If sNeuesBuch <> String.Empty Then
-                        If (WTBuchuebernahme(sDa, sNeuesBuch)) Then
-                            MessageBox.Show("Waffenteilebuch '" & sDa & "' wurde erfolgreich " _
+                        If (WTBuchuebernahme(sAltesBuch, sNeuesBuch)) Then
+                            MessageBox.Show("Waffenteilebuch '" & sAltesBuch & "' wurde erfolgreich " _
                                                 & "in Waffenbuch '" & sNeuesBuch _
                                                 & "' übernommen!", "Übernahme erfolgreich durchgeführt!",
                                                 MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -414,14 +414,14 @@ Partial Public Class frmWaffenteilebuch
 
         Try
 
-            Dim sDa As String = sConvertToString(lueBuch.EditValue)
+            Dim sAltesBuch As String = sConvertToString(lueBuch.EditValue)
             Dim sNeuesBuch As String = String.Empty
             Dim oFrmWaffenteilebuchuebernahme As New frmWaffenteilebuchuebernahme()
 
-            sNeuesBuch = oFrmWaffenteilebuchuebernahme.Waffenteilebuchuebernahme(sDa)
+            sNeuesBuch = oFrmWaffenteilebuchuebernahme.Waffenteilebuchuebernahme(sAltesBuch)
             If (oFrmWaffenteilebuchuebernahme.DialogResult = Windows.Forms.DialogResult.OK) Then
                 If sNeuesBuch <> String.Empty Then
-                    If EinzelWaffenteilebuchuebernahme(sDa, sNeuesBuch) Then
+                    If EinzelWaffenteilebuchuebernahme(sAltesBuch, sNeuesBuch) Then
                         MessageBox.Show("Das Waffenteil wurde erfolgreich " _
                                             & "in Waffenteilebuch '" & sNeuesBuch _
                                             & "' übernommen!", "Übernahme erfolgreich durchgeführt!",
