@@ -6,7 +6,6 @@ Partial Friend Class frmWaffenbuch
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "NWR"
-    'Siehe Anforderung #4316
     Private Function NWRErstelleUmbauMeldung() As Boolean
         ' Reports a conversion of the focused weapon-book entry in three steps: report type and
         ' date, conversion data, then sending. On success it writes the returned weapon data back
@@ -194,7 +193,6 @@ Partial Friend Class frmWaffenbuch
         End Try
     End Function
 
-    'Siehe Anforderung #4316
     Private Function NWRErstelleKorrekturMeldung() As Boolean
         ' Same flow as the conversion report, except that the dialog's correction is sent
         ' unchanged. The returned weapon data is written back by the same rules.
