@@ -311,7 +311,7 @@ Partial Friend Class frmWaffenbuch
         Try
             Dim sEingebaut As String = "Eingebaut"
             Dim sWTBuchName As String = String.Empty
-            Dim nLfdNr As Integer = 0
+            Dim nNeueWTId As Integer = 0
 
             Dim oFrm As New frmWaffenteiltransfer
 
@@ -326,9 +326,9 @@ Partial Friend Class frmWaffenbuch
                         Dim nWTId As Integer = cBasics.nConvertToInteger(_oRowWT("Id"))
                         ' The highest Id in the target book is taken as the entry just created by
                         ' the transfer. This holds only if no other entry is added there in
-                        ' between. Despite its name, nLfdNr holds that Id and is what gets
+                        ' between. nNeueWTId holds that Id and is what gets
                         ' reported.
-                        nLfdNr = SQLData.GetIntFromDB("EVBEVIOWaHaWTBuch", "ISNULL(MAX(Id),0)", "WTBuch = '" & Replace(sWTBuchName, "'", "''") & "'")
+                        nNeueWTId = SQLData.GetIntFromDB("EVBEVIOWaHaWTBuch", "ISNULL(MAX(Id),0)", "WTBuch = '" & Replace(sWTBuchName, "'", "''") & "'")
 
                         If bSQLConnect() Then
                             ' Unlinks the original entry from the weapon by clearing WaBuch and
@@ -343,9 +343,9 @@ Partial Friend Class frmWaffenbuch
                         MessageBox.Show("Fehler beim Ausbau des Waffenteils!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
 
-                    ' The question is also asked after a failed transfer. nLfdNr is then still 0.
+                    ' The question is also asked after a failed transfer. nNeueWTId is then still 0.
                     If MessageBox.Show("Möchten Sie die Waffenteilentnahme gleich an das NWR melden?", "Waffenteil entfernen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                        NWRErstelleMeldung("Entnahme", False, New Integer() {nLfdNr}, sWTBuchName)
+                        NWRErstelleMeldung("Entnahme", False, New Integer() {nNeueWTId}, sWTBuchName)
                     End If
                 Else
                     MessageBox.Show("Kein gültiges Waffenteilebuch zur Übernahme ausgewählt!", "Ungültige Auswahl/Eingabe!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -370,7 +370,7 @@ Partial Friend Class frmWaffenbuch
         Try
             Dim oFrm As New frmWaffenteilauswahl
             Dim currentWaffenteil As clsWaffenteil = Nothing
-            Dim nLfdNr As Integer = 0
+            Dim nNeueWTId As Integer = 0
 
             currentWaffenteil = oFrm.Waffenteilauswahl()
 
@@ -382,11 +382,11 @@ Partial Friend Class frmWaffenbuch
                         If bSQLConnect() Then
                             ' The highest Id in "Eingebaut" is taken as the entry just created by
                             ' the transfer.
-                            nLfdNr = SQLData.GetIntFromDB("EVBEVIOWaHaWTBuch", "ISNULL(MAX(Id),0)", "WTBuch = 'Eingebaut'")
+                            nNeueWTId = SQLData.GetIntFromDB("EVBEVIOWaHaWTBuch", "ISNULL(MAX(Id),0)", "WTBuch = 'Eingebaut'")
 
                             ' Links that entry to the current book and weapon. The WTBuch
                             ' condition keeps the update from touching entries in other books.
-                            Dim sSql As String = "UPDATE EVBEVIOWaHaWTBuch SET WaBuch = '" & Replace(sConvertToString(lueBuch.EditValue), "'", "''") & "', LfdNr = '" & Replace(sConvertToString(_oRow("LfdNr")), "'", "''") & "' WHERE Id = " & nLfdNr & " AND WTBuch = 'Eingebaut'"
+                            Dim sSql As String = "UPDATE EVBEVIOWaHaWTBuch SET WaBuch = '" & Replace(sConvertToString(lueBuch.EditValue), "'", "''") & "', LfdNr = '" & Replace(sConvertToString(_oRow("LfdNr")), "'", "''") & "' WHERE Id = " & nNeueWTId & " AND WTBuch = 'Eingebaut'"
                             SQLData.Command.CommandText = sSql
                             SQLData.Command.ExecuteNonQuery()
                         Else
@@ -402,11 +402,11 @@ Partial Friend Class frmWaffenbuch
                     ' one is offered as a late registration.
                     If currentWaffenteil.NWRWaffenteilID <> String.Empty Then
                         If MessageBox.Show("Möchten Sie den Waffenteileinbau gleich an das NWR melden?", "Waffenteil hinzufügen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                            NWRErstelleMeldung("Hinzufügen eines Waffenteils", False, New Integer() {nLfdNr}, "Eingebaut")
+                            NWRErstelleMeldung("Hinzufügen eines Waffenteils", False, New Integer() {nNeueWTId}, "Eingebaut")
                         End If
                     Else
                         If MessageBox.Show("Sie haben ein unregistriertes Waffenteil eingebaut. Möchten Sie dies nachmelden?", "Waffenteil nachmelden", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                            NWRErstelleMeldung("Nachmeldung eines Waffenteils", False, New Integer() {nLfdNr}, "Eingebaut")
+                            NWRErstelleMeldung("Nachmeldung eines Waffenteils", False, New Integer() {nNeueWTId}, "Eingebaut")
                         End If
                     End If
 
