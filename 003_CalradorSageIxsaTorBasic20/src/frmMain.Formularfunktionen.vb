@@ -91,7 +91,7 @@ Partial Friend Class frmMain
 
             ' A non-empty Grundlagen value 24 puts a password prompt in front of the form; if the
             ' prompt is not confirmed, nothing opens.
-            If clsEVBEVIOGrundlagen.GetGrundlagen(24) <> String.Empty Then
+            If clsEVBEVIOGrundlagen.GetGrundlagen(EvbevioBaGrundlagen.Passwort) <> String.Empty Then
                 Dim oFrmPassword As New frmPasswortEingabe
                 If oFrmPassword.ShowDialog() = DialogResult.OK Then
                     oFrm = New frmBuchverwaltung
@@ -121,7 +121,7 @@ Partial Friend Class frmMain
             Dim oFrm As frmWaffenbuch
 
             ' Same password rule as in OpenBuchverwaltung.
-            If clsEVBEVIOGrundlagen.GetGrundlagen(24) <> String.Empty Then
+            If clsEVBEVIOGrundlagen.GetGrundlagen(EvbevioBaGrundlagen.Passwort) <> String.Empty Then
                 Dim oFrmPassword As New frmPasswortEingabe
                 If oFrmPassword.ShowDialog() = DialogResult.OK Then
                     oFrm = New frmWaffenbuch
@@ -150,7 +150,7 @@ Partial Friend Class frmMain
             Dim oFrm As frmMunitionsbuch
 
             ' Same password rule as in OpenBuchverwaltung.
-            If clsEVBEVIOGrundlagen.GetGrundlagen(24) <> String.Empty Then
+            If clsEVBEVIOGrundlagen.GetGrundlagen(EvbevioBaGrundlagen.Passwort) <> String.Empty Then
                 Dim oFrmPassword As New frmPasswortEingabe
                 If oFrmPassword.ShowDialog() = DialogResult.OK Then
                     oFrm = New frmMunitionsbuch
@@ -199,7 +199,7 @@ Partial Friend Class frmMain
 
             Dim oFrm As frmPulverbuch20
             ' Same password rule as in OpenBuchverwaltung.
-            If clsEVBEVIOGrundlagen.GetGrundlagen(24) <> String.Empty Then
+            If clsEVBEVIOGrundlagen.GetGrundlagen(EvbevioBaGrundlagen.Passwort) <> String.Empty Then
                 Dim oFrmPassword As New frmPasswortEingabe
                 If oFrmPassword.ShowDialog() = DialogResult.OK Then
                     oFrm = New frmPulverbuch20
