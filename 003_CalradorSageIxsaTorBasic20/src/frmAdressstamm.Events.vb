@@ -156,11 +156,11 @@ Partial Friend Class frmAdressstamm
         Try
             ' Both layout files are optional. A missing file keeps the designer layout. The file
             ' names must match those in SaveGridLayout.
-            If IO.File.Exists(My.Application.Info.DirectoryPath & "\frmAdressstamm_GridLayout.dat") Then
-                GridView.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmAdressstamm_GridLayout.dat")
+            If IO.File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE) Then
+                GridView.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
             End If
-            If IO.File.Exists(My.Application.Info.DirectoryPath & "\frmAdressstammSub_GridLayout.dat") Then
-                GridViewWBK.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmAdressstammSub_GridLayout.dat")
+            If IO.File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB) Then
+                GridViewWBK.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB)
             End If
 
         Catch ex As Exception
@@ -172,8 +172,8 @@ Partial Friend Class frmAdressstamm
         Try
             ' The layouts are written to the application directory. A write failure only shows a
             ' message.
-            GridView.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\frmAdressstamm_GridLayout.dat")
-            GridViewWBK.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\frmAdressstammSub_GridLayout.dat")
+            GridView.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
+            GridViewWBK.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB)
 
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.SaveGridLayout(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
