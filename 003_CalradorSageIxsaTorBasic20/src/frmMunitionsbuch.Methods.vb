@@ -293,8 +293,8 @@ Partial Friend Class frmMunitionsbuch
         Try
             ' Without a saved file the designer layout stays in place. The path must match the
             ' one written by SaveGridLayout.
-            If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\frmMunitionsbuch_GridLayout.dat") Then
-                GridView.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmMunitionsbuch_GridLayout.dat")
+            If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE) Then
+                GridView.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
             End If
         Catch excpt As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.LoadGridLayout(): " & excpt.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -304,7 +304,7 @@ Partial Friend Class frmMunitionsbuch
         Try
             ' Overwrites the layout file in the application directory that LoadGridLayout
             ' reads.
-            GridView.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\frmMunitionsbuch_GridLayout.dat")
+            GridView.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
         Catch excpt As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.SaveGridLayout(): " & excpt.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
