@@ -15,9 +15,9 @@ Partial Friend Class frmNWRMeldeCenter
 		Try
 			' Each grid keeps its own layout file in the application folder. If one save fails,
 			' the remaining grids are not saved.
-			GridViewSlIn.SaveLayoutToXml(My.Application.Info.DirectoryPath + "\frmNWRMeldeCenter_GridLayout.dat")
-			GridViewSlOut.SaveLayoutToXml(My.Application.Info.DirectoryPath + "\frmNWRMeldeCenterSLOut_GridLayout.dat")
-			GridViewSlInWT.SaveLayoutToXml(My.Application.Info.DirectoryPath + "\frmNWRMeldeCenterSlInWT_GridLayout.dat")
+			GridViewSlIn.SaveLayoutToXml(My.Application.Info.DirectoryPath + "\" + GRIDLAYOUT_XMLFILE)
+			GridViewSlOut.SaveLayoutToXml(My.Application.Info.DirectoryPath + "\" + GRIDLAYOUT_XMLFILE_SUB)
+			GridViewSlInWT.SaveLayoutToXml(My.Application.Info.DirectoryPath + "\" + GRIDLAYOUT_XMLFILE_SUB2)
 		Catch ex As Exception
 			MessageBox.Show("Fehler in frmWaffenbuch.SaveGridLayout(): " + ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
 		End Try

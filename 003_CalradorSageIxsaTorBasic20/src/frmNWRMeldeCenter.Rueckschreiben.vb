@@ -625,16 +625,16 @@ Partial Friend Class frmNWRMeldeCenter
 
         Try
 
-            If IO.File.Exists(My.Application.Info.DirectoryPath & "\frmNWRMeldeCenter_GridLayout.dat") = True Then
-                Me.GridViewSlIn.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmNWRMeldeCenter_GridLayout.dat")
+            If IO.File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE) = True Then
+                Me.GridViewSlIn.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
             End If
 
-            If IO.File.Exists(My.Application.Info.DirectoryPath & "\frmNWRMeldeCenterSLOut_GridLayout.dat") = True Then
-                Me.GridViewSlOut.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmNWRMeldeCenterSLOut_GridLayout.dat")
+            If IO.File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB) = True Then
+                Me.GridViewSlOut.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB)
             End If
 
-            If IO.File.Exists(My.Application.Info.DirectoryPath & "\frmNWRMeldeCenterSlInWT_GridLayout.dat") = True Then
-                Me.GridViewSlInWT.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmNWRMeldeCenterSlInWT_GridLayout.dat")
+            If IO.File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB2) = True Then
+                Me.GridViewSlInWT.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB2)
             End If
 
         Catch ex As Exception
