@@ -6,7 +6,7 @@ Partial Friend Class frmAdressstamm
     Private Sub frmAdressstamm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Try
-            GridView.FocusedRowHandle = Int32.MinValue + 2
+            GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
             SaveGridLayout()
 
         Catch ex As Exception
@@ -41,7 +41,7 @@ Partial Friend Class frmAdressstamm
                 If _atbAdressen IsNot Nothing Then
 
                     GridControl.DataSource = _atbAdressen.Table
-                    GridView.FocusedRowHandle = Int32.MinValue + 2
+                    GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
                 Else
                     Throw New SQLGetDataTableException("Fehler beim Lesen der Datenbanktabelle 'EVBEVIOWaHaAdressstamm'!" & vbNewLine & vbNewLine & soSql)
                 End If
@@ -233,7 +233,7 @@ Partial Friend Class frmAdressstamm
                 ' The permits grid holds the permits of every address. This filter limits it to
                 ' the loaded address by its Id, compared as a string.
                 GridViewWBK.ActiveFilterString = "AdressId = '" & sConvertToString(_oRow("Id")) & "'"
-                GridViewWBK.FocusedRowHandle = Int32.MinValue + 2
+                GridViewWBK.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
 
                 'neu initialisieren...
                 InitBerechtigungen()

@@ -245,7 +245,7 @@ Partial Friend Class frmAdressstamm
         Try
             ' Focus is moved off the current address before the fields are cleared for a new
             ' entry.
-            GridView.FocusedRowHandle = -2147483646
+            GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
             InitForm()
 
         Catch ex As Exception
@@ -297,7 +297,7 @@ Partial Friend Class frmAdressstamm
         Try
             ' Focus is moved off the current permit before the permit fields are cleared for a new
             ' entry.
-            GridViewWBK.FocusedRowHandle = -2147483646
+            GridViewWBK.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
             InitBerechtigungen()
 
         Catch ex As Exception
