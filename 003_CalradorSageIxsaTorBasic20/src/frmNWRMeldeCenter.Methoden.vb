@@ -54,7 +54,7 @@ Partial Friend Class frmNWRMeldeCenter
                     ' A negative handle is never a data row. After each load no report counts as
                     ' selected, and the IsDataRow checks in SetFilters and Rueckabwicklung fail
                     ' until the user picks a row.
-                    GridViewSlIn.FocusedRowHandle = -2147483646
+                    GridViewSlIn.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
                 Else
                     Throw New SQLGetDataTableException("Fehler beim Lesen der Datenbanktabelle 'SlIn'!" & vbNewLine &
                                                        vbNewLine & strSQL)
@@ -101,7 +101,7 @@ Partial Friend Class frmNWRMeldeCenter
 
                 If _dtSlInWT IsNot Nothing Then
                     GridControlSlInWT.DataSource = _dtSlInWT
-                    GridViewSlInWT.FocusedRowHandle = -2147483646
+                    GridViewSlInWT.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
                 Else
                     Throw New SQLGetDataTableException("Fehler beim Lesen der Datenbanktabelle 'SlInWT'!" & vbNewLine &
                                                        vbNewLine & strSQL)
@@ -149,7 +149,7 @@ Partial Friend Class frmNWRMeldeCenter
 
                 If _dtSlOut IsNot Nothing Then
                     GridControlSLOut.DataSource = _dtSlOut
-                    GridViewSlOut.FocusedRowHandle = -2147483646
+                    GridViewSlOut.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
                 Else
                     Throw New SQLGetDataTableException("Fehler beim Lesen der Datenbanktabelle 'SlOut'!" & vbNewLine &
                                                        vbNewLine & strSQL)
