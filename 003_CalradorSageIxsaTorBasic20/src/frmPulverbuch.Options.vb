@@ -17,16 +17,16 @@ Partial Class frmPulverbuch
     Private Function Pulverbuchabschluss() As Boolean
         Try
             Dim sBuchName As String = sConvertToString(lueBuch.EditValue)
-            Dim o As New frmPulverbuchabschluss
-            o.Pulverbuchabschluss(sBuchName)
-            If o.DialogResult = System.Windows.Forms.DialogResult.OK Then
+            Dim oAbschluss As New frmPulverbuchabschluss
+            oAbschluss.Pulverbuchabschluss(sBuchName)
+            If oAbschluss.DialogResult = System.Windows.Forms.DialogResult.OK Then
                 If clsFunctions.bSQLConnect() Then
                     ' Only rows of book type 'Pulverbuch 1.0' with the selected name are marked
                     ' closed. No matching row gives zero affected rows, and then nothing is
                     ' reported.
-                    Dim s As String = "UPDATE EVBEVIOWaHaBuecher SET Abgeschlossen = 1 " & _
+                    Dim sSQL As String = "UPDATE EVBEVIOWaHaBuecher SET Abgeschlossen = 1 " & _
                                       "WHERE Buchart = 'Pulverbuch 1.0' AND Buch = @Buch"
-                    clsFunctions.SQLData.Command.CommandText = s
+                    clsFunctions.SQLData.Command.CommandText = sSQL
                     ' The command object is shared through clsFunctions.SQLData, so parameters
                     ' left from earlier use are removed before @Buch is added.
                     clsFunctions.SQLData.Command.Parameters.Clear()
@@ -34,10 +34,10 @@ Partial Class frmPulverbuch
                     oParam.ParameterName = "@Buch"
                     oParam.Value = sBuchName
                     clsFunctions.SQLData.Command.Parameters.Add(oParam)
-                    Dim i As Integer = clsFunctions.SQLData.Command.ExecuteNonQuery()
+                    Dim nAffectedRows As Integer = clsFunctions.SQLData.Command.ExecuteNonQuery()
                     ' Cleared again so later users of the shared command do not inherit @Buch.
                     clsFunctions.SQLData.Command.Parameters.Clear()
-                    If i > 0 Then
+                    If nAffectedRows > 0 Then
                         MessageBox.Show("Pulverbuch '" & sBuchName & " wurde erfolgreich abgeschlossen!", _
                                         "Buchabschluss erfolgreich durchgeführt!", _
                                         MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -64,10 +64,10 @@ Partial Class frmPulverbuch
     ''' </summary>
     Private Function Adresse() As Boolean
         Try
-            Dim o As New frmAdressauswahl
+            Dim oAuswahl As New frmAdressauswahl
             'Adresse laden
-            Dim oAdresse As clsAdresse = o.Adressauswahl
-            If o.DialogResult = System.Windows.Forms.DialogResult.OK AndAlso oAdresse IsNot Nothing Then
+            Dim oAdresse As clsAdresse = oAuswahl.Adressauswahl
+            If oAuswahl.DialogResult = System.Windows.Forms.DialogResult.OK AndAlso oAdresse IsNot Nothing Then
                 Me.cboAnrede.Text = oAdresse.Anrede
                 Me.txtVorname.Text = oAdresse.Vorname
                 Me.txtNachname.Text = oAdresse.Nachname
