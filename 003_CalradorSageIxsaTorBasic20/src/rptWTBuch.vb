@@ -80,9 +80,9 @@ Partial Public Class rptWTBuch
         Try
 
             ' sConvertToString turns each raw setting into a string before the empty checks below.
-            Dim lsGrundlagen_Eigenbetriebsname As String = cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(1))
-            Dim lsGrundlagen_EigenWFF_BID As String = cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(32))
-            Dim lsGrundlagen_EigenWFF_EID As String = cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(33))
+            Dim lsGrundlagen_Eigenbetriebsname As String = cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(ENUM_INOGRUNDLAGEN.Eigen_Name))
+            Dim lsGrundlagen_EigenWFF_BID As String = cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(ENUM_INOGRUNDLAGEN.Eigen_NWRPID))
+            Dim lsGrundlagen_EigenWFF_EID As String = cBasics.sConvertToString(clsEVBEVIOGrundlagen.GetGrundlagen(ENUM_INOGRUNDLAGEN.Eigen_NWREID))
 
             ' Each Else branch blanks the label explicitly, so no designer text is left when a
             ' setting is missing.
