@@ -67,7 +67,7 @@ Partial Friend Class frmPulverbuch
             ' Data rows never have a negative handle, so this moves focus off every entry and
             ' GridView_FocusedRowChanged skips LoadEntry; the blank form then comes from the
             ' explicit InitForm call below.
-            GridView.FocusedRowHandle = -2147483646
+            GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
 
             ' Runs after the open/closed GUI switch, so the form ends up blank with the new-entry
             ' state set.
@@ -85,7 +85,7 @@ Partial Friend Class frmPulverbuch
 
             ' Same negative handle as on book change: focus leaves the current entry so it is not
             ' reloaded over the blank form.
-            GridView.FocusedRowHandle = -2147483646
+            GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
             InitForm()
 
         Catch ex As Exception

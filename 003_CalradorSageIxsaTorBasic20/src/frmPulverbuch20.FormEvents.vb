@@ -62,7 +62,7 @@ Partial Class frmPulverbuch20
             End If
             'FocusedRowChanged reagiert nicht, obwohl Anzahl Zeilen in GridView unterschiedlich:
             'Daher FocusedRowHandle auf -2147483646 stellen
-            GridView.FocusedRowHandle = -2147483646
+            GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
             'Entry initialisieren:
             InitForm()
         Catch ex As Exception
@@ -75,7 +75,7 @@ Partial Class frmPulverbuch20
         Try
             ' This is the same handle as in lueBuch_EditValueChanged. Focus leaves every data row,
             ' so clicking any entry afterwards is a focus change and loads it.
-            GridView.FocusedRowHandle = -2147483646
+            GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
             InitForm()
         Catch ex As Exception
             MessageBox.Show(("Fehler in frmPulverbuch20.cmdNew_Click(): " & ex.Message), "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
