@@ -231,9 +231,9 @@ Partial Class frmSchnittstellenimport
                         ' Only as many columns as both sides have are copied. For example, with 42
                         ' table columns and a 45-column sheet, the last 3 sheet columns are
                         ' dropped. A sheet with fewer columns leaves the remaining fields DBNull.
-                        iFields = CInt(oImportToImport.Columns.Count)
+                        iFields = oImportToImport.Columns.Count
                     Else
-                        iFields = CInt(oReader.FieldCount)
+                        iFields = oReader.FieldCount
                     End If
                     '
                     For iRow As Integer = 0 To iFields - 1
