@@ -198,9 +198,9 @@ Partial Class frmSchnittstellenimport
                 '
                 ' Importtabelle aufsetzen
                 '
-                Dim oImportToImport As DataTable = SetupImportTable("ImportTable")
+                Dim oImportTable As DataTable = SetupImportTable("ImportTable")
                 ' Nothing comes back only when SetupImportTable caught an exception.
-                If oImportToImport Is Nothing Then Return True
+                If oImportTable Is Nothing Then Return True
                 '
                 ' Existieren Beispieldatensätze, die entfernt werden müssen?
                 '
@@ -222,16 +222,16 @@ Partial Class frmSchnittstellenimport
                     '
                     ' DT Importtable Row mit Values aus dem Reader füllen
                     '
-                    oImportRow = oImportToImport.NewRow
+                    oImportRow = oImportTable.NewRow
 
                     ' Leere Zeilen überspringen
                     If cBasics.sConvertToString(oReader(0)) = String.Empty Then Exit While
                     '
-                    If oImportToImport.Columns.Count < oReader.FieldCount Then
+                    If oImportTable.Columns.Count < oReader.FieldCount Then
                         ' Only as many columns as both sides have are copied. For example, with 42
                         ' table columns and a 45-column sheet, the last 3 sheet columns are
                         ' dropped. A sheet with fewer columns leaves the remaining fields DBNull.
-                        iFields = oImportToImport.Columns.Count
+                        iFields = oImportTable.Columns.Count
                     Else
                         iFields = oReader.FieldCount
                     End If
@@ -245,7 +245,7 @@ Partial Class frmSchnittstellenimport
                     '
                     ' Import Row to the ImportTable
                     '
-                    oImportToImport.Rows.Add(oImportRow)
+                    oImportTable.Rows.Add(oImportRow)
                 End While
                 '
                 ' Close connection to data
@@ -255,11 +255,11 @@ Partial Class frmSchnittstellenimport
                 '
                 ' Counter für Gesamtanzahl
                 '
-                _nCountAll = oImportToImport.Rows.Count
+                _nCountAll = oImportTable.Rows.Count
                 '
                 ' Importtabelle speichern
                 '
-                _oImportTable = oImportToImport
+                _oImportTable = oImportTable
                 '
                 ' Transfer erfolgreich
                 '
