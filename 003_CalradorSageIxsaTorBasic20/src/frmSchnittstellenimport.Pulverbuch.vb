@@ -320,7 +320,7 @@ Partial Friend Class frmSchnittstellenimport
     ''' </summary>
     Private Function StartUpdateWaffenteilebuch() As Boolean
         Dim sSQL As String
-        Dim sTypbezeichnung As String
+        Dim sSeriennummer As String
         Dim nCountOK As Integer = 0
         Dim oSQLReader As SqlClient.SqlDataReader
         Dim nWTId As Integer
@@ -359,8 +359,8 @@ Partial Friend Class frmSchnittstellenimport
                 For Each oRow As DataRow In _oImportTable.Rows
                     ' Holds the Seriennummer column, which decides between updating and a new
                     ' entry.
-                    sTypbezeichnung = cBasics.sConvertToString(oRow("Seriennummer"))
-                    If CheckWTSeriennummer(sTypbezeichnung) Then
+                    sSeriennummer = cBasics.sConvertToString(oRow("Seriennummer"))
+                    If CheckWTSeriennummer(sSeriennummer) Then
                         ' Set on every row, since the flag is passed on to UpdateWTBuch.
                         bNewWT = False
                     Else
@@ -371,7 +371,7 @@ Partial Friend Class frmSchnittstellenimport
                         nWTId += 1
                     End If
 
-                    If UpdateWTBuch(oRow, bNewWT, nWTId, sTypbezeichnung) Then
+                    If UpdateWTBuch(oRow, bNewWT, nWTId, sSeriennummer) Then
                         nCountOK += 1
                     End If
                 Next
