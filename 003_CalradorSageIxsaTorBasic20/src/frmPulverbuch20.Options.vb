@@ -257,8 +257,8 @@ Partial Class frmPulverbuch20
         Try
             ' Without a saved layout file the grid keeps its designer layout. The file holds XML
             ' despite its extension.
-            If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\frmPulverbuch20_GridLayout.dat") = True Then
-                Me.GridView.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmPulverbuch20_GridLayout.dat")
+            If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE) = True Then
+                Me.GridView.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler in frmPulverbuch20.LoadGridLayout(): " + ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -269,7 +269,7 @@ Partial Class frmPulverbuch20
         Try
             ' This path must stay identical to the one in LoadGridLayout, or the saved layout is
             ' never restored.
-            Me.GridView.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\frmPulverbuch20_GridLayout.dat")
+            Me.GridView.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
         Catch ex As Exception
             MessageBox.Show("Fehler in frmPulverbuch20.SaveGridLayout(): " + ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
