@@ -15,7 +15,7 @@ Public Class frmNWRMeldungErstellen
     Private _sArt As String
 
     Private _sWaBu As String
-    Private _nInt As String
+    Private _sLfdNr As String
     Private _oArgumente As clsMeldungArtUndDatum
 
 #End Region
@@ -34,18 +34,18 @@ Public Class frmNWRMeldungErstellen
         InitializeComponent()
         _sArt = psArt
         _sWaBu = String.Empty
-        _nInt = CStr(0)
+        _sLfdNr = CStr(0)
     End Sub
 
     ''' <summary>
-    ''' The id is kept as text and converted back to an integer when the parts query is built.
+    ''' The LfdNr is kept as text and converted back to an integer when the parts query is built.
     ''' </summary>
-    Public Sub New(ByVal psArt As String, ByVal psWaBu As String, ByVal pnId As Integer)
+    Public Sub New(ByVal psArt As String, ByVal psWaBu As String, ByVal pnLfdNr As Integer)
 
         InitializeComponent()
         _sArt = psArt
         _sWaBu = psWaBu
-        _nInt = CStr(pnId)
+        _sLfdNr = CStr(pnLfdNr)
     End Sub
 #End Region
 
@@ -386,7 +386,7 @@ Public Class frmNWRMeldungErstellen
                 ' in Save. Single quotes in the book name are doubled so they stay inside the
                 ' string literal. LfdNr goes through an integer conversion, so only a number is
                 ' inserted.
-                sSQL = "SELECT (Cast(id as varchar(10)) + ' - ' + Seriennummer + ' - ' + Bezeichnung) As Waffenteile FROM EVBEVIOWaHaWTBuch WHERE WaBuch = '" & cBasics.sConvertToString(_sWaBu).Replace("'", "''") & "' AND LfdNr = " & cBasics.nConvertToInteger(_nInt).ToString()
+                sSQL = "SELECT (Cast(id as varchar(10)) + ' - ' + Seriennummer + ' - ' + Bezeichnung) As Waffenteile FROM EVBEVIOWaHaWTBuch WHERE WaBuch = '" & cBasics.sConvertToString(_sWaBu).Replace("'", "''") & "' AND LfdNr = " & cBasics.nConvertToInteger(_sLfdNr).ToString()
 
                 _dtbWaffenteile = clsFunctions.SQLData.GetDataTable(sSQL, "Waffenteile")
 
