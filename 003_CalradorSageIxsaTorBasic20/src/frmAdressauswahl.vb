@@ -44,7 +44,7 @@ Friend Class frmAdressauswahl
                     ' The handle is negative, so it is not a data row. If focus moves,
                     ' FocusedRowChanged clears _oAdresse and nothing counts as chosen until the
                     ' user focuses a real row.
-                    Me.GridView.FocusedRowHandle = -2147483646
+                    Me.GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
                 Else
                     ' Caught below and shown as a message, so the form opens with an empty grid.
                     Throw New SQLGetDataTableException("Fehler beim Lesen der Datenbanktabelle 'EVBEVIOWaHaAdressstamm'!" & vbNewLine & vbNewLine & strSelect)

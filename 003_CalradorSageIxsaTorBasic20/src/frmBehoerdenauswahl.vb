@@ -62,7 +62,7 @@ Friend Class frmBehoerdenauswahl
 
                     ' DataTable anzeigen
                     Me.GridControl.DataSource = _dtbBehoerden
-                    Me.GridView.FocusedRowHandle = -2147483646
+                    Me.GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
 
 
                 Else

@@ -52,7 +52,7 @@ Friend Class frmBehoerdenstamm
 
             ' Moves the grid's focus to a fixed row handle, the same one set after loading, before
             ' the layout is written.
-            GridView.FocusedRowHandle = -2147483646
+            GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
             SaveGridLayout()
 
         Catch ex As Exception
@@ -86,7 +86,7 @@ Friend Class frmBehoerdenstamm
                 _atbBehoerden = clsFunctions.SQLData.GetAdapterTableBuilder(strSqlStmt, "EVBEVIOWaHaBehoerdenstamm")
                 If _atbBehoerden IsNot Nothing Then
                     GridControl.DataSource = _atbBehoerden.Table
-                    GridView.FocusedRowHandle = -2147483646
+                    GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
                 Else
                     Throw New SQLGetDataTableException("Fehler beim Lesen der Datenbanktabelle 'EVBEVIOWaHaBehoerdenstamm'!" & vbNewLine & vbNewLine & strSqlStmt)
                 End If

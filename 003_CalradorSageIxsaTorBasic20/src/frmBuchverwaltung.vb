@@ -216,7 +216,7 @@ Friend Class frmBuchverwaltung
 
                 ' FocusedRowChanged loads fields only for data rows, so InitForm below sets the
                 ' final editor state.
-                Me.GridView.FocusedRowHandle = -2147483646
+                Me.GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
 
                 ' Gives _oRow a fresh detached row, so the row just added is never added a second
                 ' time.
