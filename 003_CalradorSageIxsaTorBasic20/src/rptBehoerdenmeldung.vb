@@ -109,13 +109,13 @@ Partial Public Class rptBehoerdenmeldung
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub CheckForSonderlayout()
-        Dim bResult As String
+        Dim sReportSelected As String
 
         Try
-            bResult = sConvertToString(GetGrundlagen(8))
+            sReportSelected = sConvertToString(GetGrundlagen(8))
 
             ' Only this exact text switches layout; anything else keeps the standard one.
-            If bResult = "Sonderlayout 1" Then
+            If sReportSelected = "Sonderlayout 1" Then
                 Call Me.ApplySonderlayout1()
             End If
 
