@@ -113,10 +113,10 @@ Partial Friend Class frmWaffenbuch
             End If
 
             'Damit lastRow-Event ausgelöst wird und LoadEntry() aufgerufen wird
-            GridView.FocusedRowHandle = -2147483646
+            GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
             ' Unlike GridView, this view's handler has no IsDataRow check. Any focus change here,
             ' including this one, reaches LoadWaffenteil.
-            GridViewWaffenteile.FocusedRowHandle = -2147483646
+            GridViewWaffenteile.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
 
             'Werte initialisieren
             InitForm()
@@ -127,7 +127,7 @@ Partial Friend Class frmWaffenbuch
     Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
         Try
             'Damit lastRow-Event ausgelöst wird und LoadEntry() aufgerufen wird
-            GridView.FocusedRowHandle = -2147483646
+            GridView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle
 
             ' Initialisiere das Form
             InitForm()

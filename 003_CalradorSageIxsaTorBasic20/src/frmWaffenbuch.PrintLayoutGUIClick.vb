@@ -117,14 +117,14 @@ Partial Friend Class frmWaffenbuch
             ' Both layout files sit in the application directory, so every user of this
             ' installation shares them. A missing file leaves the grid in its designed layout.
             ' The content is XML even though the extension is .dat.
-            If File.Exists(My.Application.Info.DirectoryPath & "\frmWaffenbuch_GridLayout.dat") Then
-                GridView.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmWaffenbuch_GridLayout.dat")
+            If File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE) Then
+                GridView.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
             End If
             ' The parts grid has its own file and is restored independently. However, an
             ' exception while restoring the main grid reaches the Catch first, and this
             ' restore is then skipped.
-            If File.Exists(My.Application.Info.DirectoryPath & "\frmWaffenbuchWT_GridLayout.dat") Then
-                GridViewWaffenteile.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmWaffenbuchWT_GridLayout.dat")
+            If File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB) Then
+                GridViewWaffenteile.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB)
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.LoadGridLayout(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -139,10 +139,10 @@ Partial Friend Class frmWaffenbuch
         Try
             ' These paths must stay identical to those in LoadGridLayout, or saved layouts are
             ' never found again. An existing file is overwritten.
-            GridView.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\frmWaffenbuch_GridLayout.dat")
+            GridView.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
             ' If the first save throws, for example because the application directory is not
             ' writable, this save is skipped as well.
-            GridViewWaffenteile.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\frmWaffenbuchWT_GridLayout.dat")
+            GridViewWaffenteile.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB)
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.SaveGridLayout(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -69,11 +69,11 @@ Partial Public Class frmWaffenteilebuch
         Try
             ' Missing layout files are skipped, so the designer layout stays in effect. The file
             ' names must match those in SaveGridLayout.
-            If File.Exists(My.Application.Info.DirectoryPath & "\frmWaffenteilebuch_GridLayout.dat") Then
-                GridViewWTBuch.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmWaffenteilebuch_GridLayout.dat")
+            If File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE) Then
+                GridViewWTBuch.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
             End If
-            If File.Exists(My.Application.Info.DirectoryPath & "\frmWaffenteilebuchSubWT_GridLayout.dat") Then
-                GridViewWaffenteile.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\frmWaffenteilebuchSubWT_GridLayout.dat")
+            If File.Exists(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB) Then
+                GridViewWaffenteile.RestoreLayoutFromXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB)
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.LoadGridLayout(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -88,8 +88,8 @@ Partial Public Class frmWaffenteilebuch
         Try
             ' Both layouts are written next to the executable. If the first save throws, the
             ' second is not written.
-            GridViewWTBuch.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\frmWaffenteilebuch_GridLayout.dat")
-            GridViewWaffenteile.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\frmWaffenteilebuchSubWT_GridLayout.dat")
+            GridViewWTBuch.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE)
+            GridViewWaffenteile.SaveLayoutToXml(My.Application.Info.DirectoryPath & "\" & GRIDLAYOUT_XMLFILE_SUB)
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.SaveGridLayout(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
