@@ -95,6 +95,7 @@ Friend Class clsFunctions
             ' Column 0 is expected to hold the display value.
             oNewRow.Item(0) = sNewValue
             CType(oLookEdit.Properties.DataSource, DataTable).Rows.Add(oNewRow)
+            e.Handled = True
 
             'Sortieren
             CType(oLookEdit.Properties.DataSource, DataTable).DefaultView.Sort = oLookEdit.Properties.DisplayMember & " ASC"
@@ -127,7 +128,7 @@ Friend Class clsFunctions
         Try
             oLabel = CType(sender, XRLabel)
             If Not sConvertToString(oLabel.Text) = String.Empty Then
-                oLabel.Text = Format(CDate(oLabel.Text), "dd.MM.yyyy hh:mm")
+                oLabel.Text = Format(CDate(oLabel.Text), "dd.MM.yyyy HH:mm")
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler in clsFunctions.xrLabel_BeforePrint_Format_Date(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)

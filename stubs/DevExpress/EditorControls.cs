@@ -14,7 +14,7 @@ namespace DevExpress.XtraEditors.Controls
     public enum CameraMenuItemVisibility { Auto, Always, Never }
 
     /// <summary>Text typed into a LookUpEdit that is not in its list.</summary>
-    public class ProcessNewValueEventArgs : EventArgs { }
+    public class ProcessNewValueEventArgs : EventArgs { public bool Handled { get; set; } }
 
     public class EditorButton
     {
