@@ -84,9 +84,9 @@ Public Class clsS50Anbindung
                     _nMinBelId += 1 'Aktuellen Wert + 1 setzen, da sonst auch aktuellste BelegId erneut importiert wird
 
                     ' With no new documents (stored 500, maximum 500) the range becomes 501 to
-                    ' 501. The value saved at 87 is the unclamped copy taken before this line, so
-                    ' it stays 500.
-                    If _nMaxBelId < _nMinBelId Then _nMaxBelId = _nMinBelId
+                    ' 500, which reads nothing. The value saved at 87 is the unclamped copy taken
+                    ' before this line, so it stays 500.
+                    If _nMaxBelId < _nMinBelId Then _nMaxBelId = _nMinBelId - 1
 
                     For Each dr As DataRow In dt.Rows
                         Dim sBuchart As String = sConvertToString(dr("Buchart"))
@@ -110,12 +110,12 @@ Public Class clsS50Anbindung
                         ImportAdressen()
                     End If
 
+                    ' Reached only when nothing above threw. An exception in any book leaves
+                    ' parameter 16 unchanged, so the same range is read again next run.
+                    clsEVBEVIOGrundlagen.SetGrundlagen(16, sConvertToString(nMaxBelId), "Sage50 Max BelId", "")
+
                 End If
             End If
-
-            ' Reached only when nothing above threw. An exception in any book leaves parameter 16
-            ' unchanged, so the same range is read again next run.
-            clsEVBEVIOGrundlagen.SetGrundlagen(16, sConvertToString(nMaxBelId), "Sage50 Max BelId", "")
 
             Return True
         Catch ex As Exception
@@ -174,7 +174,7 @@ Public Class clsS50Anbindung
                                  "Artikel.FLD02 As Kaliber, " &
                                  "Artikel.FLD03 As Zustand, " &
                                  "Artikel.FLD04 As Fabrikat, " &
-                                 "Adresse.Fld05 As Geburtsort, " &
+                                 "Adresse.Fld01 As Geburtsort, " &
                                  "Adresse.Titel " &
                                  "FROM sg_auf_snr As SerienNr " &
                                  "INNER JOIN sg_auf_fpos As Pos ON SerienNr.SG_AUF_FPOS_2_FK = Pos.SG_AUF_FPOS_PK " &
@@ -413,7 +413,7 @@ Public Class clsS50Anbindung
                                 "Artikel.FLD07 As Herstellungsjahr, " &
                                 "Artikel.FLD05 As Pulvertyp, " &
                                 "Artikel.FLD06 As Pulverform, " &
-                                "Adresse.Fld05 As Geburtsort, " &
+                                "Adresse.Fld01 As Geburtsort, " &
                                 "Adresse.Titel, " &
                                 "Artikel.Gewicht " &
                                 "FROM sg_auf_snr As SerienNr " &
