@@ -196,7 +196,7 @@ Friend Class clsSQLData
                         Me.IsConnected = False
                         Return False
                     End If
-                ElseIf Me.Connection.State = ConnectionState.Open Or Me.Connection.State = ConnectionState.Broken Then
+                ElseIf Me.Connection.State = ConnectionState.Broken Then
                     Me.Connection.Close()
                     Me.Connection.Open()
                     If Me.Connection.State = ConnectionState.Open Then
@@ -207,7 +207,7 @@ Friend Class clsSQLData
                         Return False
                     End If
                 Else
-                    ' Connecting, Executing or Fetching states are reported as connected without
+                    ' Open, Connecting, Executing or Fetching states are reported as connected without
                     ' touching the connection or IsConnected.
                     Return True
                 End If
@@ -362,7 +362,7 @@ Friend Class clsSQLData
     ''' </summary>
     Friend Function GetDataTable(ByVal sSQL As String, ByVal sTablename As String) As DataTable
         ' Does not call OpenDatabaseConnection. Fill opens a closed connection itself and closes
-        ' it again afterwards. Any failure yields Nothing instead of an exception, and the new
+        ' it again afterwards. Any failure is passed on to the caller, and the new
         ' command replaces Me.Command.
         Try
             Dim Dtb As DataTable
@@ -373,7 +373,7 @@ Friend Class clsSQLData
             Adt.Fill(Dtb)
             Return Dtb
         Catch
-            Return Nothing
+            Throw
         End Try
     End Function
 
@@ -383,14 +383,14 @@ Friend Class clsSQLData
     Friend Function GetDataReader(ByVal sSQL As String) As SqlClient.SqlDataReader
         ' The connection must already be open, because ExecuteReader does not open it. The caller
         ' owns the reader and must close it. While it is open, no other command can run on this
-        ' connection unless MARS is enabled. Any failure yields Nothing.
+        ' connection unless MARS is enabled. Any failure is passed on to the caller.
         Try
             Dim Dtr As SqlClient.SqlDataReader
             Me.Command = New SqlClient.SqlCommand(sSQL, Me.Connection, Me.Transaction)
             Dtr = Me.Command.ExecuteReader()
             Return Dtr
         Catch
-            Return Nothing
+            Throw
         End Try
     End Function
 
