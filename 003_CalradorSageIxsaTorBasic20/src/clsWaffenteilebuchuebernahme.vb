@@ -143,7 +143,9 @@ Public Class clsWaffenteilebuchuebernahme
                     oRow_Neu.Item("NWRLetzteMeldungID") = oRow_Alt.Item("NWRLetzteMeldungID")
                     ' Parts rows with WaBuch = old register and LfdNr = old Id are repointed. For
                     ' example, old register with Id 5 becomes new register with Id 18.
-                    SubWaffenteileuebernahme(psWaffenteilebuchAlt, nConvertToInteger(oRow_Alt.Item("Id")), psWaffenteilebuchNeu, nId_Neu)
+                    If Not SubWaffenteileuebernahme(psWaffenteilebuchAlt, nConvertToInteger(oRow_Alt.Item("Id")), psWaffenteilebuchNeu, nId_Neu) Then
+                        Return False
+                    End If
                     oTable_Adapter_Neu.Table.Rows.Add(oRow_Neu)
                     ' The insert runs inside the open transaction and is not final until the
                     ' commit.
@@ -185,7 +187,7 @@ Public Class clsWaffenteilebuchuebernahme
             ' exception.
             If bSuccess = True Then
                 clsFunctions.SQLData.Transaction.Commit()
-            Else
+            ElseIf clsFunctions.SQLData.Transaction IsNot Nothing AndAlso clsFunctions.SQLData.Transaction.Connection IsNot Nothing Then
                 clsFunctions.SQLData.Transaction.Rollback()
             End If
             ' The connection is released only after the transaction has ended.
