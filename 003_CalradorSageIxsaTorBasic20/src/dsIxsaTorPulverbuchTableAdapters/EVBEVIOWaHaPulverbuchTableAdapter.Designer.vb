@@ -405,7 +405,7 @@ Namespace dsIxsaTorPulverbuchTableAdapters
             Me._commandCollection(0).CommandText = "SELECT Buch, LfdNr, Pulverbezeichnung, Buchungsart, Buchungsmenge, Buchungsdatum,"& _ 
                 " Buchungsbemerkung, Anrede, Vorname, Nachname, Geburtsdatum, Straße, PLZ, Ort, L"& _ 
                 "and, EWB, EWB_Nummer, EWB_GueltigVon, EWB_GueltigBis, EWB_Ausstellungsbehoerde, E"& _ 
-                "WB_Ausstellungsdatum, EWB_LfdNr, ErstelltAm, GeaendertAm, Protokoll FROM dbo.INOW"& _ 
+                "WB_Ausstellungsdatum, EWB_LfdNr, ErstelltAm, GeaendertAm, Protokoll FROM dbo.EVBEVIOW"& _ 
                 "aHaPulverbuch"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
