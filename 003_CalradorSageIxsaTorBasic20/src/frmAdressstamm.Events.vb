@@ -115,7 +115,12 @@ Partial Friend Class frmAdressstamm
 
         Catch ex As Exception
             MessageBox.Show("Fehler in frmAdressstamm.SaveEntryBerechtigungen(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If _bBerNew AndAlso _oRowBer IsNot Nothing AndAlso _oRowBer.RowState = System.Data.DataRowState.Added Then
+                _atbBerechtigungen.Table.Rows.Remove(_oRowBer)
+            End If
             Return False
+        Finally
+            bSQLDisconnect()
         End Try
 
     End Function
@@ -144,7 +149,7 @@ Partial Friend Class frmAdressstamm
 
         Catch ex As Exception
             MessageBox.Show("Fehler in frmAdressstamm.DeleteEntryBerechtigungen(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return True
+            Return False
         Finally
             ' This runs on every path, including the early exit and errors.
             bSQLDisconnect()
