@@ -96,8 +96,9 @@ Friend Class frmBehoerdenauswahl
                             "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        ' The Behörde of the last focused data row is returned whichever way the dialog was
-        ' closed, including Abbrechen; it is Nothing only when no data row was focused.
+        ' The Behörde of the last focused data row is returned only when the dialog was
+        ' confirmed with OK; it is Nothing otherwise or when no data row was focused.
+        If DialogResult <> Windows.Forms.DialogResult.OK Then Return Nothing
         Return _oBehoerde
     End Function
 
