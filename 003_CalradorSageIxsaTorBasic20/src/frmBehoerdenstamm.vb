@@ -141,13 +141,13 @@ Friend Class frmBehoerdenstamm
     Private Function ImportBehoerden() As Boolean
 
         Dim lZeileCounter As Integer = 0
+        Dim fs As FileStream = Nothing
+        Dim sr As StreamReader = Nothing
 
         Try
             Dim strSqlStmt As String = String.Empty
             Dim atbTmp As tSQLData_AdapterTableBuilder
             Dim rowTmp As DataRow
-            Dim fs As FileStream
-            Dim sr As StreamReader
             Dim fiStammdatei As FileInfo
             Dim strZeile As String = String.Empty
             Dim strImportFile As String = String.Empty
@@ -256,6 +256,8 @@ Friend Class frmBehoerdenstamm
             System.Windows.Forms.MessageBox.Show("Fehler in frmBehoerdenstamm.ImportBehoerden(" & lZeileCounter.ToString & "): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ImportBehoerden = False
         Finally
+            If sr IsNot Nothing Then sr.Close()
+            If fs IsNot Nothing Then fs.Close()
             clsFunctions.bSQLDisconnect()
             ' Also resets the wait cursor when an exception skipped the reset above.
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
