@@ -228,6 +228,9 @@ Friend Class frmBuchverwaltung
 
         Catch ex As Exception
             MessageBox.Show("Fehler in frmBuchverwaltung.SaveEntry(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If _bNew AndAlso _oRow IsNot Nothing AndAlso _oRow.RowState = DataRowState.Added Then
+                _atbBuecher.Table.Rows.Remove(_oRow)
+            End If
         Finally
             clsFunctions.bSQLDisconnect()
         End Try
@@ -371,6 +374,8 @@ Friend Class frmBuchverwaltung
         Catch ex As Exception
             MessageBox.Show("Fehler in frmBuchverwaltung.DeleteBook(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
+        Finally
+            clsFunctions.bSQLDisconnect()
         End Try
 
     End Function
