@@ -395,7 +395,7 @@ Partial Friend Class frmMain
 
     Private Sub BarButtonItemDownloadTV_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDownloadTV.ItemClick
         Try
-            System.Diagnostics.Process.Start("http://download.vendor.example/TeamViewer_QuickSupport_14.exe")
+            System.Diagnostics.Process.Start("https://download.vendor.example/TeamViewer_QuickSupport_14.exe")
         Catch ex As Exception
             MessageBox.Show("Fehler in frmMain.BarButtonItemDownloadTV_ItemClick(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
