@@ -518,6 +518,7 @@ Partial Friend Class frmMain
         Dim sSQL As String
         Dim sFilename As String
         Dim bRestartRequired As Boolean = False
+        Dim bRestored As Boolean = False
 
         Try
             Dim oDialog As New OpenFileDialog With {.AddExtension = True, .DefaultExt = ".csv", .CheckFileExists = True, .Multiselect = False, .Filter = ".bak-Dateien (*.bak)|*.bak", .Title = "Datei zur Rücksicherung auswählen...", .InitialDirectory = My.Application.Info.DirectoryPath}
@@ -539,11 +540,12 @@ Partial Friend Class frmMain
                     ' The backup may carry either the logical file names
                     ' IXSATOR_BASIC/IXSATOR_BASIC_LOG or IXSATOR/IXSATOR_LOG, so the restore
                     ' is tried once with each pair. The attempt whose names do not match the
-                    ' backup fails with "is not part of database", which is ignored here; any
-                    ' other error propagates.
+                    ' backup fails with "is not part of database", which is ignored here as
+                    ' long as one attempt succeeds; any other error propagates.
                     Try
                         clsFunctions.SQLData.Command.CommandText = sSQL
                         clsFunctions.SQLData.Command.ExecuteNonQuery()
+                        bRestored = True
                     Catch oSQLEx As Exception
                         If Not oSQLEx.Message.Contains("is not part of database") Then
                             Throw oSQLEx
@@ -558,11 +560,16 @@ Partial Friend Class frmMain
                     Try
                         clsFunctions.SQLData.Command.CommandText = sSQL
                         clsFunctions.SQLData.Command.ExecuteNonQuery()
+                        bRestored = True
                     Catch oSQLEx As Exception
                         If Not oSQLEx.Message.Contains("is not part of database") Then
                             Throw oSQLEx
                         End If
                     End Try
+
+                    If Not bRestored Then
+                        Throw New Exception("Die logischen Dateinamen der Sicherung passen nicht zur Datenbank. Es wurde nichts zurückgesichert.")
+                    End If
 
                     MessageBox.Show("Datenbankrücksicherung durchgeführt. Programm wird nun beendet. Bitte das Programm neustarten.", "Vorgang abgeschlossen!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     bRestartRequired = True
