@@ -990,6 +990,7 @@ Partial Class frmMain
                 UpdateWTBuch()
                 ' Runs last, after EVBEVIOWaHaWTBuch has been created and widened.
                 NachanlageWTBuecher()
+                Return True
 #End Region
             Else
                 ' This is caught by the Catch below in the same Try, so the text appears in the
