@@ -285,6 +285,7 @@ Partial Public Class frmNWRDatenKorrektur
 
             End If
 
+            Return True
         Catch ex As Exception
             ' A Nothing _oKorrektur or origWaffe also ends up here. Fields filled before the
             ' failure keep their values, so the form can open partly filled.
