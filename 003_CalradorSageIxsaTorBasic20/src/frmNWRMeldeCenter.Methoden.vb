@@ -374,8 +374,8 @@ Partial Friend Class frmNWRMeldeCenter
             If GridViewSlIn.IsDataRow(GridViewSlIn.FocusedRowHandle) Then
                 Dim dr As DataRow = GridViewSlIn.GetDataRow(GridViewSlIn.FocusedRowHandle)
                 Dim iMeldeID As Integer = nConvertToInteger(dr.Item("K_MeldungID"))
-                ' CInt throws on an empty or non-numeric Meldungsart. The empty Catch then ends
-                ' the method with no message and no reversal sent.
+                ' CInt throws on an empty or non-numeric Meldungsart. The Catch then shows a
+                ' message and no reversal is sent.
                 Dim iMeldungsart As Integer = CInt(sConvertToString(dr.Item("K_Meldungsart")))
                 Dim iRueckAbwickMeldeID As Integer = clsFunctions.GetMeldungID()
 
@@ -415,7 +415,8 @@ Partial Friend Class frmNWRMeldeCenter
             End If
             c = Nothing
         Catch ex As Exception
-
+            MessageBox.Show("Fehler in frmNWRMeldeCenter.Rueckabwicklung(): " & ex.Message, "Fehler",
+                            MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Function
 
@@ -432,13 +433,13 @@ Partial Friend Class frmNWRMeldeCenter
             ' Picks reports of Meldungsart 1 that no other SlIn row references through
             ' K_RecursiveMeldungID, so reports that were already reversed are skipped. The join to
             ' SlOut matches any reply with Statuscode 4, not only the latest one, so GetLastStatus
-            ' is checked again for each row below.
-            Dim strSQL As String = "SELECT SLIn.K_MeldungID, SLIn.K_Meldungsart, *" &
+            ' is checked again for each row below. DISTINCT keeps one row per report.
+            Dim strSQL As String = "SELECT DISTINCT SLIn.K_MeldungID, SLIn.K_Meldungsart" &
                                    " FROM SLIn LEFT JOIN SLIn As Rueckabwicklung ON Rueckabwicklung.K_RecursiveMeldungID = SLIn.K_MeldungID LEFT JOIN SLOut ON SLIn.K_MeldungID = SlOut.MeldungID" &
                                    " WHERE SLIn.K_Meldungsart = 1 AND Rueckabwicklung.K_Meldungsart IS NULL AND SlOut.Statuscode = 4"
             If clsFunctions.bSQLConnect Then
                 Dim dt As DataTable = clsFunctions.SQLData.GetDataTable(strSQL, "Rueckabwicklungen")
-                If dt IsNot Nothing And dt.Rows.Count > 0 Then
+                If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
                     ' Unlike Rueckabwicklung, this loop sends reversals without the 100-day limit
                     ' and without asking the user first.
                     For Each dr As DataRow In dt.Rows
@@ -460,7 +461,10 @@ Partial Friend Class frmNWRMeldeCenter
             End If
             c = Nothing
         Catch ex As Exception
-
+            MessageBox.Show("Fehler in frmNWRMeldeCenter.RueckabwicklungAlle(): " & ex.Message, "Fehler",
+                            MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            bSQLDisconnect()
         End Try
     End Function
 
