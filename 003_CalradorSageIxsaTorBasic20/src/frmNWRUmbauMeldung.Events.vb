@@ -215,6 +215,8 @@ Partial Public Class frmNWRUmbauMeldung
                 Throw (New SQLConnectionFailedException("Verbindung zur Datenbank gescheitert!"))
             End If
 
+            GetDataNWRHerstellerBezeichnung = True
+
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenteilebuch.GetDataNWRHerstellerBezeichnung(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -276,6 +278,8 @@ Partial Public Class frmNWRUmbauMeldung
             Else
                 Throw (New SQLConnectionFailedException("Verbindung zur Datenbank gescheitert!"))
             End If
+
+            GetDataNWRKaliber = True
 
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenteilebuch.GetDataNWRKaliber(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
