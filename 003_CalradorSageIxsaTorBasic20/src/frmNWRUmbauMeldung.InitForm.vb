@@ -191,6 +191,7 @@ Partial Public Class frmNWRUmbauMeldung
                     GridViewWaffenteile.ActiveFilterString = "LfdNr = '" & cBasics.sConvertToString(_nLfdNr) & "'"
                 End If
             End If
+            Return True
         Catch ex As Exception
             ' Any exception while loading is shown to the user, and the caller gets False back.
             Windows.Forms.MessageBox.Show("Fehler in frmNWRUmbauMeldung.InitForm(): " & ex.Message, "Fehler", Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
