@@ -36,6 +36,7 @@ Partial Friend Class frmPulverbuch
                 _atbPulverbuch = clsFunctions.SQLData.GetAdapterTableBuilder(strSQL, "EVBEVIOWaHaPulverbuch")
                 If _atbPulverbuch IsNot Nothing Then
                     GridControl.DataSource = _atbPulverbuch.Table
+                    Return True
                 Else
                     Throw New SQLGetAdapterTableBuilderException("Fehler beim Lesen der Datenbanktabelle 'EVBEVIOWaHaPulverbuch'!" & vbCrLf & vbCrLf & strSQL)
                 End If
@@ -284,7 +285,12 @@ Partial Friend Class frmPulverbuch
                 End If
 
                 'Datenbanktabelle 'EVBEVIOWaHaPulverbuch' updaten
-                clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbPulverbuch)
+                Try
+                    clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbPulverbuch)
+                Catch
+                    If _bNew Then _atbPulverbuch.Table.Rows.Remove(_oRow)
+                    Throw
+                End Try
 
                 'Formularfelder aktualisieren
                 If _bNew Then
