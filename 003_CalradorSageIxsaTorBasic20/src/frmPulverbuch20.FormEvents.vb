@@ -10,12 +10,12 @@ Partial Class frmPulverbuch20
         Try
             Cursor.Current = Cursors.WaitCursor
             'Controls initialisieren
-            GetDataPulverbuecher()    'ACHTUNG: Vor LoadGridLayout() hier einbinden!
+            Dim bBuecher As Boolean = GetDataPulverbuecher()    'ACHTUNG: Vor LoadGridLayout() hier einbinden!
             'Controls initialisieren
             LoadGridLayout()
             ' Setting the index raises lueBuch_EditValueChanged, which loads the book, so the
             ' lookup must already have its data source and the grid its layout.
-            lueBuch.ItemIndex = GetOpenPuBu()
+            If bBuecher Then lueBuch.ItemIndex = GetOpenPuBu()
         Catch ex As Exception
             MessageBox.Show(("Fehler in frmPulverbuch20.frmPulverbuch20_Load(): " & ex.Message), "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -49,7 +49,7 @@ Partial Class frmPulverbuch20
             _dtEroeffnungsdatum = CDate(_dtbPulverbuecher.Rows(lueBuch.ItemIndex)("Eroeffnungsdatum"))
             ' This reloads the entries of the book in EditValue and rebinds the grid before the
             ' GUI is switched.
-            LoadPulverbuch()
+            If Not LoadPulverbuch() Then Exit Sub
             ' The entry tabs stay hidden until a book has been chosen.
             TabbedGroupPulverbuch20.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
             ' The options only become usable once a book has been chosen.
@@ -223,6 +223,7 @@ Partial Class frmPulverbuch20
                     ' EditValue becomes the Buch key, which LoadPulverbuch uses to filter the
                     ' entries.
                     lueBuch.Properties.ValueMember = "Buch"
+                    Return True
                 Else
                     Throw New SQLGetDataTableException("Fehler beim Lesen der Datenbanktabelle 'EVBEVIOWaHaBuecher'!" & vbNewLine & vbNewLine & sSQL)
                 End If
@@ -257,6 +258,7 @@ Partial Class frmPulverbuch20
                 If _atbPulverbuch IsNot Nothing Then
                     'GridControl mit Daten füllen
                     GridControl.DataSource = _atbPulverbuch.Table
+                    Return True
                 Else
                     Throw New SQLGetAdapterTableBuilderException("Fehler beim Lesen der Datenbanktabelle 'EVBEVIOWaHaPulverbuch20'!" & vbNewLine & vbNewLine & sSQL)
                 End If
