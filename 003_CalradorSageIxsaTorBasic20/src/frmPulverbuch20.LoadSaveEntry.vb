@@ -334,7 +334,16 @@ Partial Friend Class frmPulverbuch20
 
 				' One update call writes the table's pending changes, which covers both the added
 				' row and the edited one.
-				clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbPulverbuch)
+				Try
+					clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbPulverbuch)
+				Catch
+					' A new row that could not be written is taken out of the table again, so the
+					' next save does not write it a second time.
+					If _bNew Then
+						_atbPulverbuch.Table.Rows.Remove(_oRow)
+					End If
+					Throw
+				End Try
 
 				' This is reached only if the update did not throw. On failure _bNew stays True
 				' and the fields keep their old display.
