@@ -17,6 +17,7 @@ Partial Friend Class frmPulverbuch20
         Dim bSuccess As Boolean
         Dim nLfdNr As Integer
         Dim dtAenderung As Date = Date.Now
+        Dim bTransaction As Boolean = False
 
         bSuccess = False
 
@@ -26,6 +27,7 @@ Partial Friend Class frmPulverbuch20
                 ' the command is enlisted in it. Because of this, the Transaction is also set on
                 ' the shared Command.
                 SQLData.Transaction = SQLData.Connection.BeginTransaction
+                bTransaction = True
                 SQLData.Command.Transaction = SQLData.Transaction
 
                 ' The condition 1 = 2 matches no rows. Only the table schema is loaded, so the
@@ -47,6 +49,8 @@ Partial Friend Class frmPulverbuch20
                             oRowNew.Item("Buch") = psPulverbuchNeu
                             oRowNew.Item("LfdNr") = nLfdNr
                             oRowNew.Item("Pulverbezeichnung") = objRow.Item("Pulverbezeichnung")
+                            oRowNew.Item("Pulvertyp") = objRow.Item("Pulvertyp")
+                            oRowNew.Item("Pulverform") = objRow.Item("Pulverform")
                             oRowNew.Item("Pulvercode") = objRow.Item("Pulvercode")
                             oRowNew.Item("Herstellungsjahr") = objRow.Item("Herstellungsjahr")
                             oRowNew.Item("Gewicht") = objRow.Item("Gewicht")
@@ -60,6 +64,7 @@ Partial Friend Class frmPulverbuch20
                             oRowNew.Item("Ueberlasser_Firma") = objRow.Item("Ueberlasser_Firma")
                             oRowNew.Item("Ueberlasser_Nachname") = objRow.Item("Ueberlasser_Nachname")
                             oRowNew.Item("Ueberlasser_Vorname") = objRow.Item("Ueberlasser_Vorname")
+                            oRowNew.Item("Ueberlasser_Geburtsort") = objRow.Item("Ueberlasser_Geburtsort")
                             oRowNew.Item("Ueberlasser_Geburtsdatum") = objRow.Item("Ueberlasser_Geburtsdatum")
                             oRowNew.Item("Ueberlasser_Strasse") = objRow.Item("Ueberlasser_Strasse")
                             oRowNew.Item("Ueberlasser_PLZ") = objRow.Item("Ueberlasser_PLZ")
@@ -77,6 +82,7 @@ Partial Friend Class frmPulverbuch20
                             oRowNew.Item("Erwerber_Firma") = objRow.Item("Erwerber_Firma")
                             oRowNew.Item("Erwerber_Nachname") = objRow.Item("Erwerber_Nachname")
                             oRowNew.Item("Erwerber_Vorname") = objRow.Item("Erwerber_Vorname")
+                            oRowNew.Item("Erwerber_Geburtsort") = objRow.Item("Erwerber_Geburtsort")
                             oRowNew.Item("Erwerber_Geburtsdatum") = objRow.Item("Erwerber_Geburtsdatum")
                             oRowNew.Item("Erwerber_Strasse") = objRow.Item("Erwerber_Strasse")
                             oRowNew.Item("Erwerber_PLZ") = objRow.Item("Erwerber_PLZ")
@@ -129,10 +135,12 @@ Partial Friend Class frmPulverbuch20
         Finally
             ' Any exception in the Try leaves bSuccess False. In that case both the inserts and
             ' the closing of the old book are rolled back.
-            If bSuccess Then
-                SQLData.Transaction.Commit()
-            Else
-                SQLData.Transaction.Rollback()
+            If bTransaction Then
+                If bSuccess Then
+                    SQLData.Transaction.Commit()
+                Else
+                    SQLData.Transaction.Rollback()
+                End If
             End If
             bSQLDisconnect()
         End Try
@@ -311,7 +319,12 @@ Partial Friend Class frmPulverbuch20
                     ' Each copy is saved on its own, outside a transaction. This lets the next MAX
                     ' query see it. If a later copy fails, the earlier ones stay saved, and only
                     ' the error message is shown instead of the count.
-                    SQLData.UpdateAdapterTableBuilder(_atbPulverbuch)
+                    Try
+                        SQLData.UpdateAdapterTableBuilder(_atbPulverbuch)
+                    Catch
+                        _atbPulverbuch.Table.Rows.Remove(oRowNew)
+                        Throw
+                    End Try
 
                     ' nCount drives both the serial offset and the number shown in the final
                     ' message.
@@ -370,8 +383,8 @@ Partial Friend Class frmPulverbuch20
 
                 'Eingänge aktueller Monat
                 sSQL = "SELECT COUNT (*) As CountIn FROM EVBEVIOWaHaPulverbuch20 " & _
-                       "WHERE Buch = '" & sBuch & "' AND Month(Eingangsdatum) = Month('" & dtHeute.ToString("MM.dd.yyyy") & "') " & _
-                       "AND Year(Eingangsdatum) = Year('" & dtHeute.ToString("MM.dd.yyyy") & "')"
+                       "WHERE Buch = '" & sBuch & "' AND Month(Eingangsdatum) = Month('" & dtHeute.ToString("yyyyMMdd") & "') " & _
+                       "AND Year(Eingangsdatum) = Year('" & dtHeute.ToString("yyyyMMdd") & "')"
                 drfx = SQLData.GetDataReader(sSQL)
                 If drfx.HasRows Then
                     drfx.Read()
@@ -381,8 +394,8 @@ Partial Friend Class frmPulverbuch20
 
                 'Ausgänge aktueller Monat
                 sSQL = "SELECT COUNT (*) As CountOut FROM EVBEVIOWaHaPulverbuch20 " & _
-                       "WHERE Buch = '" & sBuch & "' AND Month(Ausgangsdatum) = Month('" & dtHeute.ToString("MM.dd.yyyy") & "') " & _
-                       "AND Year(Ausgangsdatum) = Year('" & dtHeute.ToString("MM.dd.yyyy") & "')"
+                       "WHERE Buch = '" & sBuch & "' AND Month(Ausgangsdatum) = Month('" & dtHeute.ToString("yyyyMMdd") & "') " & _
+                       "AND Year(Ausgangsdatum) = Year('" & dtHeute.ToString("yyyyMMdd") & "')"
                 drfx = SQLData.GetDataReader(sSQL)
                 If drfx.HasRows Then
                     drfx.Read()
