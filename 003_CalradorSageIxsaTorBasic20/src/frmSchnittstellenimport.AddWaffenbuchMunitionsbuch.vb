@@ -303,14 +303,14 @@ Partial Friend Class frmSchnittstellenimport
             End If
           Next
 
+          SQLData.UpdateAdapterTableBuilder(_atbMunitionsBuch)
+          ' _nCountAll is set outside this method; the message compares it with the rows actually
+          ' staged.
+          MessageBox.Show("Es wurden " & nAddCount & " von " & _nCountAll & " Datensätzen importiert", "Meldung", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
       End If
 
-      ' _nCountAll is set outside this method; the message compares it with the rows actually
-      ' staged.
-      MessageBox.Show("Es wurden " & nAddCount & " von " & _nCountAll & " Datensätzen importiert", "Meldung", MessageBoxButtons.OK, MessageBoxIcon.Information)
-      SQLData.UpdateAdapterTableBuilder(_atbMunitionsBuch)
       Return True
     Catch ex As Exception
       MessageBox.Show("Fehler in frmSchnittstellenimport.UpdateMunitionsbuch(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
