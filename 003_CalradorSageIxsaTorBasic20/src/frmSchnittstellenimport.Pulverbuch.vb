@@ -99,12 +99,13 @@ Partial Friend Class frmSchnittstellenimport
                     Next
                 End If
 
+                ' Nothing reaches the database before these calls; all updates and additions
+                ' live only in the in-memory tables until here. Existing rows are saved before
+                ' new ones.
+                SQLData.UpdateAdapterTableBuilder(_atbPulverBuchUpdate)
+                SQLData.UpdateAdapterTableBuilder(_atbPulverBuchAdd)
+                MessageBox.Show("Es wurden " & nCountOK & " von " & _nCountAll & " Datensätzen importiert", "Meldung", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-            MessageBox.Show("Es wurden " & nCountOK & " von " & _nCountAll & " Datensätzen importiert", "Meldung", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            ' Nothing reaches the database before these calls; all updates and additions live only
-            ' in the in-memory tables until here. Existing rows are saved before new ones.
-            SQLData.UpdateAdapterTableBuilder(_atbPulverBuchUpdate)
-            SQLData.UpdateAdapterTableBuilder(_atbPulverBuchAdd)
 
             Return True
         Catch ex As Exception
@@ -122,7 +123,7 @@ Partial Friend Class frmSchnittstellenimport
     ''' </summary>
     Private Function CheckPulvercode(ByVal psPulvercode As String) As Boolean
         Try
-            If psPulvercode <> String.Empty OrElse Not psPulvercode Is Nothing Then
+            If psPulvercode <> String.Empty AndAlso Not psPulvercode Is Nothing Then
                 ' Only rows loaded for this book are searched, not rows added earlier in this run.
                 ' Two import rows with the same new Pulvercode therefore become two new entries.
                 For Each oRow As DataRow In _atbPulverBuchUpdate.Table.Rows
@@ -377,8 +378,8 @@ Partial Friend Class frmSchnittstellenimport
                 Next
             End If
 
-            MessageBox.Show("Es wurden " & cBasics.sConvertToString(nCountOK) & " von " & cBasics.sConvertToString(_nCountAll) & " Datensätzen importiert", "Meldung", MessageBoxButtons.OK, MessageBoxIcon.Information)
             SQLData.UpdateAdapterTableBuilder(_atbWTBuch)
+            MessageBox.Show("Es wurden " & cBasics.sConvertToString(nCountOK) & " von " & cBasics.sConvertToString(_nCountAll) & " Datensätzen importiert", "Meldung", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Return True
         Catch ex As Exception
