@@ -27,7 +27,7 @@ Partial Friend Class frmSchnittstellenimport
     Private Function CheckWTSeriennummer(psSeriennummer As String) As Boolean
 
         Try
-            If psSeriennummer <> String.Empty Or Not psSeriennummer Is Nothing Then
+            If psSeriennummer <> String.Empty AndAlso Not psSeriennummer Is Nothing Then
                 For Each drRow As DataRow In _atbWTBuch.Table.Rows
                     If sConvertToString(drRow("Seriennummer")) = psSeriennummer Then
                         Return True
@@ -325,6 +325,7 @@ Partial Friend Class frmSchnittstellenimport
                     chkIstBeispiel.Checked = True
                     txtDateiPfad.Text = sPfadKopie
                 End If
+                Return True
             End If
 
         Catch ex As Exception
