@@ -57,26 +57,27 @@ Public Class frmTicketErstellen
 
     Private Function LoadScreenshot() As Boolean
         Try
-            Dim openfile As New OpenFileDialog
-            openfile.AddExtension = True
-            openfile.DefaultExt = ".jpg"
-            openfile.CheckFileExists = True
-            openfile.Multiselect = False
-            openfile.Filter = "Bilddateien(*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.GIF;*.PNG|Alle Dateien (*.*)|*.*"
-            openfile.Title = "Datei für Screenshot auswählen"
-            openfile.InitialDirectory = My.Application.Info.DirectoryPath
-            ' If the dialog is cancelled, the earlier selection and label text are kept. The
-            ' function still returns True in that case.
-            If openfile.ShowDialog() = DialogResult.OK Then
-                _sPfad = openfile.FileName
-                If _sPfad <> String.Empty Then
-                    _bScreenshot = True
-                    lblPfad.Text = openfile.FileName
-                Else
-                    _bScreenshot = False
-                    lblPfad.Text = "Kein Screenshot ausgewählt. Bitte wählen Sie einen Screenshot aus!"
+            Using openfile As New OpenFileDialog
+                openfile.AddExtension = True
+                openfile.DefaultExt = ".jpg"
+                openfile.CheckFileExists = True
+                openfile.Multiselect = False
+                openfile.Filter = "Bilddateien(*.BMP;*.JPG;*.GIF;*.PNG)|*.BMP;*.JPG;*.GIF;*.PNG|Alle Dateien (*.*)|*.*"
+                openfile.Title = "Datei für Screenshot auswählen"
+                openfile.InitialDirectory = My.Application.Info.DirectoryPath
+                ' If the dialog is cancelled, the earlier selection and label text are kept. The
+                ' function still returns True in that case.
+                If openfile.ShowDialog() = DialogResult.OK Then
+                    _sPfad = openfile.FileName
+                    If _sPfad <> String.Empty Then
+                        _bScreenshot = True
+                        lblPfad.Text = openfile.FileName
+                    Else
+                        _bScreenshot = False
+                        lblPfad.Text = "Kein Screenshot ausgewählt. Bitte wählen Sie einen Screenshot aus!"
+                    End If
                 End If
-            End If
+            End Using
 
             Return True
         Catch ex As Exception
@@ -97,6 +98,8 @@ Public Class frmTicketErstellen
         ' This check runs after the body has been built, so BuildBody must not depend on the
         ' fields being filled in.
         If Not CheckSend() Then
+            objSmtp.Dispose()
+            objMail.Dispose()
             Return False
         End If
 
