@@ -314,9 +314,10 @@ Partial Friend Class frmWaffenbuch
 
         Try
 
-            Dim frmMeldeCenter As New frmNWRMeldeCenter
+            Using frmMeldeCenter As New frmNWRMeldeCenter
 
-            frmMeldeCenter.ShowDialog()
+                frmMeldeCenter.ShowDialog()
+            End Using
 
             ' ShowDialog blocks, so the register reloads only after the reporting centre closes
             ' and shows any changes made there.
