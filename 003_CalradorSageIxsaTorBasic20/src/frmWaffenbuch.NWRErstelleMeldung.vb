@@ -167,7 +167,7 @@ Partial Friend Class frmWaffenbuch
                             If sConvertToString(_oRow("Ueberlasser_NWRErlaubnisID")) <> String.Empty Then oNWRErwerber.erwerbsErlaubnisID = sConvertToString(_oRow("Ueberlasser_NWRErlaubnisID"))
 
                             oNWRErwerber.erwerbersartCode = NWRArgumente.Art
-                            oNWRErwerber.grundEntfallAnzeigepflicht = NWRArgumente.Art
+                            oNWRErwerber.grundEntfallAnzeigepflicht = NWRArgumente.Grund
 
                             'Besitz oder Erwerbsdatum des Ueberlassers anbehandeln
                             If nConvertToInteger(_oRow("Ueberlasser_NWRInBesitz")) Then oNWRErwerber.inBesitz = True
@@ -343,11 +343,13 @@ Partial Friend Class frmWaffenbuch
                         If (conn.SetzeMeldungAb(nNWRMeldungArtId, oNWRWaffe, oNWRErwerber)) Then
                             _oRow("NWRLetzteMeldungID") = nMeldungID
                             clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbWaffenbuch)
+                            NWRErstelleMeldung = True
                         End If
 
                     End If
 
                     oCrypt = Nothing
+                    frmNWRMeldungErstellen.Dispose()
                     frmNWRMeldungErstellen = Nothing
                     GC.Collect()
                 End If
