@@ -51,9 +51,9 @@ Partial Friend Class frmWaffenbuch
                     End If
                 End If
 
-                ' This prompt sits outside the two transfer checks, so it is also shown when a
-                ' transfer returned False. In that case both Ids passed on are still 0.
-                If MessageBox.Show("Möchten Sie den Waffenteiltausch gleich an das NWR melden?", "Waffenteil hinzufügen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                ' This prompt sits outside the two transfer checks. It is only shown when both
+                ' Ids were read, so a transfer that returned False leaves no prompt.
+                If nIdAlterWaffenteil <> 0 AndAlso nIdNeuerWaffenteil <> 0 AndAlso MessageBox.Show("Möchten Sie den Waffenteiltausch gleich an das NWR melden?", "Waffenteil hinzufügen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                     ' The Ids are passed in the order {nIdAlterWaffenteil, nIdNeuerWaffenteil},
                     ' together with the chosen part's stock book.
                     NWRErstelleMeldung("Austausch eines Waffenteils", False, {nIdAlterWaffenteil, nIdNeuerWaffenteil}, oWaffenteil.WTBuch)
@@ -64,6 +64,7 @@ Partial Friend Class frmWaffenbuch
                 ' as a quoted string.
                 Me.GridViewWaffenteile.ActiveFilterString = "LfdNr = '" & cBasics.sConvertToString(_oRow("LfdNr")) & "'"
             End If
+            oFrmWaffenteilauswahl.Dispose()
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.WaffenteilTauschen(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
