@@ -530,7 +530,7 @@ Partial Class frmWaffenbuch
         'gcErwerber_EWB_LfdNr
         '
         Me.gcErwerber_EWB_LfdNr.Caption = "Erwerber EWB Nummer"
-        Me.gcErwerber_EWB_LfdNr.FieldName = "gcErwerber_EWB_LfdNr"
+        Me.gcErwerber_EWB_LfdNr.FieldName = "Erwerber_EWB_LfdNr"
         Me.gcErwerber_EWB_LfdNr.Name = "gcErwerber_EWB_LfdNr"
         '
         'gcErwerber_NWRPersonID
