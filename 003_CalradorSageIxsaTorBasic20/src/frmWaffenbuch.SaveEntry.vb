@@ -548,6 +548,7 @@ Partial Friend Class frmWaffenbuch
                     ' the latest log instead of the one loaded when the form opened.
                     txtProtokoll.Text = sProtokollString
                     txtGeaendertAm.EditValue = dtmNow.ToString("dd.MM.yyyy HH:mm:ss")
+                    SaveEntry = True
 
                 Else
                     ' This exception is reported by the Catch below like every other failure in
@@ -558,6 +559,9 @@ Partial Friend Class frmWaffenbuch
         Catch ex As Exception
             ' Every failure, including numbering, catalogue lookup and database update, ends here
             ' as a message box. The exception is not passed on to the caller.
+            If _bNew AndAlso _oRow IsNot Nothing AndAlso _oRow.RowState = DataRowState.Added Then
+                _atbWaffenbuch.Table.Rows.Remove(_oRow)
+            End If
             MessageBox.Show("Fehler in frmWaffenbuch.SaveEntry(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Finally runs on every exit: after a successful save, after an error, and when
