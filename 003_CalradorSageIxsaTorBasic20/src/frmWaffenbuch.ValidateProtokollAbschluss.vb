@@ -164,30 +164,33 @@ Partial Class frmWaffenbuch
             Dim sVonWaffenbuch As String = sConvertToString(lueBuch.EditValue)
             Dim sZuWaffenbuch As String = String.Empty
             ' get target waffenbuch/mode
-            Dim oFrmAbschluss As New frmWaffenbuchabschluss()
+            Using oFrmAbschluss As New frmWaffenbuchabschluss()
 
-            ' The dialog sets its DialogResult during this call, so the result is read only
-            ' afterwards.
-            sZuWaffenbuch = oFrmAbschluss.Waffenbuchabschluss(sVonWaffenbuch)
+                ' The dialog sets its DialogResult during this call, so the result is read only
+                ' afterwards.
+                sZuWaffenbuch = oFrmAbschluss.Waffenbuchabschluss(sVonWaffenbuch)
 
-            If oFrmAbschluss.DialogResult = DialogResult.OK Then
-                ' check if a valid buch is choosen
-                If Not sZuWaffenbuch = String.Empty Then
-                    ' The form closes only after a successful transfer. On failure or an empty
-                    ' target it stays open for another attempt.
-                    If Waffenbuchuebernahme(sVonWaffenbuch, sZuWaffenbuch) Then
-                        MessageBox.Show("Waffenbuch '" & sVonWaffenbuch & "' wurde erfolgreich in Waffenbuch '" & sZuWaffenbuch & "' übernommen!", "Übernahme erfolgreich durchgeführt!", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        Me.Close()
+                If oFrmAbschluss.DialogResult = DialogResult.OK Then
+                    ' check if a valid buch is choosen
+                    If Not sZuWaffenbuch = String.Empty Then
+                        ' The form closes only after a successful transfer. On failure or an empty
+                        ' target it stays open for another attempt.
+                        If Waffenbuchuebernahme(sVonWaffenbuch, sZuWaffenbuch) Then
+                            MessageBox.Show("Waffenbuch '" & sVonWaffenbuch & "' wurde erfolgreich in Waffenbuch '" & sZuWaffenbuch & "' übernommen!", "Übernahme erfolgreich durchgeführt!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            Me.Close()
+                            Return True
+                        Else
+                            MessageBox.Show("Fehler bei der Übernahme des Waffenbuchs!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End If
                     Else
-                        MessageBox.Show("Fehler bei der Übernahme des Waffenbuchs!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show("Kein gültiges Waffenbuch zur Übernahme ausgewählt!", "Ungültige Auswahl/Eingabe!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
-                Else
-                    MessageBox.Show("Kein gültiges Waffenbuch zur Übernahme ausgewählt!", "Ungültige Auswahl/Eingabe!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
-            End If
+            End Using
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.Waffenbuchabschluss(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        Return False
     End Function
 
 #End Region
