@@ -66,6 +66,7 @@ Partial Friend Class frmWaffenbuch
             If frm.DialogResult = DialogResult.OK AndAlso oClsOptions.Anzahl > 0 Then
                 Call CopyEntry(oClsOptions)
             End If
+            Call frm.Dispose()
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.DatensatzKopieren(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -283,6 +284,7 @@ Partial Friend Class frmWaffenbuch
 
             Dim frm As New frmSchnittstellenimport(oOptions)
             Call frm.ShowDialog()
+            Call frm.Dispose()
 
             ' The book is reloaded however the import dialog was closed, so imported entries show
             ' up.
@@ -332,7 +334,7 @@ Partial Friend Class frmWaffenbuch
                 oDR.Close()
 
                 'Monatseingänge im Buch
-                sSql = "SELECT COUNT (*) As CountIn FROM EVBEVIOWaHaWaffenbuch WHERE Buch = '" & sBuch & "' AND Month(Eingangsdatum) = Month('" & dtToday.ToString("MM.dd.yyyy") & "') AND Year(Eingangsdatum) = Year('" & dtToday.ToString("MM.dd.yyyy") & "')"
+                sSql = "SELECT COUNT (*) As CountIn FROM EVBEVIOWaHaWaffenbuch WHERE Buch = '" & sBuch & "' AND Month(Eingangsdatum) = Month('" & dtToday.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') AND Year(Eingangsdatum) = Year('" & dtToday.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "')"
                 oDR = SQLData.GetDataReader(sSql)
                 If oDR.HasRows Then
                     Call oDR.Read()
@@ -341,7 +343,7 @@ Partial Friend Class frmWaffenbuch
                 oDR.Close()
 
                 'monatsausgänge in Buch
-                sSql = "SELECT COUNT (*) As CountOut FROM EVBEVIOWaHaWaffenbuch WHERE Buch = '" & sBuch & "' AND Month(Ausgangsdatum) = Month('" & dtToday.ToString("MM.dd.yyyy") & "') AND Year(Ausgangsdatum) = Year('" & dtToday.ToString("MM.dd.yyyy") & "')"
+                sSql = "SELECT COUNT (*) As CountOut FROM EVBEVIOWaHaWaffenbuch WHERE Buch = '" & sBuch & "' AND Month(Ausgangsdatum) = Month('" & dtToday.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') AND Year(Ausgangsdatum) = Year('" & dtToday.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "')"
                 oDR = SQLData.GetDataReader(sSql)
                 If oDR.HasRows Then
                     Call oDR.Read()
