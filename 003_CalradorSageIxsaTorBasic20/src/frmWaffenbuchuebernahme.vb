@@ -70,9 +70,9 @@ Friend Class frmWaffenbuchuebernahme
             ' Must be set before ShowDialog, because the Load handler runs the query that excludes
             ' this register.
             _sWaffenbuch = psWaffenbuch
-            Me.ShowDialog()
-
-            sWaffenbuch = Calrador.Common.Functions.cBasics.sConvertToString(lueBuch.EditValue)
+            If Me.ShowDialog() = DialogResult.OK Then
+                sWaffenbuch = Calrador.Common.Functions.cBasics.sConvertToString(lueBuch.EditValue)
+            End If
 
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuchabschluss.Waffenbuchabschluss(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
