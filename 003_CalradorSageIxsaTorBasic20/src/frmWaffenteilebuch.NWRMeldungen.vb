@@ -214,7 +214,7 @@ Partial Public Class frmWaffenteilebuch
                   End If
 
                   oErwerber.erwerbersartCode = oMDFArguments.Art
-                  oErwerber.grundEntfallAnzeigepflicht = oMDFArguments.Art
+                  oErwerber.grundEntfallAnzeigepflicht = oMDFArguments.Grund
 
                   If cBasics.nConvertToInteger(_oRow.Item("Ueberlasser_NWRInBesitz")) <> 0 Then
                     oErwerber.inBesitz = True
@@ -423,6 +423,7 @@ Partial Public Class frmWaffenteilebuch
                   ' only when SetzeMeldungAb succeeds, so a failed send leaves NWRLetzteMeldungID
                   ' unchanged.
                   clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbWTBuch)
+                  NWRErstelleMeldung = True
                 End If
               End If
 
