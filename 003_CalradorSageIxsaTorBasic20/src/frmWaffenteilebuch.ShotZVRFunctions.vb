@@ -172,10 +172,12 @@ Partial Public Class frmWaffenteilebuch
                             oWatf.feingliederung = cBasics.sConvertToString(oRow.Item("NWRwaffentypFeingliederungCode"))
                             oWatf.technischeAusfuehrung = cBasics.sConvertToString(oRow.Item("NWRwaffentechnischeAusfuehrungCode"))
                             oWatf.wesentlichesWT = cBasics.sConvertToString(oRow.Item("NWRWesentlichesWaffenteilCode"))
+                            oWatf.wesentlichesWTVer = SQLData.GetStringFromDB("XWaffeKatalog", "xw_Version", "xw_ShortName = 'wesentlicheswaffenteil' AND xw_Code = '" & Replace(oWatf.wesentlichesWT, "'", "''") & "'")
                             oWaffe.waffenteilen.Add(oWatf)
 
                             ' Sub-WT laden
                             Dim lWTList As List(Of Calrador.Sage.IxsaTor.ConnectorNWR.Objects.Waffenteil) = GetListOfSubWT(sBuch, cBasics.nConvertToInteger(oRow.Item("Id")), nGenerierteMeldungID, oInfos.WTIds, False, False)
+                            If lWTList Is Nothing Then Continue For
                             For Each oTempWT As Calrador.Sage.IxsaTor.ConnectorNWR.Objects.Waffenteil In lWTList
                                 oWaffe.waffenteilen.Add(oTempWT)
                             Next
@@ -204,6 +206,7 @@ Partial Public Class frmWaffenteilebuch
             End If
 
             oCrypt = Nothing
+            oMeldung.Dispose()
             oMeldung = Nothing
             ' The list is reloaded so the newly stored report IDs and locks are shown.
             GC.Collect()
@@ -387,6 +390,7 @@ Partial Public Class frmWaffenteilebuch
 
             Dim oFrmMeldungen As New frmNWRMeldeCenter
             oFrmMeldungen.ShowDialog()
+            oFrmMeldungen.Dispose()
             LoadWTBuch()
 
         Catch ex As Exception
