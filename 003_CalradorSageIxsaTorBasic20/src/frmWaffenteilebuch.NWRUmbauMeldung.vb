@@ -61,8 +61,8 @@ Partial Public Class frmWaffenteilebuch
 
     Private Function NWRErstelleUmbauMeldung() As Boolean
 
-        Dim fOpenMeldung As frmNWRMeldungErstellen
-        Dim fUmbauMeldung As frmNWRUmbauMeldung
+        Dim fOpenMeldung As frmNWRMeldungErstellen = Nothing
+        Dim fUmbauMeldung As frmNWRUmbauMeldung = Nothing
         Dim oCrpyto As New Calrador.Shared.Cryptv6.Crypt
         Dim sAction As String = "Umbau"
         Dim nwrConnector As ConnectorNWR.ConnectorNWR
@@ -277,7 +277,9 @@ Partial Public Class frmWaffenteilebuch
 
                     ' Runs after both branches, but not when an exception is thrown.
                     oCrpyto = Nothing
+                    If fOpenMeldung IsNot Nothing Then fOpenMeldung.Dispose()
                     fOpenMeldung = Nothing
+                    If fUmbauMeldung IsNot Nothing Then fUmbauMeldung.Dispose()
                     fUmbauMeldung = Nothing
 
                     GC.Collect()
@@ -294,6 +296,11 @@ Partial Public Class frmWaffenteilebuch
                             MessageBoxIcon.Error)
 
             Return False
+
+        Finally
+
+            If fOpenMeldung IsNot Nothing Then fOpenMeldung.Dispose()
+            If fUmbauMeldung IsNot Nothing Then fUmbauMeldung.Dispose()
 
         End Try
 
