@@ -15,8 +15,8 @@ Partial Public Class frmWaffenteilebuch
     Private Function NWRErstelleKorrekturMeldung() As Boolean
 
         Dim oCrypt As Crypt = New Crypt()
-        Dim frmNWRMeldungErstellen As frmNWRMeldungErstellen
-        Dim frmNWRDatenKorrektur As frmNWRDatenKorrektur
+        Dim frmNWRMeldungErstellen As frmNWRMeldungErstellen = Nothing
+        Dim frmNWRDatenKorrektur As frmNWRDatenKorrektur = Nothing
         Dim sAktion As String = "Datenkorrektur"
 
         Try
@@ -170,6 +170,8 @@ Partial Public Class frmWaffenteilebuch
                 End If
 
                 oCrypt = Nothing
+                If frmNWRMeldungErstellen IsNot Nothing Then frmNWRMeldungErstellen.Dispose()
+                If frmNWRDatenKorrektur IsNot Nothing Then frmNWRDatenKorrektur.Dispose()
                 frmNWRMeldungErstellen = Nothing
                 frmNWRDatenKorrektur = Nothing
                 GC.Collect()
@@ -349,6 +351,7 @@ Partial Public Class frmWaffenteilebuch
 
             Dim oImport As New frmSchnittstellenimport(oArgumente)
             oImport.ShowDialog()
+            oImport.Dispose()
 
             LoadWTBuch()
 
