@@ -181,7 +181,7 @@ Partial Public Class frmWaffenteilebuch
 
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.GetWaffenbezeichnung(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return False
+            Return String.Empty
         End Try
 
     End Function
@@ -357,6 +357,7 @@ Partial Public Class frmWaffenteilebuch
                     clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbWTBuch)
                     nSeriennummer += 1
                 Next
+                Return True
             Else
                 Throw New SQLConnectionFailedException("Verbindung zur Datenbank gescheitert!")
             End If
