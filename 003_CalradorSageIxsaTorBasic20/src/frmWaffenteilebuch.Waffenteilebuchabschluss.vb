@@ -163,10 +163,12 @@ Partial Public Class frmWaffenteilebuch
         ' Read once, so every entry carried over in this run gets the same log timestamp.
         Dim dNow As DateTime = DateTime.Now
         Dim sProtokoll As String
+        Dim bTransaktion As Boolean = False
 
         Try
             If bSQLConnect() Then
                 SQLData.Transaction = SQLData.Connection.BeginTransaction()
+                bTransaktion = True
                 SQLData.Command.Transaction = SQLData.Transaction
 
                 ' The condition 1 = 2 matches no rows. It yields an empty table with the schema,
@@ -293,7 +295,9 @@ Partial Public Class frmWaffenteilebuch
                             oRowWTBuch.Item("NWRLetzteMeldungID") = oRow.Item("NWRLetzteMeldungID")
 
                             'Umbuchung in EVBEVIOWaHaWTBuch
-                            SubWaffenteileuebernahme(psWaffenteilebuchAlt, nConvertToInteger(oRow.Item("Id")), psWaffenteilebuchNeu, nCounter)
+                            If Not SubWaffenteileuebernahme(psWaffenteilebuchAlt, nConvertToInteger(oRow.Item("Id")), psWaffenteilebuchNeu, nCounter) Then
+                                Throw New Exception("Fehler bei der Umbuchung der verknüpften Waffenteile!")
+                            End If
 
                             ' The linked rows are renumbered with nCounter before it goes up. The
                             ' new entry's Id and the moved LfdNr therefore match.
@@ -333,11 +337,13 @@ Partial Public Class frmWaffenteilebuch
             bReturn = False
         Finally
             ' Commit happens only when every step got as far as bReturn = True. Any exception
-            ' leads to a rollback. The connection is closed in both cases.
-            If bReturn Then
-                SQLData.Transaction.Commit()
-            Else
-                SQLData.Transaction.Rollback()
+            ' after the transaction started leads to a rollback. The connection is closed in both cases.
+            If bTransaktion Then
+                If bReturn Then
+                    SQLData.Transaction.Commit()
+                Else
+                    SQLData.Transaction.Rollback()
+                End If
             End If
             bSQLDisconnect()
         End Try
