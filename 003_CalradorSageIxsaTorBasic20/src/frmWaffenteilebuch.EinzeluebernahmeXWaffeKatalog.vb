@@ -75,7 +75,9 @@ Partial Public Class frmWaffenteilebuch
                 SQLData.UpdateAdapterTableBuilder(_atbWTBuch)
 
                 ' Untertabellen übertragen/aktualisieren
-                SubWaffenteileuebernahme(psWTBuchAlt, snLfdnr, psWTBuchNeu, snId)
+                If Not SubWaffenteileuebernahme(psWTBuchAlt, snLfdnr, psWTBuchNeu, snId) Then
+                    Throw New Exception("Fehler bei der Umbuchung der verknüpften Waffenteile!")
+                End If
 
                 ' Form-Daten aktualisieren
                 txtProtokoll.Text = sProtokoll
@@ -425,24 +427,26 @@ Partial Public Class frmWaffenteilebuch
     Private Function Behoerdenauswahl() As Boolean
         Try
             Dim sBehoerdendaten As String = String.Empty
-            Dim frmBehoerde As New frmBehoerdenauswahl
-            Dim clsBehoerde As clsBehoerde = frmBehoerde.Behoerdenauswahl()
+            Using frmBehoerde As New frmBehoerdenauswahl
+                Dim clsBehoerde As clsBehoerde = frmBehoerde.Behoerdenauswahl()
 
-            ' Only an OK result fills the field. Cancelling leaves the previous text as it was.
-            If frmBehoerde.DialogResult = Windows.Forms.DialogResult.OK Then
+                ' Only an OK result fills the field. Cancelling leaves the previous text as it was.
+                If frmBehoerde.DialogResult = Windows.Forms.DialogResult.OK Then
 
-                ' Six lines: name, street, postcode and town on one line, then phone, fax and
-                ' e-mail each behind their label.
-                sBehoerdendaten = clsBehoerde.Bezeichnung & vbNewLine &
-                                  clsBehoerde.Strasse & vbNewLine &
-                                  clsBehoerde.PLZ & " " & clsBehoerde.Ort & vbNewLine &
-                                  "Tel: " & clsBehoerde.Telefon & vbNewLine &
-                                  "Fax: " & clsBehoerde.Fax & vbNewLine &
-                                  "E-Mail: " & clsBehoerde.Email
+                    ' Six lines: name, street, postcode and town on one line, then phone, fax and
+                    ' e-mail each behind their label.
+                    sBehoerdendaten = clsBehoerde.Bezeichnung & vbNewLine &
+                                      clsBehoerde.Strasse & vbNewLine &
+                                      clsBehoerde.PLZ & " " & clsBehoerde.Ort & vbNewLine &
+                                      "Tel: " & clsBehoerde.Telefon & vbNewLine &
+                                      "Fax: " & clsBehoerde.Fax & vbNewLine &
+                                      "E-Mail: " & clsBehoerde.Email
 
-                txtMeldebehoerde.Text = sBehoerdendaten
+                    txtMeldebehoerde.Text = sBehoerdendaten
+                    Return True
 
-            End If
+                End If
+            End Using
 
         Catch ex As System.Exception
             MessageBox.Show("Fehler In frmWaffenbuch.Behoerdenauswahl() :  " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
