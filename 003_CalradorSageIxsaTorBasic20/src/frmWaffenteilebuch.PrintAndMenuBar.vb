@@ -150,6 +150,8 @@ Partial Public Class frmWaffenteilebuch
 
             If _bNew Then 'Neu erfasster datensatz
                 MessageBox.Show("Sie müssen den neuen Datensatz erst speichern bevor Sie einen Waffenteilbegleitschein drucken können!", "Nicht gespeicherter Datensatz!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ElseIf _oRow Is Nothing Then 'Kein Datensatz ausgewählt
+                MessageBox.Show("Sie müssen erst einen Eintrag aus dem Waffenteilebuch laden bevor Sie einen Waffenteilbegleitschein drucken können!", "Kein Datensatz geladen!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ElseIf nModus = 1 AndAlso dteEingangsdatum.EditValue Is Nothing Then
                 MessageBox.Show("Bei eingehenden Waffenteilbegleitscheinen müssen Eingangsdaten gesetzt sein!", "Nicht gespeicherter Datensatz!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ElseIf nModus = 2 AndAlso dteAusgangsdatum.EditValue Is Nothing Then
