@@ -36,6 +36,7 @@ Partial Class frmWaffenteilebuch
         Me.gcUeberlasser_Geburtsdatum.Name = "gcUeberlasser_Geburtsdatum"
         Me.gcUeberlasser_Geburtsdatum.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[True]
         Me.gcUeberlasser_Geburtsort.Caption = "Überlasser Geburtsort"
+        Me.gcUeberlasser_Geburtsort.FieldName = "Ueberlasser_Geburtsort"
         Me.gcUeberlasser_Geburtsort.Name = "gcUeberlasser_Geburtsort"
         Me.gcUeberlasser_Geburtsort.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[True]
         Me.gcUeberlasser_Strasse.Caption = "Überlasser Strasse"
@@ -51,6 +52,7 @@ Partial Class frmWaffenteilebuch
         Me.gcUeberlasser_PLZ.Name = "gcUeberlasser_PLZ"
         Me.gcUeberlasser_PLZ.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[True]
         Me.gcUeberlasser_Ort.Caption = "Überlasser Ort"
+        Me.gcUeberlasser_Ort.FieldName = "Ueberlasser_Ort"
         Me.gcUeberlasser_Ort.Name = "gcUeberlasser_Ort"
         Me.gcUeberlasser_Ort.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[True]
         Me.gcUeberlasser_Land.Caption = "Überlasser Land"
@@ -90,6 +92,7 @@ Partial Class frmWaffenteilebuch
         Me.gcUeberlasser_NWRPersonID.Name = "gcUeberlasser_NWRPersonID"
         Me.gcUeberlasser_NWRPersonID.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[True]
         Me.gcUeberlasser_NWRErlaubnisID.Caption = "Überlasser NWR ErlaubnisID"
+        Me.gcUeberlasser_NWRErlaubnisID.FieldName = "Ueberlasser_NWRErlaubnisID"
         Me.gcUeberlasser_NWRErlaubnisID.Name = "gcUeberlasser_NWRErlaubnisID"
         Me.gcUeberlasser_NWRErlaubnisID.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[True]
         Me.gcErwerber_Anrede.Caption = "Erwerber Anrede"
@@ -165,6 +168,7 @@ Partial Class frmWaffenteilebuch
         Me.gcErwerber_EWB_LfdNr.Name = "gcErwerber_EWB_LfdNr"
         Me.gcErwerber_EWB_LfdNr.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[True]
         Me.gcErwerber_NWRPersonID.Caption = "Erwerber NWR PersonID"
+        Me.gcErwerber_NWRPersonID.FieldName = "Erwerber_NWRPersonID"
         Me.gcErwerber_NWRPersonID.Name = "gcErwerber_NWRPersonID"
         Me.gcErwerber_NWRPersonID.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[True]
         Me.gcErwerber_NWRErlaubnisID.Caption = "Erwerber NWR ErlaubnisID"
