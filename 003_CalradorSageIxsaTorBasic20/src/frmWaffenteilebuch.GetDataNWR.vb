@@ -477,6 +477,7 @@ Partial Public Class frmWaffenteilebuch
 
                 Else
                     Windows.Forms.MessageBox.Show("Fehler beim Einbau des Waffenteils!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return False
                 End If
 
                 If _oWaffenteil.NWRWaffenteilID <> String.Empty Then
