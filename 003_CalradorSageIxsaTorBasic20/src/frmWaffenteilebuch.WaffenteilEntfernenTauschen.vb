@@ -65,13 +65,13 @@ Partial Public Class frmWaffenteilebuch
 
                         MessageBox.Show("Das Waffentei wurde erfolgreich aus dem übergeordneten Waffenteil ausgebaut!", "Übernahme erfolgreich durchgeführt!", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
+                        If MessageBox.Show("Möchten Sie die Waffenteilentnahme gleich an das NWR melden?", "Waffenteil entfernen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                            'Call NWRmeldung fürs WaffenteileBuch
+                            Call NWRErstelleMeldung("Entnahme", False, New Integer() {nBuchID}, sWTbuch)
+                        End If
+
                     Else
                         MessageBox.Show("Fehler beim Ausbau des Waffenteils!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    End If
-
-                    If MessageBox.Show("Möchten Sie die Waffenteilentnahme gleich an das NWR melden?", "Waffenteil entfernen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                        'Call NWRmeldung fürs WaffenteileBuch
-                        Call NWRErstelleMeldung("Entnahme", False, New Integer() {nBuchID}, sWTbuch)
                     End If
 
 
@@ -155,12 +155,11 @@ Partial Public Class frmWaffenteilebuch
                         ' the grid reload are then skipped.
                         Throw New SQLConnectionFailedException("Verbindung zur Datenbank gescheitert!")
                     End If
-                End If
 
-
-                If MessageBox.Show("Möchten Sie den Waffenteiltausch gleich an das NWR melden?", "Waffenteil hinzufügen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                    'Call NWRmeldung fürs WaffenteileBuch
-                    Call NWRErstelleMeldung("Austausch eines Waffenteils", False, New Integer() {nEinbauID, nBuchID}, wTeil.WTBuch)
+                    If MessageBox.Show("Möchten Sie den Waffenteiltausch gleich an das NWR melden?", "Waffenteil hinzufügen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                        'Call NWRmeldung fürs WaffenteileBuch
+                        Call NWRErstelleMeldung("Austausch eines Waffenteils", False, New Integer() {nEinbauID, nBuchID}, wTeil.WTBuch)
+                    End If
                 End If
 
                 Call LoadSubWTBuch()
