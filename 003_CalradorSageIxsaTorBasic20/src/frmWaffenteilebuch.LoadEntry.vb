@@ -313,6 +313,7 @@ Partial Public Class frmWaffenteilebuch
                 ' previous filter stays.
                 GridViewWaffenteile.ActiveFilterString = "LfdNr = '" & sConvertToString(_oRow.Item("Id")) &
                                                          "'"
+                Return True
             End If
         Catch ex As Exception
             ' Any error while filling the controls is shown in a message box and not rethrown.
@@ -320,6 +321,7 @@ Partial Public Class frmWaffenteilebuch
             ' fields.
             MessageBox.Show("Fehler in frmWaffenteilebuch.LoadEntry(): " & ex.Message, "Fehler",
                             MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End Try
     End Function
 
