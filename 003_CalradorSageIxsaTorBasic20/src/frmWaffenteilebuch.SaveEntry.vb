@@ -609,6 +609,7 @@ Partial Public Class frmWaffenteilebuch
                 _bNew = False
                 txtProtokoll.Text = sProtokoll
                 dteGeaendertAm.EditValue = dDateTime.ToString("dd.MM.yyyy HH:mm:ss")
+                Return True
 
             Else
 
@@ -620,6 +621,9 @@ Partial Public Class frmWaffenteilebuch
 
             ' Every failure in this method, including validation queries, lookups, Id retrieval
             ' and saving, ends here. It is shown to the user as a message box and not rethrown.
+            If _bNew AndAlso _oRow IsNot Nothing AndAlso _oRow.RowState = DataRowState.Added Then
+                _atbWTBuch.Table.Rows.Remove(_oRow)
+            End If
             MessageBox.Show("Fehler in frmWaffenteilebuch.SaveEntry(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
