@@ -84,7 +84,7 @@ Public Class frmWaffenteilebuchabschluss
             ' value to leave the closed register out of the list.
             _sWaffenteilebuch = psWaffenteilebuch
 
-            Me.ShowDialog()
+            If Me.ShowDialog() <> DialogResult.OK Then Exit Function
 
             ' ValueMember is "Buch", so this is the register key, not its display name.
             Waffenteilebuchabschluss = Common.Functions.cBasics.sConvertToString(Me.lueBuch.EditValue)
