@@ -81,7 +81,7 @@ Public Class frmWaffenteilebuchuebernahme
             ' This must be set before ShowDialog, because ShowDialog raises Load, and Load runs
             ' the query that leaves this register out of the list.
             _sWaffenteilebuch = psWaffenteilebuch
-            MyBase.ShowDialog()
+            If MyBase.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Return String.Empty
 
             ' The Buch key is read after the dialog closes.
             Return cBasics.sConvertToString(lueBuch.EditValue)
