@@ -77,10 +77,10 @@ Public Class frmWaffenteiltransfer
       ' value to leave the current book out of the list.
       _sWaffenteilebuch = psWTBuch
 
-      ShowDialog()
-
-      ' Empty string if nothing was picked.
-      sWaffenteilebuch = sConvertToString(lueBuch.EditValue)
+      If ShowDialog() = DialogResult.OK Then
+        ' Empty string if nothing was picked or the dialog was cancelled.
+        sWaffenteilebuch = sConvertToString(lueBuch.EditValue)
+      End If
 
     Catch ex As Exception
       MessageBox.Show("Fehler in frmWaffenteiltransfer.Waffeiteilebuchuebernahme(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
