@@ -96,7 +96,7 @@ Partial Class rptPulverbuch
         'txtEWB_GueltigBis
         '
         Me.txtEWB_GueltigBis.CanGrow = False
-        Me.txtEWB_GueltigBis.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.EWB_GueltigBis")})
+        Me.txtEWB_GueltigBis.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.EWB_GueltigBis")})
         Me.txtEWB_GueltigBis.Dpi = 254.0!
         Me.txtEWB_GueltigBis.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtEWB_GueltigBis.LocationFloat = New DevExpress.Utils.PointFloat(1219.0!, 1125.0!)
@@ -110,7 +110,7 @@ Partial Class rptPulverbuch
         'txtEWB_GueltigVon
         '
         Me.txtEWB_GueltigVon.CanGrow = False
-        Me.txtEWB_GueltigVon.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.EWB_GueltigVon")})
+        Me.txtEWB_GueltigVon.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.EWB_GueltigVon")})
         Me.txtEWB_GueltigVon.Dpi = 254.0!
         Me.txtEWB_GueltigVon.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtEWB_GueltigVon.LocationFloat = New DevExpress.Utils.PointFloat(1219.0!, 1073.0!)
@@ -124,7 +124,7 @@ Partial Class rptPulverbuch
         'txtEWB_Ausstellungsdatum
         '
         Me.txtEWB_Ausstellungsdatum.CanGrow = False
-        Me.txtEWB_Ausstellungsdatum.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.EWB_Ausstellungsdatum")})
+        Me.txtEWB_Ausstellungsdatum.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.EWB_Ausstellungsdatum")})
         Me.txtEWB_Ausstellungsdatum.Dpi = 254.0!
         Me.txtEWB_Ausstellungsdatum.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtEWB_Ausstellungsdatum.LocationFloat = New DevExpress.Utils.PointFloat(1219.0!, 1020.0!)
@@ -138,7 +138,7 @@ Partial Class rptPulverbuch
         'txtEWB_Ausstellungsbehoerde
         '
         Me.txtEWB_Ausstellungsbehoerde.CanGrow = False
-        Me.txtEWB_Ausstellungsbehoerde.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.EWB_Ausstellungsbehoerde")})
+        Me.txtEWB_Ausstellungsbehoerde.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.EWB_Ausstellungsbehoerde")})
         Me.txtEWB_Ausstellungsbehoerde.Dpi = 254.0!
         Me.txtEWB_Ausstellungsbehoerde.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtEWB_Ausstellungsbehoerde.LocationFloat = New DevExpress.Utils.PointFloat(1219.0!, 967.0001!)
@@ -152,7 +152,7 @@ Partial Class rptPulverbuch
         'txtEWB_LfdNr
         '
         Me.txtEWB_LfdNr.CanGrow = False
-        Me.txtEWB_LfdNr.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.EWB_LfdNr")})
+        Me.txtEWB_LfdNr.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.EWB_LfdNr")})
         Me.txtEWB_LfdNr.Dpi = 254.0!
         Me.txtEWB_LfdNr.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtEWB_LfdNr.LocationFloat = New DevExpress.Utils.PointFloat(1219.0!, 914.0001!)
@@ -166,7 +166,7 @@ Partial Class rptPulverbuch
         'txtEWB_Nummer
         '
         Me.txtEWB_Nummer.CanGrow = False
-        Me.txtEWB_Nummer.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.EWB_Nummer")})
+        Me.txtEWB_Nummer.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.EWB_Nummer")})
         Me.txtEWB_Nummer.Dpi = 254.0!
         Me.txtEWB_Nummer.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtEWB_Nummer.LocationFloat = New DevExpress.Utils.PointFloat(1219.0!, 862.0001!)
@@ -180,7 +180,7 @@ Partial Class rptPulverbuch
         'txtEWB
         '
         Me.txtEWB.CanGrow = False
-        Me.txtEWB.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.EWB")})
+        Me.txtEWB.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.EWB")})
         Me.txtEWB.Dpi = 254.0!
         Me.txtEWB.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtEWB.LocationFloat = New DevExpress.Utils.PointFloat(1219.0!, 806.0001!)
@@ -278,7 +278,7 @@ Partial Class rptPulverbuch
         'txtLand
         '
         Me.txtLand.CanGrow = False
-        Me.txtLand.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Land")})
+        Me.txtLand.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Land")})
         Me.txtLand.Dpi = 254.0!
         Me.txtLand.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtLand.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 1231.0!)
@@ -292,7 +292,7 @@ Partial Class rptPulverbuch
         'txtOrt
         '
         Me.txtOrt.CanGrow = False
-        Me.txtOrt.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Ort")})
+        Me.txtOrt.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Ort")})
         Me.txtOrt.Dpi = 254.0!
         Me.txtOrt.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtOrt.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 1178.0!)
@@ -306,7 +306,7 @@ Partial Class rptPulverbuch
         'txtPLZ
         '
         Me.txtPLZ.CanGrow = False
-        Me.txtPLZ.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.PLZ")})
+        Me.txtPLZ.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.PLZ")})
         Me.txtPLZ.Dpi = 254.0!
         Me.txtPLZ.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPLZ.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 1125.0!)
@@ -334,7 +334,7 @@ Partial Class rptPulverbuch
         'txtGeburtsdatum
         '
         Me.txtGeburtsdatum.CanGrow = False
-        Me.txtGeburtsdatum.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Geburtsdatum")})
+        Me.txtGeburtsdatum.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Geburtsdatum")})
         Me.txtGeburtsdatum.Dpi = 254.0!
         Me.txtGeburtsdatum.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtGeburtsdatum.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 1020.0!)
@@ -362,7 +362,7 @@ Partial Class rptPulverbuch
         'txtNachname
         '
         Me.txtNachname.CanGrow = False
-        Me.txtNachname.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Nachname")})
+        Me.txtNachname.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Nachname")})
         Me.txtNachname.Dpi = 254.0!
         Me.txtNachname.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtNachname.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 914.0001!)
@@ -376,7 +376,7 @@ Partial Class rptPulverbuch
         'txtVorname
         '
         Me.txtVorname.CanGrow = False
-        Me.txtVorname.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Vorname")})
+        Me.txtVorname.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Vorname")})
         Me.txtVorname.Dpi = 254.0!
         Me.txtVorname.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtVorname.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 860.9999!)
@@ -390,7 +390,7 @@ Partial Class rptPulverbuch
         'txtAnrede
         '
         Me.txtAnrede.CanGrow = False
-        Me.txtAnrede.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Anrede")})
+        Me.txtAnrede.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Anrede")})
         Me.txtAnrede.Dpi = 254.0!
         Me.txtAnrede.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAnrede.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 807.9999!)
@@ -512,7 +512,7 @@ Partial Class rptPulverbuch
         'txtBuchungsbemerkung
         '
         Me.txtBuchungsbemerkung.CanGrow = False
-        Me.txtBuchungsbemerkung.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Buchungsbemerkung")})
+        Me.txtBuchungsbemerkung.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Buchungsbemerkung")})
         Me.txtBuchungsbemerkung.Dpi = 254.0!
         Me.txtBuchungsbemerkung.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtBuchungsbemerkung.LocationFloat = New DevExpress.Utils.PointFloat(926.0!, 243.0!)
@@ -538,7 +538,7 @@ Partial Class rptPulverbuch
         'txtBuchungsdatum
         '
         Me.txtBuchungsdatum.CanGrow = False
-        Me.txtBuchungsdatum.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Buchungsdatum")})
+        Me.txtBuchungsdatum.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Buchungsdatum")})
         Me.txtBuchungsdatum.Dpi = 254.0!
         Me.txtBuchungsdatum.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtBuchungsdatum.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 318.0!)
@@ -552,7 +552,7 @@ Partial Class rptPulverbuch
         'txtBuchungsmenge
         '
         Me.txtBuchungsmenge.CanGrow = False
-        Me.txtBuchungsmenge.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Buchungsmenge")})
+        Me.txtBuchungsmenge.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Buchungsmenge")})
         Me.txtBuchungsmenge.Dpi = 254.0!
         Me.txtBuchungsmenge.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtBuchungsmenge.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 265.0!)
@@ -566,7 +566,7 @@ Partial Class rptPulverbuch
         'txtBuchungsart
         '
         Me.txtBuchungsart.CanGrow = False
-        Me.txtBuchungsart.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Buchungsart")})
+        Me.txtBuchungsart.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Buchungsart")})
         Me.txtBuchungsart.Dpi = 254.0!
         Me.txtBuchungsart.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtBuchungsart.LocationFloat = New DevExpress.Utils.PointFloat(330.0!, 212.0!)
@@ -708,7 +708,7 @@ Partial Class rptPulverbuch
                     Or DevExpress.XtraPrinting.BorderSide.Bottom) _
                     Or DevExpress.XtraPrinting.BorderSide.None), DevExpress.XtraPrinting.BorderSide)
         Me.txtLfdNr.CanGrow = False
-        Me.txtLfdNr.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.LfdNr")})
+        Me.txtLfdNr.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.LfdNr")})
         Me.txtLfdNr.Dpi = 254.0!
         Me.txtLfdNr.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtLfdNr.LocationFloat = New DevExpress.Utils.PointFloat(363.0!, 26.00003!)
@@ -770,7 +770,7 @@ Partial Class rptPulverbuch
         'txtlBuch
         '
         Me.txtlBuch.CanGrow = False
-        Me.txtlBuch.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaMunitionsbuch.Buch")})
+        Me.txtlBuch.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "EVBEVIOWaHaPulverbuch.Buch")})
         Me.txtlBuch.Dpi = 254.0!
         Me.txtlBuch.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtlBuch.LocationFloat = New DevExpress.Utils.PointFloat(297.0!, 11.0!)
