@@ -494,7 +494,7 @@ Namespace Functions
                 sRetval = sRetval & sGetRangeLiteral(sVon, bIsNumeric)
             End If
 
-            If sConvertToString(sVon) <> "" And sConvertToString(sBis) <> "" Then
+            If sConvertToString(sBis) <> "" Then
                 sRetval = sRetval & " and " & TabFieldName & " <= "
                 sRetval = sRetval & sGetRangeLiteral(sBis, bIsNumeric)
             End If
@@ -531,14 +531,15 @@ Namespace Functions
                     If fi.Exists Then
                         ' A FileStream opened with only a FileMode requests read and write access,
                         ' so a read-only file also ends in the Catch and returns Nothing.
-                        Dim fs As IO.FileStream = New IO.FileStream(psFilePath, IO.FileMode.Open)
-                        Dim br As IO.BinaryReader = New IO.BinaryReader(fs)
-                        ' fs.Length is a Long narrowed to Integer for ReadBytes, so files of 2 GB
-                        ' or more overflow and return Nothing.
-                        Dim bData As Byte() = br.ReadBytes(fs.Length)
-                        ' Closing the reader also closes the underlying FileStream.
-                        br.Close()
-                        Return bData
+                        Using fs As IO.FileStream = New IO.FileStream(psFilePath, IO.FileMode.Open)
+                            Dim br As IO.BinaryReader = New IO.BinaryReader(fs)
+                            ' fs.Length is a Long narrowed to Integer for ReadBytes, so files of 2 GB
+                            ' or more overflow and return Nothing.
+                            Dim bData As Byte() = br.ReadBytes(fs.Length)
+                            ' Closing the reader also closes the underlying FileStream.
+                            br.Close()
+                            Return bData
+                        End Using
                     Else
                         Throw New System.Exception
                     End If
@@ -588,6 +589,7 @@ Namespace Functions
                 ' FreeFile returns the next unused VB file number, which FileOpen, FilePut and
                 ' FileClose then share.
                 Dim i As Integer = FreeFile()
+                If IO.File.Exists(psFileName) Then IO.File.Delete(psFileName)
                 FileOpen(i, psFileName, OpenMode.Binary)
                 FilePut(i, pbyData)
                 FileClose(i)
