@@ -41,6 +41,7 @@ Namespace Security.Cryptography
             Catch ex As Exception
                 Console.WriteLine(Err.Description)
                 MsgBox(Err.Description)
+                Throw
             End Try
         End Function
         Public Function gsDecrypt(psEncryptedText As String) As String
@@ -65,6 +66,7 @@ Namespace Security.Cryptography
             Catch ex As Exception
                 Console.WriteLine(Err.Description)
                 MsgBox(Err.Description)
+                Throw
             End Try
         End Function
 
