@@ -66,7 +66,8 @@ Public Class cRijndael128
         Dim lngByteInitVecArray() As Byte
         Dim lngByteSource() As Byte
         Dim lngByteResult() As Byte = New Byte() {}
-        Dim cse As CryptoStream
+        Dim cse As CryptoStream = Nothing
+        Dim lngMSDecryptionStream As MemoryStream = Nothing
 
         'Initialisierungsvektor
         ' Nur für Interoperabilität mit perio:
@@ -88,15 +89,23 @@ Public Class cRijndael128
             lngByteKeyArray = Encoding.ASCII.GetBytes(msKey.ToCharArray)
 
             ReDim lngByteResult(lngByteSource.Length)
-            Dim lngMSDecryptionStream As New MemoryStream(lngByteSource)
+            lngMSDecryptionStream = New MemoryStream(lngByteSource)
             cse = New CryptoStream(lngMSDecryptionStream, lngRijndael.CreateDecryptor(lngByteKeyArray, lngByteInitVecArray), CryptoStreamMode.Read)
             cse.Read(lngByteResult, 0, lngByteResult.Length)
             cse.FlushFinalBlock()
-
-            lngMSDecryptionStream.Close()
-            cse.Close()
         Catch
             ' Fehler werden nicht ausgelöst, da indirekt der richtige Key überprüft wird
+        Finally
+            If lngMSDecryptionStream IsNot Nothing Then
+                lngMSDecryptionStream.Close()
+            End If
+            ' After a failed read Close tries the final block again and throws the same error.
+            Try
+                If cse IsNot Nothing Then
+                    cse.Close()
+                End If
+            Catch
+            End Try
         End Try
         lngStrresult = StripNullCharacters(System.Text.ASCIIEncoding.ASCII.GetString(lngByteResult))
 
@@ -120,7 +129,7 @@ Public Class cRijndael128
 
             Do While lngNullCharPos > 0
                 lngNullCharPos = InStr(lngNullCharPos, _
-                   vstrStringWithNulls, vbNullChar)
+                   lngStringWithoutNulls, vbNullChar)
 
                 If lngNullCharPos > 0 Then
                     lngStringWithoutNulls = Left$(lngStringWithoutNulls, _
