@@ -35,7 +35,7 @@ Namespace Security.Cryptography
                 ' Return encrypted byte string as base64 encoded string
                 Return System.Convert.ToBase64String(enc)
             Catch ex As Exception
-                Return String.Empty
+                Throw
             End Try
         End Function
 
@@ -72,7 +72,7 @@ Namespace Security.Cryptography
                 ' Return the decoded bytes
                 Return decrypted
             Catch
-                Return Nothing
+                Throw
             Finally
                 ' Close the streams
                 result.Close()
