@@ -13,12 +13,12 @@ Namespace ZIP
         ''' <remarks></remarks>
         Public Function gbZipSingleFile(ByVal psFilePath As String, ByVal psZipPath As String) As Boolean
             Try
-                Dim zip As ZipFile = New ZipFile(psZipPath)
-                zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
-                zip.UseZip64WhenSaving = Zip64Option.AsNecessary
-                zip.AddFile(psFilePath, String.Empty)
-                zip.Save()
-                zip = Nothing
+                Using zip As ZipFile = New ZipFile(psZipPath)
+                    zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
+                    zip.UseZip64WhenSaving = Zip64Option.AsNecessary
+                    zip.AddFile(psFilePath, String.Empty)
+                    zip.Save()
+                End Using
                 Return True
             Catch ex As Exception
                 mlExceptions.Add(ex)
@@ -36,13 +36,13 @@ Namespace ZIP
         Public Function gbZipSingleFile(ByVal psFilePath As String, ByVal psZipPath As String, _
                                         psPassword As String) As Boolean
             Try
-                Dim zip As ZipFile = New ZipFile(psZipPath)
-                zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
-                zip.UseZip64WhenSaving = Zip64Option.AsNecessary
-                zip.Password = psPassword
-                zip.AddFile(psFilePath, String.Empty)
-                zip.Save()
-                zip = Nothing
+                Using zip As ZipFile = New ZipFile(psZipPath)
+                    zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
+                    zip.UseZip64WhenSaving = Zip64Option.AsNecessary
+                    zip.Password = psPassword
+                    zip.AddFile(psFilePath, String.Empty)
+                    zip.Save()
+                End Using
                 Return True
             Catch ex As Exception
                 mlExceptions.Add(ex)
@@ -59,14 +59,13 @@ Namespace ZIP
         Public Function gbUnzipFile(ByVal psZipPath As String, ByVal psTargetDir As String, _
                                     pbOverwriteExistingFiles As Boolean) As Boolean
             Try
-                Dim zip As ZipFile = ZipFile.Read(psZipPath)
-                If pbOverwriteExistingFiles = True Then
-                    zip.ExtractAll(psTargetDir, ExtractExistingFileAction.OverwriteSilently)
-                Else
-                    zip.ExtractAll(psTargetDir, ExtractExistingFileAction.DoNotOverwrite)
-                End If
-                zip.Dispose()
-                zip = Nothing
+                Using zip As ZipFile = ZipFile.Read(psZipPath)
+                    If pbOverwriteExistingFiles = True Then
+                        zip.ExtractAll(psTargetDir, ExtractExistingFileAction.OverwriteSilently)
+                    Else
+                        zip.ExtractAll(psTargetDir, ExtractExistingFileAction.DoNotOverwrite)
+                    End If
+                End Using
                 Return True
             Catch ex As Exception
                 mlExceptions.Add(ex)
@@ -84,12 +83,12 @@ Namespace ZIP
         Public Function gbZipDirectory(ByVal psDirPath As String, ByVal psZipPath As String, _
                                             pbIncludeSubdirs As Boolean) As Boolean
             Try
-                Dim zip As ZipFile = New ZipFile(psZipPath)
-                zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
-                zip.UseZip64WhenSaving = Zip64Option.AsNecessary
-                zip.AddSelectedFiles("name = *.*", psDirPath, String.Empty, pbIncludeSubdirs)
-                zip.Save()
-                zip = Nothing
+                Using zip As ZipFile = New ZipFile(psZipPath)
+                    zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
+                    zip.UseZip64WhenSaving = Zip64Option.AsNecessary
+                    zip.AddSelectedFiles("name = *.*", psDirPath, String.Empty, pbIncludeSubdirs)
+                    zip.Save()
+                End Using
                 Return True
             Catch ex As Exception
                 mlExceptions.Add(ex)
@@ -108,28 +107,28 @@ Namespace ZIP
         Public Function gbZipDirectory(ByVal psDirPath As String, ByVal psZipPath As String, _
                                             pbIncludeSubdirs As Boolean, ByVal psFileExtensionsFilter As String) As Boolean
             Try
-                Dim zip As ZipFile = New ZipFile(psZipPath)
-                zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
-                zip.UseZip64WhenSaving = Zip64Option.AsNecessary
-                Dim sFileExtensions() As String
-                If psFileExtensionsFilter.Trim.Length = 0 Then
-                    psFileExtensionsFilter = "*.*"
-                    sFileExtensions = psFileExtensionsFilter.Split(";"c)
-                Else
-                    sFileExtensions = psFileExtensionsFilter.Split(";"c)
-                End If
-                Dim sb As New StringBuilder
-                '...create variable string from string array elements that contain the needed file extensions
-                For i As Integer = 0 To sFileExtensions.Length - 1
-                    If i = 0 Then
-                        sb.Append("name = " + sFileExtensions(i).ToString)
+                Using zip As ZipFile = New ZipFile(psZipPath)
+                    zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestCompression
+                    zip.UseZip64WhenSaving = Zip64Option.AsNecessary
+                    Dim sFileExtensions() As String
+                    If psFileExtensionsFilter.Trim.Length = 0 Then
+                        psFileExtensionsFilter = "*.*"
+                        sFileExtensions = psFileExtensionsFilter.Split(";"c)
                     Else
-                        sb.Append(" OR name = " + sFileExtensions(i).ToString)
+                        sFileExtensions = psFileExtensionsFilter.Split(";"c)
                     End If
-                Next
-                zip.AddSelectedFiles(sb.ToString, psDirPath, String.Empty, pbIncludeSubdirs)
-                zip.Save()
-                zip = Nothing
+                    Dim sb As New StringBuilder
+                    '...create variable string from string array elements that contain the needed file extensions
+                    For i As Integer = 0 To sFileExtensions.Length - 1
+                        If i = 0 Then
+                            sb.Append("name = " + sFileExtensions(i).ToString)
+                        Else
+                            sb.Append(" OR name = " + sFileExtensions(i).ToString)
+                        End If
+                    Next
+                    zip.AddSelectedFiles(sb.ToString, psDirPath, String.Empty, pbIncludeSubdirs)
+                    zip.Save()
+                End Using
                 Return True
             Catch ex As Exception
                 mlExceptions.Add(ex)
