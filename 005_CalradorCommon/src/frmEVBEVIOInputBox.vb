@@ -52,6 +52,7 @@ Friend Class frmEVBEVIOInputBox
 		_sPrompt = psPrompt
 		_sTitle = psTitle
 		_sDefaultRetVal = psDefaultRetVal
+		_sInput = _sDefaultRetVal
 		Me.ShowDialog()
 
 		Return _sInput
@@ -64,6 +65,7 @@ Friend Class frmEVBEVIOInputBox
 		_sTitle = psTitle
 		_sDefaultInput = psDefaultInput
 		_sDefaultRetVal = psDefaultRetVal
+		_sInput = _sDefaultRetVal
 		Me.ShowDialog()
 
 		Return _sInput
