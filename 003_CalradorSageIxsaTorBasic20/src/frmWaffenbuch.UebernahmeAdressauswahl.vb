@@ -27,6 +27,7 @@ Partial Friend Class frmWaffenbuch
         Dim WaffenbuchNeuEintrag As DataRow
         ' Taken once, so all copied rows and their log lines carry the same timestamp.
         Dim dtDate As Date = Date.Now
+        Dim bTransaktion As Boolean = False
 
         Try
             If clsFunctions.bSQLConnect Then
@@ -36,6 +37,7 @@ Partial Friend Class frmWaffenbuch
                 ' Waffenteilebuchuebernahme and the closing UPDATE below, and a rollback undoes
                 ' all of them together.
                 clsFunctions.SQLData.Transaction = clsFunctions.SQLData.Connection.BeginTransaction
+                bTransaktion = True
                 clsFunctions.SQLData.Command.Transaction = clsFunctions.SQLData.Transaction
 
                 ' 1 = 2 matches no row, so the builder gets only the table layout, an empty table
@@ -175,7 +177,9 @@ Partial Friend Class frmWaffenbuch
 
                             ' Waffenteile ins neue Buch übernehmen
                             ' ------------------------------------
-                            Waffenteilebuchuebernahme(psWaffenbuchAlt, cBasics.nConvertToInteger(Waffenbuchentrag("LfdNr")), psWaffenbuchNeu, LfdNrNeu)
+                            If Not Waffenteilebuchuebernahme(psWaffenbuchAlt, cBasics.nConvertToInteger(Waffenbuchentrag("LfdNr")), psWaffenbuchNeu, LfdNrNeu) Then
+                                Throw New Exception("Fehler bei der Umbuchung der Waffenteile!")
+                            End If
 
                             ' The parts rows were already moved on the database by the call above.
                             ' This entry row is only kept in memory until the adapter update after
@@ -218,13 +222,15 @@ Partial Friend Class frmWaffenbuch
             MessageBox.Show("Fehler in frmWaffenbuch.Waffenbuchuebernahme(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             bReturn = False
         Finally
-            ' Commits only when every step set bReturn. Any exception, including a failed parts
-            ' update that threw, ends in a rollback, so the old book stays open and no new entries
-            ' exist.
-            If bReturn Then
-                clsFunctions.SQLData.Transaction.Commit()
-            Else
-                clsFunctions.SQLData.Transaction.Rollback()
+            ' Commits only when every step set bReturn. Any exception, including the one for a failed
+            ' parts update, ends in a rollback once the transaction was started, so the old
+            ' book stays open and no new entries exist.
+            If bTransaktion Then
+                If bReturn Then
+                    clsFunctions.SQLData.Transaction.Commit()
+                Else
+                    clsFunctions.SQLData.Transaction.Rollback()
+                End If
             End If
             ' Runs after commit or rollback in every case, so the connection opened at the start
             ' is always released.
@@ -405,6 +411,7 @@ Partial Friend Class frmWaffenbuch
                     txtMeldebehoerde.Text = strMeldebehoerde
                 End If
             End If ' Ende Dialogresult Ok
+            frmAuswahl.Dispose()
         Catch ex As Exception
             MessageBox.Show("Fehler in frmWaffenbuch.Behoerdenauswahl(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
