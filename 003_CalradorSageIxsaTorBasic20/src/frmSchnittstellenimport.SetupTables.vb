@@ -262,14 +262,14 @@ Partial Friend Class frmSchnittstellenimport
 
                 End If
 
-                ' nCount counts successful updates and appends together, while _nCountAll is the
-                ' total shown as the other figure.
-                MessageBox.Show("Es wurden " & nCount & " von " & _nCountAll & " Datensätzen importiert", "Meldung", MessageBoxButtons.OK, MessageBoxIcon.Information)
-
                 ' Updated rows are written before appended rows; both builders come from the same
                 ' register table.
                 clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbWaffenBuchUpdate)
                 clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbWaffenBuchAdd)
+
+                ' nCount counts successful updates and appends together, while _nCountAll is the
+                ' total shown as the other figure.
+                MessageBox.Show("Es wurden " & nCount & " von " & _nCountAll & " Datensätzen importiert", "Meldung", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 StartUpdateWaffenbuch = True
             Else
                 Throw New SQLConnectionFailedException("Verbindung zur Datenbank gescheitert!")
