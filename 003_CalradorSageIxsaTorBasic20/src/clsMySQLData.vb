@@ -233,8 +233,8 @@ Class clsMySQLData
             Return dt
 
         Catch e As Exception
-            ' Any failure returns Nothing, so callers must test the result instead of catching.
-            Return Nothing
+            ' Any failure is passed on to the caller.
+            Throw
         End Try
 
     End Function
@@ -254,7 +254,7 @@ Class clsMySQLData
 
         Catch e As Exception
 
-            GetDataReader = Nothing
+            Throw
 
         End Try
 
