@@ -9,8 +9,9 @@ Public Class ServicesTests
     Public Sub Sage50Fetch_TakesReceiptsAndDeliveriesIntoTheBook_AndReadsEachDocumentOnce()
         Using oSage As New StandIn("Sage50")
             Dim oMySQL As New clsMySQLData("127.0.0.1", oSage.Port.ToString(), "sage50", "sage50", "sage50")
-            Exec(oMySQL.Command, "INSERT INTO sg_adressen (SG_Adressen_PK, Anrede, Titel, Name, Vorname, LastUpdated) VALUES (@p0, @p1, @p2, @p3, @p4, @p5), (@p6, @p7, NULL, @p8, @p9, @p10)",
-                 1, "Firma", "Waffen Groß GmbH", "Groß", "Waffen", #3/1/2024#, 2, "Herr", "Muster", "Max", #3/5/2024#)
+            ' Fld01 holds the birthplace, Fld05 the date the permit is valid from.
+            Exec(oMySQL.Command, "INSERT INTO sg_adressen (SG_Adressen_PK, Anrede, Titel, Name, Vorname, LastUpdated, Fld01, Fld05) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p11, @p12), (@p6, @p7, NULL, @p8, @p9, @p10, NULL, NULL)",
+                 1, "Firma", "Waffen Groß GmbH", "Groß", "Waffen", #3/1/2024#, 2, "Herr", "Muster", "Max", #3/5/2024#, "Suhl", "01.03.2020")
             Exec(oMySQL.Command, "INSERT INTO sg_auf_artikel (ARTNR, artbeschreibung, Hersteller, FLD01) VALUES (@p0, @p1, @p2, @p3)", "R8", "Blaser R8", "Blaser", "Repetierer")
             Exec(oMySQL.Command, "INSERT INTO sg_auf_fschrift (SG_AUF_FSCHRIFT_PK, ERFART, Datum, SG_ADRESSEN_FK) VALUES (@p0, @p1, @p2, @p3), (@p4, @p5, @p6, @p7)", 1, "19WR", #3/1/2024#, 1, 2, "03LI", #3/5/2024#, 2)
             Exec(oMySQL.Command, "INSERT INTO sg_auf_fpos (SG_AUF_FPOS_PK, SG_AUF_FSCHRIFT_1_FK, ARTNR, Menge) VALUES (@p0, @p1, @p2, @p3), (@p4, @p5, @p6, @p7)", 10, 1, "R8", 2, 20, 2, "R8", 1)
@@ -32,8 +33,8 @@ Public Class ServicesTests
                 End Sub)
 
             Assert.Equal({"Fertig: Alle Belege wurden abgerufen.", "Fertig: Alle Belege wurden abgerufen."}, oBoxes)
-            Dim oRows = Tabelle("SELECT Buch, LfdNr, Waffennummer, Waffenhersteller, Ueberlasser_Firma, Erwerber_Nachname FROM EVBEVIOWaHaWaffenbuch ORDER BY LfdNr").AsEnumerable()
-            Assert.Equal({"1|SN-1|Blaser|Waffen Groß GmbH|Muster", "2|SN-2|Blaser|Waffen Groß GmbH|"},
+            Dim oRows = Tabelle("SELECT Buch, LfdNr, Waffennummer, Waffenhersteller, Ueberlasser_Firma, Erwerber_Nachname, Ueberlasser_Geburtsort FROM EVBEVIOWaHaWaffenbuch ORDER BY LfdNr").AsEnumerable()
+            Assert.Equal({"1|SN-1|Blaser|Waffen Groß GmbH|Muster|Suhl", "2|SN-2|Blaser|Waffen Groß GmbH||Suhl"},
                          oRows.Where(Function(r) CStr(r("Buch")) = "S50").Select(Function(r) String.Join("|", r.ItemArray.Skip(1))))
             Assert.Equal("2", CStr(clsEVBEVIOGrundlagen.GetGrundlagen(16)))
             Assert.NotEqual(String.Empty, CStr(clsEVBEVIOGrundlagen.GetGrundlagen(19)))
