@@ -50,4 +50,20 @@ Public Class BuchverwaltungTests
         Assert.Equal({"BVN1 Waffenbuch False"}, Buecher().Where(Function(s) s.StartsWith("BVN")))
     End Sub
 
+    <Fact>
+    Public Sub NewBookThatTheDatabaseRejects_IsSavedOnceItsDateIsCorrected()
+        Dim oBoxes = RunMain(
+            Sub(oMain)
+                Using oFrm As New frmBuchverwaltung()
+                    NeuesBuch("BVK1", "Waffenbuch", oFrm)
+                    NeuesBuch("BVK2", "Waffenbuch", oFrm, #1/1/1500#)
+                    oFrm.dteEroeffnungsdatum.EditValue = #1/1/2026#
+                    oFrm.cmdSave.PerformClick()
+                End Using
+            End Sub, pbBestaetigen:=True)
+
+        Assert.StartsWith("Fehler: Fehler in frmBuchverwaltung.SaveEntry(): ", Assert.Single(oBoxes))
+        Assert.Equal({"BVK1 Waffenbuch False", "BVK2 Waffenbuch False"}, Buecher().Where(Function(s) s.StartsWith("BVK")))
+    End Sub
+
 End Class
