@@ -143,4 +143,28 @@ Public Class AdressenTests
         Assert.Empty(Zeilen("SELECT ID FROM EVBEVIOWaHaBerechtigungen WHERE EWB = 'WBK rot'"))
     End Sub
 
+    <Fact>
+    Public Sub PermitThatTheDatabaseRejects_IsStoredOnceItsDateIsCorrected()
+        Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmAdressstamm), Sub(f)
+                                          Dim oFrm = CType(f, frmAdressstamm)
+                                          oFrm.cmdNeu.PerformClick()
+                                          oFrm.txtNachname.Text = "Brandl"
+                                          oFrm.cmdSpeichern.PerformClick()
+                                          oFrm.GridView.FocusedRowHandle = Zeile(oFrm.GridView, "Nachname", "Brandl")
+                                          oFrm.TabbedControlGroup1.SelectedTabPage = oFrm.tabWaffenberechtigungen
+                                          oFrm.cmdBerNeu.PerformClick()
+                                          oFrm.txtBerBerechtigung.Text = "WBK gelb"
+                                          oFrm.dteBerGueltigVon.EditValue = New Date(1500, 2, 1)
+                                          oFrm.cmdBerSpeichern.PerformClick()
+                                          oFrm.dteBerGueltigVon.EditValue = New Date(2025, 2, 1)
+                                          oFrm.cmdBerSpeichern.PerformClick()
+                                          oFrm.Close()
+                                      End Sub}}
+        Dim oBoxes = RunMain(Sub(oMain) oMain.BarButtonItemAdressstamm.PerformClick(), oDialogs)
+
+        Assert.StartsWith("Fehler: Fehler in frmAdressstamm.SaveEntryBerechtigungen(): ", Assert.Single(oBoxes))
+        Assert.Equal({"1|WBK gelb|01.02.2025"}, Zeilen("SELECT b.LfdNr, b.EWB, b.GueltigVon FROM EVBEVIOWaHaBerechtigungen b JOIN EVBEVIOWaHaAdressstamm a ON a.ID = b.AdressId WHERE a.Nachname = 'Brandl'"))
+    End Sub
+
 End Class
