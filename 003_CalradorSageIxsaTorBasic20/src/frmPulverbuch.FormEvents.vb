@@ -24,7 +24,7 @@ Partial Friend Class frmPulverbuch
             ' Reset in Finally so the wait cursor never stays after an error.
             Cursor.Current = Cursors.WaitCursor
 
-            GetDataPulverbuecher()
+            If Not GetDataPulverbuecher() Then Exit Sub
 
             ' Setting the index raises lueBuch_EditValueChanged, which loads the first book, the
             ' most recently opened one given the query's sort order.
@@ -52,7 +52,7 @@ Partial Friend Class frmPulverbuch
             ' it.
             _bAbgeschlossen = _dtbPulverbuecher.Rows(lueBuch.ItemIndex).Item("Abgeschlossen")
 
-            LoadPulverbuch()
+            If Not LoadPulverbuch() Then Exit Sub
 
             ' The tabs and options stay hidden until a book has been chosen.
             Me.TabbedGroupPulverbuch.Visibility = LayoutVisibility.Always
@@ -215,6 +215,7 @@ Partial Friend Class frmPulverbuch
                     lueBuch.Properties.DataSource = _dtbPulverbuecher
                     lueBuch.Properties.DisplayMember = "Bezeichnung"
                     lueBuch.Properties.ValueMember = "Buch"
+                    Return True
 
                 Else
                     Throw New SQLGetDataTableException("Fehler beim Lesen der Datenbanktabelle 'EVBEVIOWaHaBuecher'!" & vbCrLf & vbCrLf & SQL)
