@@ -105,6 +105,7 @@ Partial Friend Class frmMunitionsbuch
           ' Buch is the key, so lueBuch.EditValue holds Buch and filters both the entry list and
           ' the LfdNr query.
           lueBuch.Properties.ValueMember = "Buch"
+          Return True
 
         Else
           Throw New SQLGetDataTableException("Fehler beim Lesen der Datenbanktabelle 'EVBEVIOWaHaBuecher'!" & vbCrLf & vbCrLf & sSQLCmd)
@@ -162,6 +163,7 @@ Partial Friend Class frmMunitionsbuch
           ' The grid shows the same table, so rows added or edited in SaveEntry appear without
           ' reloading.
           GridControl.DataSource = _atbMunitionsbuch.Table
+          Return True
 
         Else
           Throw New SQLGetAdapterTableBuilderException("Fehler beim Lesen der Datenbanktabelle 'EVBEVIOWaHaMunitionsbuch'!" & vbCrLf & vbCrLf & sSQLCmd)
@@ -443,7 +445,12 @@ Partial Friend Class frmMunitionsbuch
         End If
 
         ' A single write-back covers both the inserted and the edited row.
-        SQLData.UpdateAdapterTableBuilder(_atbMunitionsbuch)
+        Try
+          SQLData.UpdateAdapterTableBuilder(_atbMunitionsbuch)
+        Catch
+          If _bNew Then _atbMunitionsbuch.Table.Rows.Remove(_oRow)
+          Throw
+        End Try
 
         ' Checked before _bNew is reset. Only a new entry gets its number and creation time shown.
         If _bNew Then
