@@ -12,14 +12,14 @@ Partial Friend Class frmMunitionsbuch
             Cursor.Current = Cursors.WaitCursor
 
             'Get data
-            GetDataMunitionsbuecher()
+            Dim bBuecher As Boolean = GetDataMunitionsbuecher()
 
             'Load grid layout
             LoadGridLayout()
 
             ' Setting ItemIndex raises lueBuch_EditValueChanged, which loads the book. The book
             ' table has to be filled first, or that handler cannot read the selected row.
-            lueBuch.ItemIndex = GetOpenMuBu()
+            If bBuecher Then lueBuch.ItemIndex = GetOpenMuBu()
 
         Catch exc As Exception
             MessageBox.Show("Fehler in frmMunitionsbuch.frmMunitionsbuch_Load(): " & exc.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -56,7 +56,7 @@ Partial Friend Class frmMunitionsbuch
             _bAbgeschlossen = _dtbMunitionsbuecher.Rows(lueBuch.ItemIndex).Item("Abgeschlossen")
             ' The book is loaded before the open or closed layout is applied, and _bAbgeschlossen
             ' must already be set when that layout is chosen.
-            LoadMunitionsbuch()
+            If Not LoadMunitionsbuch() Then Exit Sub
             ' The entry tabs and the options menu only appear once a book has been selected.
             TabbedGroupMunitionsbuch.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
             ddbOptions.Enabled = True
