@@ -349,7 +349,12 @@ Partial Friend Class frmAdressstamm
 
                 End If
 
-                SQLData.UpdateAdapterTableBuilder(_atbAdressen)
+                Try
+                    SQLData.UpdateAdapterTableBuilder(_atbAdressen)
+                Catch
+                    If _bNew Then _atbAdressen.Table.Rows.Remove(_oRow)
+                    Throw
+                End Try
 
                 If _bNew Then
                     ' The new row's ID is taken as the largest ID in the table right after the
