@@ -47,6 +47,26 @@ Public Class PulverbuchTests
     End Sub
 
     <Fact>
+    Public Sub Pulverbuch20_ClosingCarriesTypeFormAndBirthplace()
+        RunBuch(Of frmPulverbuch20)({"PU4|Pulverbuch", "PU5|Pulverbuch"}, Sub(m) m.cmdPulverbuch.PerformClick(),
+            Sub(f)
+                f.lueBuch.EditValue = "PU4"
+                Eingang(f, "VV-3")
+                f.txtPulvertyp.EditValue = "Nitro"
+                f.txtPulverform.EditValue = "Röhrchen"
+                f.txtUeberlasser_Geburtsort.EditValue = "Ulm"
+                f.cmdSave.PerformClick()
+                f.BarButtonItemPulverbuchabschluss.PerformClick()
+            End Sub,
+            New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmPulverbuchabschluss20), Sub(d)
+                                                                                                   CType(d, frmPulverbuchabschluss20).lueBuch.EditValue = "PU5"
+                                                                                                   CType(d, frmPulverbuchabschluss20).cmdOK.PerformClick()
+                                                                                               End Sub}})
+
+        Assert.Equal({"VV-3|Nitro|Röhrchen|Ulm"}, Zeilen("SELECT Pulvercode, Pulvertyp, Pulverform, Ueberlasser_Geburtsort FROM EVBEVIOWaHaPulverbuch20 WHERE Buch = 'PU5'"))
+    End Sub
+
+    <Fact>
     Public Sub Pulverbuch20_MissingCodeOrSaleBeforeTheOpeningDate_IsRefused()
         Dim oBoxes = RunBuch(Of frmPulverbuch20)({"PU3|Pulverbuch"}, Sub(m) m.cmdPulverbuch.PerformClick(),
             Sub(f)
