@@ -144,4 +144,25 @@ Public Class WaffenbuchTests
         Assert.Equal("11", Eintraege("WBT5").Rows(0)("NWRwaffentypAnlage1Code"))
     End Sub
 
+    <Fact>
+    Public Sub NewEntryTheDatabaseRefuses_IsSavedOnceWhenCorrected()
+        Dim oBoxes = RunMain(
+            Sub(oMain)
+                NeuesBuch("WBT6", "Waffenbuch")
+                Using oFrm = OpenWaffenbuch("WBT6")
+                    oFrm.cmdNew.PerformClick()
+                    oFrm.txtWaffenbezeichnung.EditValue = "Flinte F"
+                    oFrm.txtWaffennummer.EditValue = "F-6"
+                    ' A mistyped year, before the range of the database's datetime.
+                    oFrm.dteEingangsdatum.EditValue = New Date(1026, 3, 2)
+                    oFrm.cmdSave.PerformClick()
+                    oFrm.dteEingangsdatum.EditValue = New Date(2026, 3, 2)
+                    oFrm.cmdSave.PerformClick()
+                End Using
+            End Sub)
+
+        Assert.StartsWith("Fehler: Fehler in frmWaffenbuch.SaveEntry(): ", Assert.Single(oBoxes))
+        Assert.Equal(New Date(2026, 3, 2), Eintraege("WBT6").Rows.Cast(Of DataRow)().Single()("Eingangsdatum"))
+    End Sub
+
 End Class
