@@ -35,4 +35,21 @@ Public Class BasicsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub RangeFilter_OnlyUpperBoundStillFilters()
+        Assert.Equal(" and Nr <= 20", cBasics.PruefeFeldinhalt("", "20", True, "Nr"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveFileFromByteArray_OverwritesLongerFile()
+        Dim sFile As String = Path.GetTempFileName()
+        Try
+            Assert.True(cBasics.bSaveFileFromByteArray(sFile, New Byte() {1, 2, 3, 4}))
+            Assert.True(cBasics.bSaveFileFromByteArray(sFile, New Byte() {9}))
+            Assert.Equal(New Byte() {9}, File.ReadAllBytes(sFile))
+        Finally
+            File.Delete(sFile)
+        End Try
+    End Sub
+
 End Class
