@@ -179,11 +179,13 @@ Partial Friend Class frmMain
                 If frmPasswort.ShowDialog = DialogResult.OK Then
                     Dim NWRMeldecenter As New frmNWRMeldeCenter()
                     NWRMeldecenter.ShowDialog()
+                    NWRMeldecenter.Dispose()
                     GC.Collect()
                 End If
             Else
                 Dim NWRMeldecenter As New frmNWRMeldeCenter()
                 NWRMeldecenter.ShowDialog()
+                NWRMeldecenter.Dispose()
                 GC.Collect()
             End If
         Catch ex As Exception
