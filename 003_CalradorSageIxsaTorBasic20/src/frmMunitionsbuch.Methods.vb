@@ -282,6 +282,7 @@ Partial Friend Class frmMunitionsbuch
 
             Dim oSchnittstellenImport As New frmSchnittstellenimport(oArgs)
             oSchnittstellenImport.ShowDialog()
+            oSchnittstellenImport.Dispose()
 
             'Daten neu laden
             LoadMunitionsbuch()
