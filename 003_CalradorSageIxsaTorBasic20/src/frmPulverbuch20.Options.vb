@@ -132,6 +132,7 @@ Partial Class frmPulverbuch20
             ' The dialog is modal, so the reload afterwards runs only once the import window is
             ' closed, whether or not anything was imported.
             frmAdImp.ShowDialog()
+            frmAdImp.Dispose()
 
             'Liste erneut befüllen
             LoadPulverbuch()
