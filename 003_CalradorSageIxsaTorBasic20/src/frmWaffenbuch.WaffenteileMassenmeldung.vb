@@ -236,6 +236,7 @@ Partial Friend Class frmWaffenbuch
 
             ' objekte freigeben
             oCrypt = Nothing
+            frmNWRMeldung.Dispose()
             frmNWRMeldung = Nothing
 
             GC.Collect()
@@ -396,6 +397,7 @@ Partial Friend Class frmWaffenbuch
                         MessageBox.Show("Das Waffenteil wurde erfolgreich in die Waffe eingebaut!", "Übernahme erfolgreich durchgeführt!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Else
                         MessageBox.Show("Fehler beim Einbau des Waffenteils!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Return False
                     End If
 
                     ' A part that already has an NWR id is reported as an addition. A part without
