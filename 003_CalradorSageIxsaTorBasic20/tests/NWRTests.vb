@@ -277,4 +277,50 @@ Public Class NWRTests
         Assert.DoesNotContain("Erwerb", oTexte)
     End Sub
 
+    <Fact>
+    Public Sub ErwerbOfAPartWithoutReportingDuty_SendsTheChosenReason()
+        Dim sMeldung As String = Nothing
+        ' A register that keeps the report it gets and refuses it, so that no report is left open for the other tests.
+        Using oRegister As New System.Net.HttpListener()
+            Dim nPort As Integer = StandIn.FreePort()
+            oRegister.Prefixes.Add("http://127.0.0.1:" & nPort & "/")
+            oRegister.Start()
+            oRegister.BeginGetContext(Sub(r)
+                                          Dim oAnfrage As System.Net.HttpListenerContext = oRegister.EndGetContext(r)
+                                          sMeldung = New StreamReader(oAnfrage.Request.InputStream).ReadToEnd()
+                                          Dim aAntwort As Byte() = Text.Encoding.UTF8.GetBytes("{""statuscode"":5,""statustext"":""Meldung abgelehnt""}")
+                                          oAnfrage.Response.OutputStream.Write(aAntwort, 0, aAntwort.Length)
+                                          oAnfrage.Response.Close()
+                                      End Sub, Nothing)
+            RunInProgram("NWR7",
+                Sub()
+                    Exec("INSERT INTO XWaffeKatalog (xw_ShortName, xw_Version, xw_Code, xw_CodeName) VALUES ('grundentfallanzeigepflichtueberlassung', '1', '3', 'Erbschaft')")
+                    clsEVBEVIOGrundlagen.SetGrundlagen(36, "http://127.0.0.1:" & nPort & "/")
+                    NeuesBuch("NWRT7", "Waffenteilebuch")
+                    _oDialogs(GetType(frmNWRMeldungErstellen)) = Sub(f)
+                                                              Dim oDialog = CType(f, frmNWRMeldungErstellen)
+                                                              oDialog.cboNWRArt.EditValue = "Erwerb mit Entfall der Anzeigepflicht"
+                                                              oDialog.cboNWRGrund.EditValue = "Erbschaft"
+                                                              oDialog.cmdSave.PerformClick()
+                                                          End Sub
+                    Using oFrm As New frmWaffenteilebuch()
+                        oFrm.Show()
+                        Application.DoEvents()
+                        oFrm.lueBuch.EditValue = "NWRT7"
+                        oFrm.cmdNeu.PerformClick()
+                        oFrm.txtBezeichnung.Text = "Lauf"
+                        oFrm.txtSeriennummer.Text = "L-7"
+                        oFrm.dteEingangsdatum.EditValue = Date.Today
+                        oFrm.txtUeberlasser_Firma.Text = "Jagd Huber"
+                        oFrm.cmdSpeichern.PerformClick()
+                        oFrm.GridViewWTBuch.FocusedRowHandle = Zeile(oFrm.GridViewWTBuch, "Seriennummer", "L-7")
+                        oFrm.TabbedGroupWTBuch.SelectedTabPage = oFrm.tabNWRMeldung
+                        oFrm.cmdHandelErwerb.PerformClick()
+                    End Using
+                End Sub)
+        End Using
+
+        Assert.Contains("""grundEntfallAnzeigepflicht"":""3""", sMeldung)
+    End Sub
+
 End Class
