@@ -267,8 +267,9 @@ namespace DevExpress.XtraGrid.Views.Grid
             // What the code does on a move (reload the grid, ...) must not run inside the grid's own cell change.
             g.CurrentCellChanged += (s, e) =>
             {
-                // The grid moving its current cell when the filter row's text filters the rows keeps the filter row focused.
-                if (g.CurrentCell != null && (pseudoHandle != GridControl.AutoFilterRowHandle || g.ContainsFocus)) pseudoHandle = null;
+                // The grid moving its current cell when the filter row's text filters the rows, or when a row is added to a
+                // grouped view, keeps the filter row or the group row focused.
+                if (g.CurrentCell != null && (pseudoHandle != GridControl.AutoFilterRowHandle && pseudoHandle != -1 || g.ContainsFocus)) pseudoHandle = null;
                 if (GridControl.IsHandleCreated) GridControl.BeginInvoke((Action)(() => { if (GridControl.IsDisposed) return; EndRowEdit(); CheckFocus(); }));
                 else CheckFocus();
             };
