@@ -72,6 +72,8 @@ Partial Friend Class frmNWRMeldeCenter
 
                             sMeldungID = cBasics.sConvertToString(oRow.Item("MeldungID"))
                             sWaffeID = cBasics.sConvertToString(oRow.Item("WaffeID"))
+                            sBuch = String.Empty
+                            sLfdNr = String.Empty
 
                             ' Single quotes are doubled so the ID can be placed inside a SQL
                             ' string literal.
@@ -94,9 +96,12 @@ Partial Friend Class frmNWRMeldeCenter
                             End If
                             oAdapterBaseCalradorWaHa = Nothing
 
-                            sSQL = "SELECT * FROM EVBEVIOWaHaWTBuch WHERE WaBuch = '" & sBuch.Replace("'", "''") & "' AND LfdNr = " & sLfdNr
+                            ' Without a matching weapons book row there are no parts to update.
+                            If sLfdNr <> String.Empty Then
+                                sSQL = "SELECT * FROM EVBEVIOWaHaWTBuch WHERE WaBuch = '" & sBuch.Replace("'", "''") & "' AND LfdNr = " & sLfdNr
 
-                            oAdapterWTBuch = SQLData.GetAdapterTableBuilder(sSQL, "EVBEVIOWaHaWTBuch")
+                                oAdapterWTBuch = SQLData.GetAdapterTableBuilder(sSQL, "EVBEVIOWaHaWTBuch")
+                            End If
 
                             If oAdapterWTBuch IsNot Nothing Then
                                 If oAdapterWTBuch.Table.Rows.Count > 0 Then
@@ -275,6 +280,9 @@ Partial Friend Class frmNWRMeldeCenter
                                     Else
                                         sSQL = "SELECT * FROM EVBEVIOWaHaWTBuch WHERE NWRLetzteMeldungId = '" & sMeldungID.Replace("'", "''") & "'"
                                         oDT2 = SQLData.GetDataTable(sSQL, "Waffenteilebuch")
+                                        ' A report that matches no book row has no place for the
+                                        ' part, so this slot is skipped.
+                                        If oDT2 Is Nothing OrElse oDT2.Rows.Count = 0 Then Continue For
 
                                         sBuchFieldValue = cBasics.sConvertToString(oDT2.Rows(0).Item("WTBuch"))
                                         nLfdNr = cBasics.nConvertToInteger(oDT2.Rows(0).Item("Id"))
@@ -391,6 +399,8 @@ Partial Friend Class frmNWRMeldeCenter
 
                             Dim nStartIndex As Integer = 1
                             sMeldungID = cBasics.sConvertToString(oRow.Item("MeldungID"))
+                            sBuch = String.Empty
+                            sLfdNr = String.Empty
                             sSQL = "SELECT * FROM EVBEVIOWaHaWaffenbuch WHERE NWRLetzteMeldungID = '" & sMeldungID.Replace("'", "''") & "'"
                             oDT2 = SQLData.GetDataTable(sSQL, "EVBEVIOWaHaWaffenbuch")
 
@@ -413,10 +423,13 @@ Partial Friend Class frmNWRMeldeCenter
                             End If
 
                             oDT2 = Nothing
-                            ' ORDER BY Id fixes which book row receives which reported part ID.
-                            sSQL = "SELECT * FROM EVBEVIOWaHaWTBuch WHERE WaBuch = '" & sBuch.Replace("'", "''") & "' AND LfdNr = " & sLfdNr & " ORDER BY Id asc"
+                            ' Without a matching book row there are no parts to update.
+                            If sLfdNr <> String.Empty Then
+                                ' ORDER BY Id fixes which book row receives which reported part ID.
+                                sSQL = "SELECT * FROM EVBEVIOWaHaWTBuch WHERE WaBuch = '" & sBuch.Replace("'", "''") & "' AND LfdNr = " & sLfdNr & " ORDER BY Id asc"
 
-                            oAdapterBaseCalrador = SQLData.GetAdapterTableBuilder(sSQL, "EVBEVIOWaHaWTBuch")
+                                oAdapterBaseCalrador = SQLData.GetAdapterTableBuilder(sSQL, "EVBEVIOWaHaWTBuch")
+                            End If
 
                             If oAdapterBaseCalrador IsNot Nothing Then
                                 If oAdapterBaseCalrador.Table.Rows.Count > 0 Then
