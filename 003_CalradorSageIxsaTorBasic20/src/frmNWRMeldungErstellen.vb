@@ -167,7 +167,7 @@ Public Class frmNWRMeldungErstellen
                     _dtbNWRArt = Nothing
                 End If
 
-                sSQL = "SELECT xw_CodeName FROM XWaffeKatalog WHERE xw_ShortName IN ('grundentfallanzeigepflichtueberlassung') ORDER BY xw_CodeName "
+                sSQL = "SELECT xw_CodeName FROM XWaffeKatalog WHERE xw_ShortName IN ('grundentfallanzeigepflichterwerb') ORDER BY xw_CodeName "
 
                 ' This list fills cboNWRGrund, not cboNWRArt. Its short name must match the one
                 ' Save uses for Erwerb.
@@ -239,7 +239,7 @@ Public Class frmNWRMeldungErstellen
                     _dtbNWRArt = Nothing
                 End If
 
-                sSQL = "SELECT xw_CodeName FROM XWaffeKatalog WHERE xw_ShortName IN ('grundentfallanzeigepflichterwerb') ORDER BY xw_CodeName "
+                sSQL = "SELECT xw_CodeName FROM XWaffeKatalog WHERE xw_ShortName IN ('grundentfallanzeigepflichtueberlassung') ORDER BY xw_CodeName "
 
                 ' This fills cboNWRGrund with the short name that Save uses for Überlassung.
                 _dtbNWRArt = clsFunctions.SQLData.GetDataTable(sSQL, "Waffenarten")
@@ -481,7 +481,7 @@ Public Class frmNWRMeldungErstellen
                     ' The short name used here must stay the same as the one GetDataNWRGrundErwerb
                     ' loads into cboNWRGrund. Otherwise the chosen text will not be found among
                     ' the rows it came from.
-                    _oArgumente.Grund = NWRGetCodeForCodeName(sGrund, "grundentfallanzeigepflichtueberlassung")
+                    _oArgumente.Grund = NWRGetCodeForCodeName(sGrund, "grundentfallanzeigepflichterwerb")
                 End If
 
             ElseIf _sArt = "Überlassung" AndAlso _oArgumente.Art = "10" Then
@@ -494,7 +494,7 @@ Public Class frmNWRMeldungErstellen
                 Else
                     ' This must stay paired with GetDataNWRGrundUeberlassung, which fills the list
                     ' for this kind with this same short name.
-                    _oArgumente.Grund = NWRGetCodeForCodeName(sGrund, "grundentfallanzeigepflichterwerb")
+                    _oArgumente.Grund = NWRGetCodeForCodeName(sGrund, "grundentfallanzeigepflichtueberlassung")
                 End If
             End If
 

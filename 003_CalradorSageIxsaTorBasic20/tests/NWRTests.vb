@@ -294,7 +294,7 @@ Public Class NWRTests
                                       End Sub, Nothing)
             RunInProgram("NWR7",
                 Sub()
-                    Exec("INSERT INTO XWaffeKatalog (xw_ShortName, xw_Version, xw_Code, xw_CodeName) VALUES ('grundentfallanzeigepflichtueberlassung', '1', '3', 'Erbschaft')")
+                    Exec("INSERT INTO XWaffeKatalog (xw_ShortName, xw_Version, xw_Code, xw_CodeName) VALUES ('grundentfallanzeigepflichterwerb', '1', '3', 'Erbschaft')")
                     clsEVBEVIOGrundlagen.SetGrundlagen(36, "http://127.0.0.1:" & nPort & "/")
                     NeuesBuch("NWRT7", "Waffenteilebuch")
                     _oDialogs(GetType(frmNWRMeldungErstellen)) = Sub(f)
