@@ -42,7 +42,9 @@ Partial Class frmSchnittstellenimport
     Private Sub cmdOK_Click(sender As Object, e As EventArgs) Handles cmdOK.Click
         Try
             '
-            StartImport()
+            ' After a failed import the dialog stays open, so the error can be corrected or
+            ' the dialog cancelled.
+            If Not StartImport() Then Exit Sub
             '
             ' Dialog beenden
             '
