@@ -143,6 +143,7 @@ Friend Class frmBehoerdenstamm
         Dim lZeileCounter As Integer = 0
         Dim fs As FileStream = Nothing
         Dim sr As StreamReader = Nothing
+        Dim bTransaction As Boolean = False
 
         Try
             Dim strSqlStmt As String = String.Empty
@@ -177,6 +178,11 @@ Friend Class frmBehoerdenstamm
                     'SQL-Verbindung öffnen
                     If clsFunctions.bSQLConnect() Then
                         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
+                        ' The delete and every inserted row belong to one transaction, so a failed
+                        ' line leaves the old records in place.
+                        clsFunctions.SQLData.Transaction = clsFunctions.SQLData.Connection.BeginTransaction
+                        bTransaction = True
+                        clsFunctions.SQLData.Command.Transaction = clsFunctions.SQLData.Transaction
 
                         fs = fiStammdatei.OpenRead()
                         ' Without a byte order mark, the file is read in the system ANSI code
@@ -189,7 +195,7 @@ Friend Class frmBehoerdenstamm
                         strZeile = String.Empty
 
                         ' Runs before any data line is parsed. A file with only a header still
-                        ' empties the table.
+                        ' empties the table once it is committed.
                         strSqlStmt = "DELETE FROM EVBEVIOWaHaBehoerdenstamm"
                         clsFunctions.SQLData.Command.CommandText = strSqlStmt
                         clsFunctions.SQLData.Command.ExecuteNonQuery()
@@ -231,12 +237,13 @@ Friend Class frmBehoerdenstamm
                                     rowTmp.Item("Anmerkung") = cBasics.sConvertToString(strSplit(9))
                                     atbTmp.Table.Rows.Add(rowTmp)
                                     ' Each row is written as soon as it is read. If a later line
-                                    ' fails, the table keeps the rows written before it.
-                                    clsFunctions.SQLData.UpdateAdapterTableBuilder(atbTmp)
+                                    ' fails, the rows written before it are rolled back.
+                                    clsFunctions.SQLData.UpdateAdapterTableBuilderInTransaction(atbTmp)
                                 End If
                             End While
 
                             sr.Close()
+                            clsFunctions.SQLData.Transaction.Commit()
 
                             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
                             MessageBox.Show("Behördenstamm erfolgreich importiert!", "Import erfolgreich!", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -253,6 +260,9 @@ Friend Class frmBehoerdenstamm
             End If
 
         Catch ex As Exception
+            If bTransaction AndAlso clsFunctions.SQLData.Transaction.Connection IsNot Nothing Then
+                clsFunctions.SQLData.Transaction.Rollback()
+            End If
             System.Windows.Forms.MessageBox.Show("Fehler in frmBehoerdenstamm.ImportBehoerden(" & lZeileCounter.ToString & "): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ImportBehoerden = False
         Finally
