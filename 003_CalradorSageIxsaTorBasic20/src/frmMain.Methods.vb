@@ -22,6 +22,7 @@ Partial Friend Class frmMain
     ''' WTBuch column is still missing, so later calls do nothing.
     ''' </summary>
     Private Function UpdateWTBuch() As Boolean
+        Dim bTransaction As Boolean = False
         Try
             Dim sSQL As String = String.Empty
             If (clsFunctions.bSQLConnect()) Then
@@ -29,6 +30,11 @@ Partial Friend Class frmMain
                 sSQL = "SELECT * FROM Information_Schema.Columns  WHERE Table_Name = 'EVBEVIOWaHaWTBuch' AND Column_Name = 'WTBuch'"
                 Dim oTable As DataTable = clsFunctions.SQLData.GetDataTable(sSQL, "SchemaTable")
                 If oTable Is Nothing OrElse oTable.Rows.Count = 0 Then
+                    ' All steps run in one transaction, so a failed step leaves no WTBuch column
+                    ' behind and the next start runs the whole migration again.
+                    clsFunctions.SQLData.Transaction = clsFunctions.SQLData.Connection.BeginTransaction
+                    bTransaction = True
+                    clsFunctions.SQLData.Command.Transaction = clsFunctions.SQLData.Transaction
                     ' Added as nullable first, because existing rows have no value yet.
                     sSQL = "ALTER TABLE EVBEVIOWaHaWTBuch ADD WTBuch varchar(20) NULL"
                     clsFunctions.SQLData.Command.CommandText = sSQL
@@ -74,7 +80,7 @@ Partial Friend Class frmMain
                         oRow("Id") = i
                         i += 1
                     Next
-                    clsFunctions.SQLData.UpdateAdapterTableBuilder(tData)
+                    clsFunctions.SQLData.UpdateAdapterTableBuilderInTransaction(tData)
 
 
                     i = 1
@@ -84,7 +90,7 @@ Partial Friend Class frmMain
                         oRow("Id") = i
                         i += 1
                     Next
-                    clsFunctions.SQLData.UpdateAdapterTableBuilder(tData)
+                    clsFunctions.SQLData.UpdateAdapterTableBuilderInTransaction(tData)
 
                     ' The book rows are created only after the parts rows carry the matching
                     ' WTBuch names; Eingebaut is written as closed (-1), Vorbuch as open (0).
@@ -101,10 +107,14 @@ Partial Friend Class frmMain
                     sSQL = "UPDATE EVBEVIOWaHaWTBuch SET WaBuch = 'Eingebaut' WHERE ISNULL(WaBuch,'') = 'WTBuch'"
                     clsFunctions.SQLData.Command.CommandText = sSQL
                     clsFunctions.SQLData.Command.ExecuteNonQuery()
+                    clsFunctions.SQLData.Transaction.Commit()
                 End If
             End If
 
         Catch ex As Exception
+            If bTransaction AndAlso clsFunctions.SQLData.Transaction.Connection IsNot Nothing Then
+                clsFunctions.SQLData.Transaction.Rollback()
+            End If
             MessageBox.Show("Fehler in frmMain.UpdateWTBuch(): " & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Runs on every path, also when the connect above failed.
