@@ -167,4 +167,27 @@ Public Class AdressenTests
         Assert.Equal({"1|WBK gelb|01.02.2025"}, Zeilen("SELECT b.LfdNr, b.EWB, b.GueltigVon FROM EVBEVIOWaHaBerechtigungen b JOIN EVBEVIOWaHaAdressstamm a ON a.ID = b.AdressId WHERE a.Nachname = 'Brandl'"))
     End Sub
 
+    <Fact>
+    Public Sub AuthorityImportWithATooShortLine_ShowsTheErrorAndKeepsTheOldRecords()
+        Exec("INSERT INTO EVBEVIOWaHaBehoerdenstamm (Bundesland, Bezeichnung, PLZ, Ort) VALUES (@p0, @p1, @p2, @p3)", "Bayern", "Landratsamt Straubing", "94315", "Straubing")
+        Dim sSQL As String = "SELECT ID, Bundesland, Bezeichnung, PLZ, Ort FROM EVBEVIOWaHaBehoerdenstamm ORDER BY ID"
+        Dim oVorher As List(Of String) = Zeilen(sSQL)
+        ' The second data line has three fields instead of ten.
+        Dim sDatei As String = Path.Combine(Path.GetTempPath(), "behoerden-" & Guid.NewGuid().ToString("N") & ".csv")
+        File.WriteAllLines(sDatei, {"Bundesland|Bezeichnung|Strasse|PLZ|Ort|Telefon|Fax|Email|Zustaendig|Anmerkung",
+                                    "Bayern|Landratsamt Importiert|Hauptstr. 1|94000|Neustadt|||||",
+                                    "Bayern|Landratsamt Kurz|94001"})
+        Dim oDialogs As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmBehoerdenstamm), Sub(f)
+                                             CType(f, frmBehoerdenstamm).cmdImport.PerformClick()
+                                             f.Close()
+                                         End Sub}}
+        Dim oBoxes = RunMain(Sub(oMain) oMain.BarButtonItemBehoerdenstamm.PerformClick(), oDialogs, pbBestaetigen:=True, psDatei:=sDatei)
+
+        Assert.Equal(3, oBoxes.Count)
+        Assert.StartsWith("Fehler: Fehler in frmBehoerdenstamm.ImportBehoerden(2): ", oBoxes(2))
+        Assert.Contains("|Bayern|Landratsamt Straubing|94315|Straubing", oVorher.Last())
+        Assert.Equal(oVorher, Zeilen(sSQL))
+    End Sub
+
 End Class

@@ -33,4 +33,21 @@ Public Class SchnittstellenimportTests
             End Using
         Next
     End Sub
+
+    <Fact>
+    Public Sub ImportOfAMissingFile_ShowsTheErrorAndLeavesTheDialogOpen()
+        Dim bOffen As Boolean
+        Dim eErgebnis As DialogResult
+        Dim oBoxes = RunForm(Function() New frmSchnittstellenimport(New clsSchnittstellenargumente With {.Buch = "SI2", .Buchart = "Waffenbuch"}),
+                             Sub(oForm)
+                                 oForm.txtDateiPfad.Text = Path.Combine(Path.GetTempPath(), "fehlt-" & Guid.NewGuid().ToString("N") & ".xlsx")
+                                 oForm.cmdOK.PerformClick()
+                                 bOffen = Not oForm.IsDisposed AndAlso oForm.Visible
+                                 eErgebnis = oForm.DialogResult
+                             End Sub)
+
+        Assert.Equal({"Fehler: Fehler in frmSchnittstellenimport.StartImport(): Worksheet konnte nicht ermittelt werden!"}, oBoxes)
+        Assert.True(bOffen)
+        Assert.NotEqual(DialogResult.OK, eErgebnis)
+    End Sub
 End Class
