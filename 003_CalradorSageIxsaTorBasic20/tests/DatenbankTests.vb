@@ -62,4 +62,35 @@ Public Class DatenbankTests
         Assert.Equal(1, nEintraege)
     End Sub
 
+    <Fact>
+    Public Sub Start_WhenThePartsBookMigrationFailsOnABookNamedVorbuch_LeavesNoWTBuchColumnAndTheNextStartMigrates()
+        ' The parts table from before the split into books (no WTBuch column, Id alone as key), turned back from the
+        ' current one, and a book of the user's named Vorbuch.
+        RunMain(Sub(oMain)
+                End Sub)
+        Dim sKey As String = CStr(Tabelle("SELECT name FROM sys.indexes WHERE is_primary_key = 1 AND object_id = OBJECT_ID('EVBEVIOWaHaWTBuch')").Rows(0)(0))
+        Exec("DELETE FROM EVBEVIOWaHaWTBuch")
+        Exec("ALTER TABLE EVBEVIOWaHaWTBuch DROP CONSTRAINT [" & sKey & "]")
+        Exec("ALTER TABLE EVBEVIOWaHaWTBuch DROP COLUMN WTBuch")
+        Exec("ALTER TABLE EVBEVIOWaHaWTBuch ADD PRIMARY KEY (Id)")
+        Exec("INSERT INTO EVBEVIOWaHaWTBuch (Id, WaBuch, Bezeichnung) VALUES (3, 'WTBuch', 'Lauf'), (4, NULL, 'Verschluss')")
+        Exec("DELETE FROM EVBEVIOWaHaBuecher WHERE Buch IN ('Eingebaut', 'Vorbuch')")
+        Exec("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Eroeffnungsdatum, Abgeschlossen) VALUES ('Vorbuch', 'Vorbuch', 'Waffenbuch', @p0, 0)", New Date(2019, 1, 1))
+
+        Dim oModal As List(Of String) = RunMain(Sub(oMain)
+                                                End Sub)
+        Dim oSpalte As List(Of String) = Zeilen("SELECT Column_Name FROM Information_Schema.Columns WHERE Table_Name = 'EVBEVIOWaHaWTBuch' AND Column_Name = 'WTBuch'")
+        ' Once both names are free (every start adds Eingebaut again), the next start converts the table, which leaves
+        ' it as the other tests of the collection expect it.
+        Exec("DELETE FROM EVBEVIOWaHaBuecher WHERE Buch IN ('Eingebaut', 'Vorbuch')")
+        Dim oModalDanach As List(Of String) = RunMain(Sub(oMain)
+                                                      End Sub)
+
+        Assert.Equal(1, oModal.Count)
+        Assert.StartsWith("Fehler: Fehler in frmMain.UpdateWTBuch(): ", oModal(0))
+        Assert.Empty(oSpalte)
+        Assert.Empty(oModalDanach)
+        Assert.Equal({"1|Eingebaut|Eingebaut|Lauf", "1|Vorbuch||Verschluss"}, Zeilen("SELECT Id, WTBuch, WaBuch, Bezeichnung FROM EVBEVIOWaHaWTBuch ORDER BY WTBuch"))
+    End Sub
+
 End Class
