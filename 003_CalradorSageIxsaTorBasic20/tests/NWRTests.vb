@@ -107,6 +107,17 @@ Public Class NWRTests
         Return Tabelle("SELECT * FROM EVBEVIOWaHaWaffenbuch WHERE Waffennummer = '" & psNr & "'").Rows(0)
     End Function
 
+    ''' <summary>
+    ''' A part built into the weapon psNr, as "Waffenteil hinzufügen" leaves it in the book "Eingebaut", with the NWR
+    ''' data the register needs for a part without an NWR id; a second calibre only where given.
+    ''' </summary>
+    Private Shared Sub EingebautesTeil(psBuch As String, psNr As String, psSeriennummer As String, Optional psKaliber2Code As String = Nothing, Optional psKaliber2Version As String = Nothing)
+        Exec("INSERT INTO EVBEVIOWaHaWTBuch (WTBuch, Id, WaBuch, LfdNr, Bezeichnung, Seriennummer, NWRWesentlichesWaffenteilCode, NWRHerstellerbezeichnungCode," &
+             " NWRKaliber1Code, NWRKaliber1Version, NWRKaliber2Code, NWRKaliber2Version, NWRwaffentypkategorieCode, NWRwaffentypAnlage1Code, NWRwaffentypFeingliederungCode, NWRwaffentechnischeAusfuehrungCode)" &
+             " SELECT 'Eingebaut', ISNULL(MAX(Id), 0) + 1, @p0, @p1, 'Lauf', @p2, '1', '1001', '2001', '2024-01-01', @p3, @p4, 'B', '10', '100', '1' FROM EVBEVIOWaHaWTBuch WHERE WTBuch = 'Eingebaut'",
+             psBuch, Eintrag(psNr)("LfdNr"), psSeriennummer, If(CObj(psKaliber2Code), DBNull.Value), If(CObj(psKaliber2Version), DBNull.Value))
+    End Sub
+
     ''' <summary>The register's answers to the report, oldest first.</summary>
     Private Shared Function Antworten(pnMeldungID As Integer) As List(Of String)
         Return Tabelle("SELECT Meldungsart, Statuscode, Statustext FROM SlOut WHERE MeldungID = " & pnMeldungID & " ORDER BY Aenderungsdatum").AsEnumerable().
@@ -321,6 +332,70 @@ Public Class NWRTests
         End Using
 
         Assert.Contains("""grundEntfallAnzeigepflicht"":""3""", sMeldung)
+    End Sub
+
+    <Fact>
+    Public Sub AnswersToReportsThatNoBookEntryCarries_AreMarkedDoneAndLeaveTheOtherWeaponsPartsAlone()
+        RunInProgram("NWR8",
+            Sub()
+                NeueWaffe("NWR8", "O-1")
+                EingebautesTeil("NWR8", "O-1", "OL-1")
+                Melde("NWR8", "O-1", Function(f) f.cmdBestand)
+                ' The register's answer is fetched as the centre's status round fetches it, and waits to be written back.
+                Dim oNWR As New Global.Calrador.Sage.IxsaTor.ConnectorNWR.ConnectorNWR("http://127.0.0.1:" & _oRegister.Port & "/", "1234", Settings.Default.IxsatorConnectionString)
+                oNWR.AktivierenNWR_IDs("ANW-1", "E2024-000000018-F", "P2024-000000017-P")
+                Assert.True(oNWR.PruefeAlleOffeneMeldungen())
+                ' After it come answers to reports that no book entry carries as its last one: a weapon with a part, a
+                ' part with its code and the after-report of a part, whose report (in SlIn) holds the highest id, so
+                ' that the reports of later tests get ids of their own.
+                Dim fAntwort = Sub(pnMeldungID As Integer, psMeldungsart As String, psWaffeID As String, psTeilID As String, psTeilCode As String)
+                                   Exec("INSERT INTO SlOut (MeldungID, Meldungsart, Statuscode, Statustext, Ergebnisdatum, Aenderungsdatum, WaffeID, Waffenteil1ID, Waffenteil1TeilCode, Bearbeitet)" &
+                                        " VALUES (@p0, @p1, 4, 'Verarbeitet', @p2, @p2, @p3, @p4, @p5, 0)",
+                                        pnMeldungID, psMeldungsart, Date.Now, If(CObj(psWaffeID), DBNull.Value), psTeilID, If(CObj(psTeilCode), DBNull.Value))
+                               End Sub
+                fAntwort(990001, "9", "W2025-000000901-X", "T2025-000000902-X", Nothing)
+                fAntwort(990002, "10", Nothing, "T2025-000000903-X", "1")
+                Exec("INSERT INTO SlIn (Erstellungszeitpunkt, K_MeldungID, K_Meldungsart) VALUES (@p0, 990003, '23')", Date.Now)
+                fAntwort(990003, "23", Nothing, "T2025-000000904-X", Nothing)
+                ' The centre writes the answers back as it opens.
+                Meldecenter(Function(c) _oBoxes.Contains("Prüfung Rückschreiben: Die Meldungen wurden zurückgeschrieben."))
+            End Sub)
+
+        Assert.Empty(_oBoxes.Where(Function(b) b.StartsWith("Fehler")))
+        Assert.Equal({"990001|-1", "990002|-1", "990003|-1"}, Zeilen("SELECT MeldungID, Bearbeitet FROM SlOut WHERE MeldungID > 990000 ORDER BY MeldungID"))
+        ' The weapon and its part keep the ids the register gave them.
+        Dim oAntwort As DataRow = Tabelle("SELECT WaffeID, Waffenteil1ID FROM SlOut WHERE Statuscode = 4 AND MeldungID = " & CInt(Eintrag("O-1")("NWRLetzteMeldungID"))).Rows(0)
+        Assert.Equal(oAntwort("WaffeID") & " " & oAntwort("Waffenteil1ID"),
+                     Eintrag("O-1")("NWRWaffeID") & " " & Tabelle("SELECT NWRWaffenteilID FROM EVBEVIOWaHaWTBuch WHERE Seriennummer = 'OL-1'").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub BestandOfAWeaponWithAPartOfTwoCalibres_SendsTheVersionOfEachCalibre()
+        Dim sMeldung As String = Nothing
+        ' As in ErwerbOfAPartWithoutReportingDuty_SendsTheChosenReason: a register that keeps the report it gets and refuses it.
+        Using oRegister As New System.Net.HttpListener()
+            Dim nPort As Integer = StandIn.FreePort()
+            oRegister.Prefixes.Add("http://127.0.0.1:" & nPort & "/")
+            oRegister.Start()
+            oRegister.BeginGetContext(Sub(r)
+                                          Dim oAnfrage As System.Net.HttpListenerContext = oRegister.EndGetContext(r)
+                                          sMeldung = New StreamReader(oAnfrage.Request.InputStream).ReadToEnd()
+                                          Dim aAntwort As Byte() = Text.Encoding.UTF8.GetBytes("{""statuscode"":5,""statustext"":""Meldung abgelehnt""}")
+                                          oAnfrage.Response.OutputStream.Write(aAntwort, 0, aAntwort.Length)
+                                          oAnfrage.Response.Close()
+                                      End Sub, Nothing)
+            RunInProgram("NWR9",
+                Sub()
+                    clsEVBEVIOGrundlagen.SetGrundlagen(36, "http://127.0.0.1:" & nPort & "/")
+                    NeueWaffe("NWR9", "V-1")
+                    EingebautesTeil("NWR9", "V-1", "VL-1", "2002", "2023-01-01")
+                    Melde("NWR9", "V-1", Function(f) f.cmdBestand)
+                End Sub)
+        End Using
+
+        Dim oTeil As Newtonsoft.Json.Linq.JToken = Newtonsoft.Json.Linq.JObject.Parse(sMeldung)("waffe")("waffenteilen")(0)
+        Assert.Equal("VL-1 2001 2024-01-01 2002 2023-01-01",
+                     String.Join(" ", {"serialNr", "kaliber1Code", "kaliber1CodeVer", "kaliber2Code", "kaliber2CodeVer"}.Select(Function(s) oTeil(s).ToString())))
     End Sub
 
 End Class
