@@ -118,6 +118,32 @@ Public Class NWRTests
              psBuch, Eintrag(psNr)("LfdNr"), psSeriennummer, If(CObj(psKaliber2Code), DBNull.Value), If(CObj(psKaliber2Version), DBNull.Value))
     End Sub
 
+    ''' <summary>
+    ''' RunInProgram with the register (Grundlagen "Plattform") pointed at one that keeps the report it gets and refuses
+    ''' it, so that no report is left open for the other tests; returns that report.
+    ''' </summary>
+    Private Function AbgelehnteMeldung(psBuch As String, pAction As Action) As String
+        Dim sMeldung As String = Nothing
+        Using oRegister As New System.Net.HttpListener()
+            Dim nPort As Integer = StandIn.FreePort()
+            oRegister.Prefixes.Add("http://127.0.0.1:" & nPort & "/")
+            oRegister.Start()
+            oRegister.BeginGetContext(Sub(r)
+                                          Dim oAnfrage As System.Net.HttpListenerContext = oRegister.EndGetContext(r)
+                                          sMeldung = New StreamReader(oAnfrage.Request.InputStream).ReadToEnd()
+                                          Dim aAntwort As Byte() = Text.Encoding.UTF8.GetBytes("{""statuscode"":5,""statustext"":""Meldung abgelehnt""}")
+                                          oAnfrage.Response.OutputStream.Write(aAntwort, 0, aAntwort.Length)
+                                          oAnfrage.Response.Close()
+                                      End Sub, Nothing)
+            RunInProgram(psBuch,
+                Sub()
+                    clsEVBEVIOGrundlagen.SetGrundlagen(36, "http://127.0.0.1:" & nPort & "/")
+                    pAction()
+                End Sub)
+        End Using
+        Return sMeldung
+    End Function
+
     ''' <summary>The register's answers to the report, oldest first.</summary>
     Private Shared Function Antworten(pnMeldungID As Integer) As List(Of String)
         Return Tabelle("SELECT Meldungsart, Statuscode, Statustext FROM SlOut WHERE MeldungID = " & pnMeldungID & " ORDER BY Aenderungsdatum").AsEnumerable().
@@ -290,46 +316,31 @@ Public Class NWRTests
 
     <Fact>
     Public Sub ErwerbOfAPartWithoutReportingDuty_SendsTheChosenReason()
-        Dim sMeldung As String = Nothing
-        ' A register that keeps the report it gets and refuses it, so that no report is left open for the other tests.
-        Using oRegister As New System.Net.HttpListener()
-            Dim nPort As Integer = StandIn.FreePort()
-            oRegister.Prefixes.Add("http://127.0.0.1:" & nPort & "/")
-            oRegister.Start()
-            oRegister.BeginGetContext(Sub(r)
-                                          Dim oAnfrage As System.Net.HttpListenerContext = oRegister.EndGetContext(r)
-                                          sMeldung = New StreamReader(oAnfrage.Request.InputStream).ReadToEnd()
-                                          Dim aAntwort As Byte() = Text.Encoding.UTF8.GetBytes("{""statuscode"":5,""statustext"":""Meldung abgelehnt""}")
-                                          oAnfrage.Response.OutputStream.Write(aAntwort, 0, aAntwort.Length)
-                                          oAnfrage.Response.Close()
-                                      End Sub, Nothing)
-            RunInProgram("NWR7",
-                Sub()
-                    Exec("INSERT INTO XWaffeKatalog (xw_ShortName, xw_Version, xw_Code, xw_CodeName) VALUES ('grundentfallanzeigepflichterwerb', '1', '3', 'Erbschaft')")
-                    clsEVBEVIOGrundlagen.SetGrundlagen(36, "http://127.0.0.1:" & nPort & "/")
-                    NeuesBuch("NWRT7", "Waffenteilebuch")
-                    _oDialogs(GetType(frmNWRMeldungErstellen)) = Sub(f)
-                                                              Dim oDialog = CType(f, frmNWRMeldungErstellen)
-                                                              oDialog.cboNWRArt.EditValue = "Erwerb mit Entfall der Anzeigepflicht"
-                                                              oDialog.cboNWRGrund.EditValue = "Erbschaft"
-                                                              oDialog.cmdSave.PerformClick()
-                                                          End Sub
-                    Using oFrm As New frmWaffenteilebuch()
-                        oFrm.Show()
-                        Application.DoEvents()
-                        oFrm.lueBuch.EditValue = "NWRT7"
-                        oFrm.cmdNeu.PerformClick()
-                        oFrm.txtBezeichnung.Text = "Lauf"
-                        oFrm.txtSeriennummer.Text = "L-7"
-                        oFrm.dteEingangsdatum.EditValue = Date.Today
-                        oFrm.txtUeberlasser_Firma.Text = "Jagd Huber"
-                        oFrm.cmdSpeichern.PerformClick()
-                        oFrm.GridViewWTBuch.FocusedRowHandle = Zeile(oFrm.GridViewWTBuch, "Seriennummer", "L-7")
-                        oFrm.TabbedGroupWTBuch.SelectedTabPage = oFrm.tabNWRMeldung
-                        oFrm.cmdHandelErwerb.PerformClick()
-                    End Using
-                End Sub)
-        End Using
+        Dim sMeldung As String = AbgelehnteMeldung("NWR7",
+            Sub()
+                Exec("INSERT INTO XWaffeKatalog (xw_ShortName, xw_Version, xw_Code, xw_CodeName) VALUES ('grundentfallanzeigepflichterwerb', '1', '3', 'Erbschaft')")
+                NeuesBuch("NWRT7", "Waffenteilebuch")
+                _oDialogs(GetType(frmNWRMeldungErstellen)) = Sub(f)
+                                                          Dim oDialog = CType(f, frmNWRMeldungErstellen)
+                                                          oDialog.cboNWRArt.EditValue = "Erwerb mit Entfall der Anzeigepflicht"
+                                                          oDialog.cboNWRGrund.EditValue = "Erbschaft"
+                                                          oDialog.cmdSave.PerformClick()
+                                                      End Sub
+                Using oFrm As New frmWaffenteilebuch()
+                    oFrm.Show()
+                    Application.DoEvents()
+                    oFrm.lueBuch.EditValue = "NWRT7"
+                    oFrm.cmdNeu.PerformClick()
+                    oFrm.txtBezeichnung.Text = "Lauf"
+                    oFrm.txtSeriennummer.Text = "L-7"
+                    oFrm.dteEingangsdatum.EditValue = Date.Today
+                    oFrm.txtUeberlasser_Firma.Text = "Jagd Huber"
+                    oFrm.cmdSpeichern.PerformClick()
+                    oFrm.GridViewWTBuch.FocusedRowHandle = Zeile(oFrm.GridViewWTBuch, "Seriennummer", "L-7")
+                    oFrm.TabbedGroupWTBuch.SelectedTabPage = oFrm.tabNWRMeldung
+                    oFrm.cmdHandelErwerb.PerformClick()
+                End Using
+            End Sub)
 
         Assert.Contains("""grundEntfallAnzeigepflicht"":""3""", sMeldung)
     End Sub
@@ -371,27 +382,12 @@ Public Class NWRTests
 
     <Fact>
     Public Sub BestandOfAWeaponWithAPartOfTwoCalibres_SendsTheVersionOfEachCalibre()
-        Dim sMeldung As String = Nothing
-        ' As in ErwerbOfAPartWithoutReportingDuty_SendsTheChosenReason: a register that keeps the report it gets and refuses it.
-        Using oRegister As New System.Net.HttpListener()
-            Dim nPort As Integer = StandIn.FreePort()
-            oRegister.Prefixes.Add("http://127.0.0.1:" & nPort & "/")
-            oRegister.Start()
-            oRegister.BeginGetContext(Sub(r)
-                                          Dim oAnfrage As System.Net.HttpListenerContext = oRegister.EndGetContext(r)
-                                          sMeldung = New StreamReader(oAnfrage.Request.InputStream).ReadToEnd()
-                                          Dim aAntwort As Byte() = Text.Encoding.UTF8.GetBytes("{""statuscode"":5,""statustext"":""Meldung abgelehnt""}")
-                                          oAnfrage.Response.OutputStream.Write(aAntwort, 0, aAntwort.Length)
-                                          oAnfrage.Response.Close()
-                                      End Sub, Nothing)
-            RunInProgram("NWR9",
-                Sub()
-                    clsEVBEVIOGrundlagen.SetGrundlagen(36, "http://127.0.0.1:" & nPort & "/")
-                    NeueWaffe("NWR9", "V-1")
-                    EingebautesTeil("NWR9", "V-1", "VL-1", "2002", "2023-01-01")
-                    Melde("NWR9", "V-1", Function(f) f.cmdBestand)
-                End Sub)
-        End Using
+        Dim sMeldung As String = AbgelehnteMeldung("NWR9",
+            Sub()
+                NeueWaffe("NWR9", "V-1")
+                EingebautesTeil("NWR9", "V-1", "VL-1", "2002", "2023-01-01")
+                Melde("NWR9", "V-1", Function(f) f.cmdBestand)
+            End Sub)
 
         Dim oTeil As Newtonsoft.Json.Linq.JToken = Newtonsoft.Json.Linq.JObject.Parse(sMeldung)("waffe")("waffenteilen")(0)
         Assert.Equal("VL-1 2001 2024-01-01 2002 2023-01-01",
