@@ -109,8 +109,10 @@ Partial Friend Class frmNWRMeldeCenter
                                     ' Parts book rows are paired with the report's ID columns by
                                     ' their order in the result: the first row gets Waffenteil1ID,
                                     ' the second Waffenteil2ID, and so on. A row whose reported ID
-                                    ' is empty keeps its current NWRWaffenteilID.
+                                    ' is empty keeps its current NWRWaffenteilID. An answer holds
+                                    ' five part IDs, so rows after the fifth keep theirs too.
                                     For Each oDR As DataRow In oAdapterWTBuch.Table.Rows
+                                        If nCounter > 5 Then Exit For
                                         Dim sWaffenteilID As String = cBasics.sConvertToString(oRow.Item("Waffenteil" & nCounter & "ID"))
                                         If sWaffenteilID <> String.Empty Then
                                             oDR.Item("NWRWaffenteilID") = sWaffenteilID
@@ -434,6 +436,9 @@ Partial Friend Class frmNWRMeldeCenter
                             If oAdapterBaseCalrador IsNot Nothing Then
                                 If oAdapterBaseCalrador.Table.Rows.Count > 0 Then
                                     For Each oRowBaseCalrador As DataRow In oAdapterBaseCalrador.Table.Rows
+                                        ' Waffenteil5ID is the answer's last part ID. Once it is used,
+                                        ' the remaining rows stay as they are.
+                                        If nStartIndex > 5 Then Exit For
                                         Dim sGemeldeteWaffenteilID As String = cBasics.sConvertToString(oRow.Item("Waffenteil" & nStartIndex & "ID"))
                                         Dim sNWRWaffenteilID As String = cBasics.sConvertToString(oRowBaseCalrador.Item("NWRWaffenteilID"))
 
