@@ -28,7 +28,7 @@ Public Class clsS50Anbindung
     Private _oMySQLS50 As clsMySQLData
     ''' <summary>
     ''' Builders over shop tables. Rows are changed in memory and reach the database only through
-    ''' UpdateAdapterTableBuilder.
+    ''' UpdateAdapterTableBuilderInTransaction, the addresses through UpdateAdapterTableBuilder.
     ''' </summary>
     Private _atbWaffenBuchUpdate As tSQLData_AdapterTableBuilder
     Private _atbWaffenBuchAdd As tSQLData_AdapterTableBuilder
@@ -56,6 +56,7 @@ Public Class clsS50Anbindung
 
     Public Function StartDownload() As Boolean
         Dim nMaxBelId As Integer = 0
+        Dim bTransaction As Boolean = False
         Try
             If CheckSettings() Then
                 If clsFunctions.bSQLConnect() Then
@@ -88,6 +89,12 @@ Public Class clsS50Anbindung
                     ' before this line, so it stays 500.
                     If _nMaxBelId < _nMinBelId Then _nMaxBelId = _nMinBelId - 1
 
+                    ' All books are imported in one transaction, so an exception in a later book
+                    ' or pass rolls back the entries of the earlier ones too.
+                    clsFunctions.SQLData.Transaction = clsFunctions.SQLData.Connection.BeginTransaction
+                    bTransaction = True
+                    clsFunctions.SQLData.Command.Transaction = clsFunctions.SQLData.Transaction
+
                     For Each dr As DataRow In dt.Rows
                         Dim sBuchart As String = sConvertToString(dr("Buchart"))
                         Dim sBuch As String = sConvertToString(dr("Buch"))
@@ -104,21 +111,25 @@ Public Class clsS50Anbindung
                             Case "Pulverbuch 1.0"
                         End Select
                     Next
+                    clsFunctions.SQLData.Transaction.Commit()
+
+                    ' Reached only when every book was imported and committed. An exception in any
+                    ' book leaves parameter 16 unchanged, so the same range is read again next run.
+                    clsEVBEVIOGrundlagen.SetGrundlagen(16, sConvertToString(nMaxBelId), "Sage50 Max BelId", "")
 
                     'Adressdaten (Anschriftenstamm) importieren, falls SW bei Sage50 vorhanden
                     If nConvertToInteger(clsEVBEVIOGrundlagen.GetGrundlagen(18)) <> 0 Then
                         ImportAdressen()
                     End If
 
-                    ' Reached only when nothing above threw. An exception in any book leaves
-                    ' parameter 16 unchanged, so the same range is read again next run.
-                    clsEVBEVIOGrundlagen.SetGrundlagen(16, sConvertToString(nMaxBelId), "Sage50 Max BelId", "")
-
                 End If
             End If
 
             Return True
         Catch ex As Exception
+            If bTransaction AndAlso clsFunctions.SQLData.Transaction.Connection IsNot Nothing Then
+                clsFunctions.SQLData.Transaction.Rollback()
+            End If
             Throw ex
         Finally
             ' Closes the shop connection on success and on error. The Sage connections are closed
@@ -220,7 +231,7 @@ Public Class clsS50Anbindung
             ' and delivered within the same document range therefore already exists when its
             ' delivery row looks it up. Moving this call below the update pass would leave such
             ' deliveries without a match.
-            clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbWaffenBuchAdd)
+            clsFunctions.SQLData.UpdateAdapterTableBuilderInTransaction(_atbWaffenBuchAdd)
 
             'Update
             sSQL = "SELECT  Beleg.ERFART As Erfassungsart, " &
@@ -268,7 +279,7 @@ Public Class clsS50Anbindung
                 End If
             End If
 
-            clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbWaffenBuchUpdate)
+            clsFunctions.SQLData.UpdateAdapterTableBuilderInTransaction(_atbWaffenBuchUpdate)
 
             Return True
         Catch ex As Exception
@@ -449,7 +460,7 @@ Public Class clsS50Anbindung
             End If
             ' As for weapons, entries are saved before the update table is read at 410, so
             ' deliveries in the same range find their entry.
-            clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbPulverBuchAdd)
+            clsFunctions.SQLData.UpdateAdapterTableBuilderInTransaction(_atbPulverBuchAdd)
 
             'Update
             sSQL = "SELECT  Beleg.ERFART As Erfassungsart, " &
@@ -495,7 +506,7 @@ Public Class clsS50Anbindung
                 End If
             End If
 
-            clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbPulverBuchUpdate)
+            clsFunctions.SQLData.UpdateAdapterTableBuilderInTransaction(_atbPulverBuchUpdate)
 
             Return True
         Catch ex As Exception
@@ -664,7 +675,7 @@ Public Class clsS50Anbindung
                 InsertMunitionsbuch(dr, psBuch, nLfdNr)
                 nLfdNr += 1
             Next
-            clsFunctions.SQLData.UpdateAdapterTableBuilder(_atbMunBuchAdd)
+            clsFunctions.SQLData.UpdateAdapterTableBuilderInTransaction(_atbMunBuchAdd)
 
             Return True
         Catch ex As Exception
