@@ -157,18 +157,20 @@ Partial Class frmSchnittstellenimport
                 '
                 ' Open Database connection
                 '
-                Dim oConnection As New OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0;data source=" & sPath & ";Extended Properties=Excel 12.0;")
-                ' This needs the Microsoft ACE OLE DB provider to be installed on the machine.
-                oConnection.Open()
-                '
-                ' Workssheet auslesen
-                '
-                Dim oSchema As DataTable = oConnection.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, Nothing)
-                ' Only the first entry of the schema table is used, so a workbook with several
-                ' sheets or named ranges loads just that one. Excel sheet names come back with a
-                ' trailing "$", which is why GetImportTable wraps the name in brackets. With no
-                ' entry, Rows(0) throws and an empty string is returned.
-                sWorksheet = CStr(oSchema.Rows(0)("TABLE_NAME"))
+                Using oConnection As New OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0;data source=" & sPath & ";Extended Properties=Excel 12.0;")
+                    ' Using closes the connection, also when Rows(0) throws, so the file is not left locked.
+                    ' This needs the Microsoft ACE OLE DB provider to be installed on the machine.
+                    oConnection.Open()
+                    '
+                    ' Workssheet auslesen
+                    '
+                    Dim oSchema As DataTable = oConnection.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, Nothing)
+                    ' Only the first entry of the schema table is used, so a workbook with several
+                    ' sheets or named ranges loads just that one. Excel sheet names come back with a
+                    ' trailing "$", which is why GetImportTable wraps the name in brackets. With no
+                    ' entry, Rows(0) throws and an empty string is returned.
+                    sWorksheet = CStr(oSchema.Rows(0)("TABLE_NAME"))
+                End Using
             End If
             '
             Return sWorksheet
