@@ -24,11 +24,11 @@ namespace CALRADOR.Shared.GARVAVIK.Services
             {
                 // remove existing application settings
                 string newcnstr = "";
-                // Any segment whose text contains "application" in any case is dropped, including
-                // a server, database, user or password value containing that word.
+                // Any segment whose key contains "application" in any case is dropped, such as
+                // Application Name; a value containing that word is kept.
                 foreach (string cn in cnstr.Split(';'))
                 {
-                    if (!cn.ToLower().Contains("application"))
+                    if (!cn.Split('=')[0].ToLower().Contains("application"))
                         newcnstr = newcnstr + cn + ";";
                 }
                 // Only one pass of ";;" collapsing is done; ";;;" becomes ";;", which the

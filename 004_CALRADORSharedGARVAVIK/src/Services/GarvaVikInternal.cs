@@ -74,8 +74,9 @@ namespace CALRADOR.Shared.GARVAVIK.Services
             if (mode == GarvaVikEnum.WorkMode.SERVER)
             {
                 // Persist Security Info=True keeps the password readable through ConnectionString
-                // after the connection opens.
-                sb.AppendFormat("user id={0};password={1};Persist Security Info=True;", user, password);
+                // after the connection opens. The builder quotes a value holding ';' or '=', so it
+                // stays one value.
+                sb.AppendFormat("{0};Persist Security Info=True;", new SqlConnectionStringBuilder { UserID = user, Password = password }.ConnectionString);
             }
             else
             {
