@@ -394,4 +394,32 @@ Public Class NWRTests
                      String.Join(" ", {"serialNr", "kaliber1Code", "kaliber1CodeVer", "kaliber2Code", "kaliber2CodeVer"}.Select(Function(s) oTeil(s).ToString())))
     End Sub
 
+    <Fact>
+    Public Sub AnswersForWeaponsWithSixParts_FillTheFirstFivePartsAndAreMarkedDone()
+        RunInProgram("NWR10",
+            Sub()
+                ' A weapon's answer and the answer to an after-report (in SlIn), each with the five part ids an answer
+                ' holds, for weapons with six parts.
+                Exec("INSERT INTO SlIn (Erstellungszeitpunkt, K_MeldungID, K_Meldungsart) VALUES (@p0, 980102, '23')", Date.Now)
+                For Each oAntwort As Tuple(Of Integer, String, String) In {Tuple.Create(980101, "S-1", "W2025-000000911-X"), Tuple.Create(980102, "S-2", CStr(Nothing))}
+                    Dim sNr As String = oAntwort.Item2
+                    NeueWaffe("NWR10", sNr)
+                    For i As Integer = 1 To 6
+                        EingebautesTeil("NWR10", sNr, sNr & "/" & i)
+                    Next
+                    Exec("UPDATE EVBEVIOWaHaWaffenbuch SET NWRLetzteMeldungID = @p0 WHERE Waffennummer = @p1", oAntwort.Item1, sNr)
+                    Exec("INSERT INTO SlOut (MeldungID, Meldungsart, Statuscode, Statustext, Ergebnisdatum, Aenderungsdatum, WaffeID, Waffenteil1ID, Waffenteil2ID, Waffenteil3ID, Waffenteil4ID, Waffenteil5ID, Bearbeitet)" &
+                         " VALUES (@p0, @p1, 4, 'Verarbeitet', @p2, @p2, @p3, @p4, @p5, @p6, @p7, @p8, 0)",
+                         oAntwort.Item1, If(oAntwort.Item3 Is Nothing, "23", "1"), Date.Now, If(CObj(oAntwort.Item3), DBNull.Value), sNr & "-T1", sNr & "-T2", sNr & "-T3", sNr & "-T4", sNr & "-T5")
+                Next
+                Meldecenter(Function(c) _oBoxes.Contains("Prüfung Rückschreiben: Die Meldungen wurden zurückgeschrieben."))
+            End Sub)
+
+        Assert.Empty(_oBoxes.Where(Function(b) b.StartsWith("Fehler")))
+        Assert.Equal({"980101|-1", "980102|-1"}, Zeilen("SELECT MeldungID, Bearbeitet FROM SlOut WHERE MeldungID IN (980101, 980102) ORDER BY MeldungID"))
+        Assert.Equal({"S-1/1|S-1-T1", "S-1/2|S-1-T2", "S-1/3|S-1-T3", "S-1/4|S-1-T4", "S-1/5|S-1-T5", "S-1/6|",
+                      "S-2/1|S-2-T1", "S-2/2|S-2-T2", "S-2/3|S-2-T3", "S-2/4|S-2-T4", "S-2/5|S-2-T5", "S-2/6|"},
+                     Zeilen("SELECT Seriennummer, NWRWaffenteilID FROM EVBEVIOWaHaWTBuch WHERE WaBuch = 'NWR10' ORDER BY Seriennummer"))
+    End Sub
+
 End Class

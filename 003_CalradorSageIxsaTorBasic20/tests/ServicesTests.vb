@@ -5,25 +5,30 @@
 <Collection("Program")>
 Public Class ServicesTests
 
+    ''' <summary>Two weapons received from a company (document 1) and one of them delivered (document 2) in the Sage 50 stand-in, and its settings.</summary>
+    Private Shared Sub Sage50Belege(oSage As StandIn)
+        Dim oMySQL As New clsMySQLData("127.0.0.1", oSage.Port.ToString(), "sage50", "sage50", "sage50")
+        ' Fld01 holds the birthplace, Fld05 the date the permit is valid from.
+        Exec(oMySQL.Command, "INSERT INTO sg_adressen (SG_Adressen_PK, Anrede, Titel, Name, Vorname, LastUpdated, Fld01, Fld05) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p11, @p12), (@p6, @p7, NULL, @p8, @p9, @p10, NULL, NULL)",
+             1, "Firma", "Waffen Groß GmbH", "Groß", "Waffen", #3/1/2024#, 2, "Herr", "Muster", "Max", #3/5/2024#, "Suhl", "01.03.2020")
+        Exec(oMySQL.Command, "INSERT INTO sg_auf_artikel (ARTNR, artbeschreibung, Hersteller, FLD01) VALUES (@p0, @p1, @p2, @p3)", "R8", "Blaser R8", "Blaser", "Repetierer")
+        Exec(oMySQL.Command, "INSERT INTO sg_auf_fschrift (SG_AUF_FSCHRIFT_PK, ERFART, Datum, SG_ADRESSEN_FK) VALUES (@p0, @p1, @p2, @p3), (@p4, @p5, @p6, @p7)", 1, "19WR", #3/1/2024#, 1, 2, "03LI", #3/5/2024#, 2)
+        Exec(oMySQL.Command, "INSERT INTO sg_auf_fpos (SG_AUF_FPOS_PK, SG_AUF_FSCHRIFT_1_FK, ARTNR, Menge) VALUES (@p0, @p1, @p2, @p3), (@p4, @p5, @p6, @p7)", 10, 1, "R8", 2, 20, 2, "R8", 1)
+        Exec(oMySQL.Command, "INSERT INTO sg_auf_snr (SG_AUF_FPOS_1_FK, SG_AUF_FPOS_2_FK, SNR) VALUES (NULL, @p0, @p1), (NULL, @p2, @p3), (@p4, NULL, @p5)", 10, "SN-1", 10, "SN-2", 20, "SN-1")
+        oMySQL.CloseDatabaseConnection()
+        ' The Sage 50 tab of the settings dialog, as frmGrundlagen saves it.
+        For Each oSetting As KeyValuePair(Of Integer, String) In New Dictionary(Of Integer, String) From {
+                {11, "127.0.0.1"}, {12, oSage.Port.ToString()}, {13, "sage50"}, {14, "sage50"},
+                {15, New Global.Calrador.Shared.Cryptv6.Crypt().Encryp("sage50", "sage50")}, {16, "0"}, {17, "-1"}, {18, "-1"}}
+            clsEVBEVIOGrundlagen.SetGrundlagen(oSetting.Key, oSetting.Value)
+        Next
+        Settings.Default.S50_Server = "127.0.0.1" ' shows the menu item Sage 50 Abruf
+    End Sub
+
     <Fact>
     Public Sub Sage50Fetch_TakesReceiptsAndDeliveriesIntoTheBook_AndReadsEachDocumentOnce()
         Using oSage As New StandIn("Sage50")
-            Dim oMySQL As New clsMySQLData("127.0.0.1", oSage.Port.ToString(), "sage50", "sage50", "sage50")
-            ' Fld01 holds the birthplace, Fld05 the date the permit is valid from.
-            Exec(oMySQL.Command, "INSERT INTO sg_adressen (SG_Adressen_PK, Anrede, Titel, Name, Vorname, LastUpdated, Fld01, Fld05) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p11, @p12), (@p6, @p7, NULL, @p8, @p9, @p10, NULL, NULL)",
-                 1, "Firma", "Waffen Groß GmbH", "Groß", "Waffen", #3/1/2024#, 2, "Herr", "Muster", "Max", #3/5/2024#, "Suhl", "01.03.2020")
-            Exec(oMySQL.Command, "INSERT INTO sg_auf_artikel (ARTNR, artbeschreibung, Hersteller, FLD01) VALUES (@p0, @p1, @p2, @p3)", "R8", "Blaser R8", "Blaser", "Repetierer")
-            Exec(oMySQL.Command, "INSERT INTO sg_auf_fschrift (SG_AUF_FSCHRIFT_PK, ERFART, Datum, SG_ADRESSEN_FK) VALUES (@p0, @p1, @p2, @p3), (@p4, @p5, @p6, @p7)", 1, "19WR", #3/1/2024#, 1, 2, "03LI", #3/5/2024#, 2)
-            Exec(oMySQL.Command, "INSERT INTO sg_auf_fpos (SG_AUF_FPOS_PK, SG_AUF_FSCHRIFT_1_FK, ARTNR, Menge) VALUES (@p0, @p1, @p2, @p3), (@p4, @p5, @p6, @p7)", 10, 1, "R8", 2, 20, 2, "R8", 1)
-            Exec(oMySQL.Command, "INSERT INTO sg_auf_snr (SG_AUF_FPOS_1_FK, SG_AUF_FPOS_2_FK, SNR) VALUES (NULL, @p0, @p1), (NULL, @p2, @p3), (@p4, NULL, @p5)", 10, "SN-1", 10, "SN-2", 20, "SN-1")
-            oMySQL.CloseDatabaseConnection()
-            ' The Sage 50 tab of the settings dialog, as frmGrundlagen saves it.
-            For Each oSetting As KeyValuePair(Of Integer, String) In New Dictionary(Of Integer, String) From {
-                    {11, "127.0.0.1"}, {12, oSage.Port.ToString()}, {13, "sage50"}, {14, "sage50"},
-                    {15, New Global.Calrador.Shared.Cryptv6.Crypt().Encryp("sage50", "sage50")}, {16, "0"}, {17, "-1"}, {18, "-1"}}
-                clsEVBEVIOGrundlagen.SetGrundlagen(oSetting.Key, oSetting.Value)
-            Next
-            Settings.Default.S50_Server = "127.0.0.1" ' shows the menu item Sage 50 Abruf
+            Sage50Belege(oSage)
 
             Dim oBoxes As List(Of String) = RunMain(
                 Sub(oMain)
@@ -38,6 +43,28 @@ Public Class ServicesTests
                          oRows.Where(Function(r) CStr(r("Buch")) = "S50").Select(Function(r) String.Join("|", r.ItemArray.Skip(1))))
             Assert.Equal("2", CStr(clsEVBEVIOGrundlagen.GetGrundlagen(16)))
             Assert.NotEqual(String.Empty, CStr(clsEVBEVIOGrundlagen.GetGrundlagen(19)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Sage50FetchThatFailsInALaterBook_TakesNothing_AndTheNextFetchTakesEachDocumentOnce()
+        Using oSage As New StandIn("Sage50")
+            Sage50Belege(oSage)
+            Dim oBoxes As List(Of String) = RunMain(
+                Sub(oMain)
+                    ' The second book's filter has a typo in its column name.
+                    Exec("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Abgeschlossen, S50Where) VALUES (@p0, @p1, @p2, @p3, @p4)", "S51", "Sage 50", "Waffenbuch", False, "Pos.ARTNR = 'R8'")
+                    Exec("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Abgeschlossen, S50Where) VALUES (@p0, @p1, @p2, @p3, @p4)", "S52", "Sage 50", "Waffenbuch", False, "Pos.ARTNUMMER = 'R8'")
+                    oMain.MenuBarSubItemS50Abruf.PerformClick()
+                    Exec("UPDATE EVBEVIOWaHaBuecher SET S50Where = @p0 WHERE Buch = @p1", "Pos.ARTNR = 'R8'", "S52")
+                    oMain.MenuBarSubItemS50Abruf.PerformClick()
+                End Sub)
+
+            Assert.Equal(2, oBoxes.Count)
+            Assert.StartsWith("Fehler: Fehler in frmMain.AbrufSage50(): ", oBoxes(0))
+            Assert.Equal("Fertig: Alle Belege wurden abgerufen.", oBoxes(1))
+            Assert.Equal({"S51|1|SN-1", "S51|2|SN-2", "S52|1|SN-1", "S52|2|SN-2"},
+                         Zeilen("SELECT Buch, LfdNr, Waffennummer FROM EVBEVIOWaHaWaffenbuch WHERE Buch IN ('S51', 'S52') ORDER BY Buch, LfdNr"))
         End Using
     End Sub
 

@@ -137,5 +137,17 @@ namespace CALRADOR.Shared.GARVAVIK.Tests
             var ex = Assert.Throws<GarvaVikException>(() => new GarvaVikData(builder.ConnectionString));
             Assert.Equal(GarvaVikType.Connection, ex.Type);
         }
+
+        [Fact]
+        public void ServerLogin_KeepsAUserNamedLikeApplicationAndAPasswordWithSemicolonAndEquals()
+        {
+            var standIn = new SqlConnectionStringBuilder(SqlStandIn.ConnectionString);
+            using (var cmd = new GarvaVikCommand(standIn.DataSource, standIn.InitialCatalog, "webapplication", "Ge;heim=1"))
+            {
+                var login = new SqlConnectionStringBuilder(cmd.ConnectionString);
+                Assert.Equal("webapplication Ge;heim=1", login.UserID + " " + login.Password);
+                Assert.Equal(1, Convert.ToInt32(cmd.ExecuteScalar("SELECT 1")));
+            }
+        }
     }
 }
