@@ -23,7 +23,9 @@ work=$(mktemp -d)
 sqlpid=$(stubs/SqlServer/start.sh 14331 "$work/lib.db")
 trap 'kill $sqlpid 2>/dev/null || true' EXIT
 export CALRADOR_SQL="Data Source=127.0.0.1,14331;Initial Catalog=Ixsator;User ID=sa;Password=x"
-xvfb-run -a dotnet test Calrador.sln --no-build -nologo 2>&1 | tee "$log" || status=1
+# -m:1 runs the test projects one after another: the libraries' tests share that database, and
+# two of them writing to it at once can wait out the stand-in's lock timeout.
+xvfb-run -a dotnet test Calrador.sln --no-build -nologo -m:1 2>&1 | tee "$log" || status=1
 passed=$(grep -oE 'Passed: +[0-9]+' "$log" | awk '{s+=$2} END {print s+0}')
 failed=$(grep -oE 'Failed: +[0-9]+' "$log" | awk '{s+=$2} END {print s+0}')
 echo "$passed passed, $failed failed"
