@@ -25,6 +25,11 @@ Public Class ServicesTests
         Settings.Default.S50_Server = "127.0.0.1" ' shows the menu item Sage 50 Abruf
     End Sub
 
+    ''' <summary>An open weapons book that the Sage 50 fetch fills through the filter psS50Where.</summary>
+    Private Shared Sub Sage50Buch(psBuch As String, psS50Where As String)
+        Exec("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Abgeschlossen, S50Where) VALUES (@p0, @p1, @p2, @p3, @p4)", psBuch, "Sage 50", "Waffenbuch", False, psS50Where)
+    End Sub
+
     <Fact>
     Public Sub Sage50Fetch_TakesReceiptsAndDeliveriesIntoTheBook_AndReadsEachDocumentOnce()
         Using oSage As New StandIn("Sage50")
@@ -32,7 +37,7 @@ Public Class ServicesTests
 
             Dim oBoxes As List(Of String) = RunMain(
                 Sub(oMain)
-                    Exec("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Abgeschlossen, S50Where) VALUES (@p0, @p1, @p2, @p3, @p4)", "S50", "Sage 50", "Waffenbuch", False, "Pos.ARTNR = 'R8'")
+                    Sage50Buch("S50", "Pos.ARTNR = 'R8'")
                     oMain.MenuBarSubItemS50Abruf.PerformClick()
                     oMain.MenuBarSubItemS50Abruf.PerformClick()
                 End Sub)
@@ -53,8 +58,8 @@ Public Class ServicesTests
             Dim oBoxes As List(Of String) = RunMain(
                 Sub(oMain)
                     ' The second book's filter has a typo in its column name.
-                    Exec("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Abgeschlossen, S50Where) VALUES (@p0, @p1, @p2, @p3, @p4)", "S51", "Sage 50", "Waffenbuch", False, "Pos.ARTNR = 'R8'")
-                    Exec("INSERT INTO EVBEVIOWaHaBuecher (Buch, Bezeichnung, Buchart, Abgeschlossen, S50Where) VALUES (@p0, @p1, @p2, @p3, @p4)", "S52", "Sage 50", "Waffenbuch", False, "Pos.ARTNUMMER = 'R8'")
+                    Sage50Buch("S51", "Pos.ARTNR = 'R8'")
+                    Sage50Buch("S52", "Pos.ARTNUMMER = 'R8'")
                     oMain.MenuBarSubItemS50Abruf.PerformClick()
                     Exec("UPDATE EVBEVIOWaHaBuecher SET S50Where = @p0 WHERE Buch = @p1", "Pos.ARTNR = 'R8'", "S52")
                     oMain.MenuBarSubItemS50Abruf.PerformClick()
